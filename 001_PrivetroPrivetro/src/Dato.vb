@@ -1,0 +1,25 @@
+Public Class Dato
+    Private _id As Integer
+    Private _nome As String
+
+    Public ReadOnly Property Id() As Integer
+        Get
+            Return _id
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Parses the stored text on every read, so text that is not numeric makes CInt throw
+    ''' InvalidCastException.
+    ''' </summary>
+    Public ReadOnly Property Nome() As Integer
+        Get
+            Return CInt(_nome)
+        End Get
+    End Property
+
+    Public Sub New(ByVal id As Integer, ByVal nome As String)
+        _id = id
+        _nome = nome
+    End Sub
+End Class

@@ -1,0 +1,494 @@
+Imports System.Drawing.Printing
+Imports System.IO.File
+Imports Microsoft.Office
+Imports Microsoft.Office.Interop
+Imports System.Data.OleDb
+Imports System.Data.SqlClient
+Imports System.Data.Sql
+Imports DbAccess
+Imports Microsoft.Office.Core
+Imports System.Globalization.CultureInfo
+Imports System.IO.FileStream
+Imports AxMSFlexGridLib
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+
+
+
+    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button72.Click
+        Try
+            TextBox397.Text = AxMSFlexGrid15.TextMatrix(9, 1)
+            TextBox401.Text = AxMSFlexGrid15.TextMatrix(9, 2)
+            TextBox404.Text = AxMSFlexGrid15.TextMatrix(9, 3)
+
+            Button36.Enabled = True
+
+            Button37.Enabled = True
+            Button51.Enabled = True
+            Panel61.Visible = True
+
+            ' Int rounds down, so each result is cut, not rounded, to one decimal place: 12.37
+            ' gives 123.7, then 123, then 12.3. A negative value moves away from zero: -12.37
+            ' gives -12.4. The text boxes are turned into numbers with the current culture's
+            ' decimal separator. Text that is not a number throws and ends up in the Catch below.
+            TextBox444.Text = Int(TextBox2.Text * TextBox395.Text * 10) / 10
+
+            ' The test converts the text to Double and checks exact equality with 1 / Rsen. When
+            ' they match, a factor of 1 is used in place of the typed factor. Text that parses to
+            ' a slightly different value does not match.
+            If TextBox395.Text = 1 / Rsen Then
+                TextBox444.Text = Int(TextBox2.Text * 1 * 10) / 10
+            End If
+            ' The solar thermal energy, weighted by its own factor, is added to the thermal use
+            ' before the cut to one decimal.
+            TextBox442.Text = Int((TextBox47.Text * TextBox396.Text + Energia_termica_fornita_pannelli_solari * TextBox447.Text) * 10) / 10
+            If TextBox396.Text = 1 / Rsen Then
+                TextBox442.Text = Int((TextBox47.Text * 1 + Energia_termica_fornita_pannelli_solari * TextBox447.Text) * 10) / 10
+            End If
+            ' This converts the text to a number, so blank or non-numeric text throws here. When
+            ' the value is zero, the photovoltaic term is dropped along with it and the electric
+            ' share is written as 0.
+            If TextBox393.Text <> 0 Then
+                TextBox443.Text = Int((TextBox393.Text * 1 + Energia_elettrica_fornita_Fotovoltaico * TextBox450.Text) * 10) / 10
+            Else : TextBox443.Text = 0
+            End If
+            Dim EP_H_O_prec_estivo As Double
+            ' The three parts have each been cut to one decimal already, and the sum is cut again.
+            ' CDbl reads back the text just written above, so these lines must stay in this order.
+            EP_H_O_prec_estivo = Int((CDbl(TextBox444.Text) + CDbl(TextBox442.Text) + CDbl(TextBox443.Text)) * 10) / 10
+            TextBox36.Text = EP_H_O_prec_estivo
+            TextBox436.Text = Int(TextBox2.Text * TextBox398.Text * 10) / 10
+            If TextBox398.Text = 1 / Rsen Then
+                TextBox436.Text = Int(TextBox2.Text * 1 * 10) / 10
+            End If
+            TextBox438.Text = Int((TextBox47.Text * TextBox400.Text + Energia_termica_fornita_pannelli_solari * TextBox448.Text) * 10) / 10
+            If TextBox400.Text = 1 / Rsen Then
+                TextBox438.Text = Int((TextBox47.Text * 1 + Energia_termica_fornita_pannelli_solari * TextBox448.Text) * 10) / 10
+            End If
+            If TextBox393.Text <> 0 Then
+                TextBox437.Text = Int((TextBox393.Text * 1 + Energia_elettrica_fornita_Fotovoltaico * TextBox451.Text) * 10) / 10
+            Else : TextBox437.Text = 0
+            End If
+            Dim EP_H_O_prec_invernale As Double
+            EP_H_O_prec_invernale = Int((CDbl(TextBox436.Text) + CDbl(TextBox438.Text) + CDbl(TextBox437.Text)) * 10) / 10
+            TextBox42.Text = EP_H_O_prec_invernale
+            TextBox452.Text = Int(TextBox2.Text * TextBox402.Text * 10) / 10
+            Emissioni_CO2_risc = Int(EPh * TextBox402.Text * 10) / 10
+            TextBox454.Text = Int(TextBox47.Text * TextBox403.Text * 10) / 10
+            If TextBox393.Text <> 0 Then
+                TextBox453.Text = Int(TextBox393.Text * TextBox404.Text * 10) / 10
+                Emissioni_CO2_risc = Int(EPh * TextBox404.Text * 10) / 10
+            Else : TextBox453.Text = 0
+            End If
+            ' The total emissions are the sum of the three emission boxes, whose values are
+            ' already cut to one decimal.
+            Emissioni_CO2 = Int((CDbl(TextBox452.Text) + CDbl(TextBox454.Text) + CDbl(TextBox453.Text)) * 10) / 10
+            TextBox35.Text = Emissioni_CO2
+
+            TextBox23.Text = TextBox107.Text
+
+            Button8.Visible = True
+            Label571.Visible = True
+            Label571.Text = "Premere il pulsante per passare a Certificazione Energetica"
+
+        Catch ex As Exception
+
+            ' Style 0 + 16 means an OK button only, with the critical icon. Any exception stops
+            ' the remaining steps, but boxes already written above keep their new values.
+            MsgBox("Inserire tutti i dati correttamente!", 0 + 16, "PRIVETRO")
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' This handler and Button165_Click are mirror images. One shows Panel73, the other shows
+    ''' Panel72, and each disables the other's button. Only one of TextBox399 and TextBox466 is left
+    ''' visible, and TextBox467 is always hidden.
+    ''' </summary>
+    Private Sub Button164_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button164.Click
+        Try
+
+            Button48.Enabled = True
+            Panel73.Visible = True
+            Panel72.Visible = False
+            Panel81.Visible = False
+            Button46.Enabled = False
+            Button50.Enabled = False
+            Button8.Visible = False
+            Label571.Visible = True
+            Label571.Text = ""
+            TextBox399.Visible = False
+            TextBox467.Visible = False
+            TextBox466.Visible = True
+
+
+        Catch ex As Exception
+
+            MsgBox("Inserire tutti i dati correttamente!", 0 + 16, "PRIVETRO")
+
+            ' flag101 is set to False only when the switch fails.
+            flag101 = False
+
+        End Try
+    End Sub
+
+
+    Private Sub Button165_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button165.Click
+        Try
+
+            Button50.Enabled = True
+            Panel72.Visible = True
+            Panel73.Visible = False
+            Panel81.Visible = False
+            Button46.Enabled = False
+            Button48.Enabled = False
+            Button162.Visible = True
+
+            TextBox399.Visible = True
+            TextBox467.Visible = False
+            TextBox466.Visible = False
+
+        Catch ex As Exception
+
+            MsgBox("Inserire tutti i dati correttamente!", 0 + 16, "PRIVETRO")
+
+            flag101 = False
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The hint shows while the pointer is over the button. Panel12_MouseMove and Panel34_MouseMove
+    ''' clear it again when the pointer moves onto the panel.
+    ''' </summary>
+    Private Sub Button1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseMove
+        Label114.Visible = True
+        Label114.Text = "Premere il pulsante per passare a Energia Primaria"
+    End Sub
+
+    Private Sub Panel12_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel12.MouseMove
+        Label114.Text = ""
+        Label114.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Going back locks the later steps: the navigation buttons, GroupBox18 and the menu items are
+    ''' disabled, and only Panel33 is shown. Button3 is the one control enabled here.
+    ''' </summary>
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
+
+        GroupBox18.Enabled = False
+
+        Button70.Enabled = False
+        Button71.Enabled = False
+        Button31.Enabled = False
+        Button34.Enabled = False
+        Button33.Enabled = False
+        Button159.Enabled = False
+
+        Panel78.Visible = False
+
+        Button3.Enabled = True
+
+        Button62.Enabled = False
+        Button16.Enabled = False
+        Button6.Enabled = False
+
+        Panel12.Visible = False
+
+        Panel13.Visible = False
+
+        Panel8.Visible = False
+
+        Panel33.Visible = True
+
+        Button8.Visible = False
+
+
+        MenuItem27.Enabled = False
+        MenuItem29.Enabled = False
+
+        MenuItem3.Enabled = False
+
+
+    End Sub
+
+    Private Sub Button53_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button53.MouseMove
+        Label115.Visible = True
+        Label115.Text = "Premere il pulsante per tornare a Tipo di Approvvigionamento"
+    End Sub
+
+    Private Sub Button4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button4.MouseMove
+        Label115.Visible = True
+        Label115.Text = "Premere il pulsante per Esportare"
+    End Sub
+
+    ''' <summary>
+    ''' Moving onto the panel clears the hint that Button53 and Button4 set in Label115.
+    ''' </summary>
+    Private Sub Panel8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel8.MouseMove
+        Label115.Text = ""
+        Label115.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' There is no Handles clause, so this runs only when it is called directly or attached with
+    ''' AddHandler. Every group of panels is folded to 16 px and stacked at y = 40, 56, 72 and 88.
+    ''' The 16 px step equals the folded height, so the rows sit flush: 40 + 16 = 56.
+    ''' </summary>
+    Private Sub TabPage10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Panel82.Height = 16
+        Panel86.Height = 16
+        Panel87.Height = 16
+        Panel88.Height = 16
+        Panel89.Height = 16
+        Panel86.Location = New Point(8, 40)
+        Panel87.Location = New Point(8, 56)
+        Panel88.Location = New Point(8, 72)
+        Panel89.Location = New Point(8, 88)
+
+        Button76.Visible = True
+        Button77.Visible = False
+        Button78.Visible = True
+        Button79.Visible = False
+        Button80.Visible = True
+        Button81.Visible = False
+        Button82.Visible = True
+        Button83.Visible = False
+        Button84.Visible = True
+        Button85.Visible = False
+
+        Panel94.Height = 16
+        Panel93.Height = 16
+        Panel92.Height = 16
+        Panel91.Height = 16
+        Panel90.Height = 16
+        Panel93.Location = New Point(8, 40)
+        Panel92.Location = New Point(8, 56)
+        Panel91.Location = New Point(8, 72)
+        Panel90.Location = New Point(8, 88)
+
+        Button94.Visible = True
+        Button95.Visible = False
+        Button92.Visible = True
+        Button93.Visible = False
+        Button90.Visible = True
+        Button91.Visible = False
+        Button88.Visible = True
+        Button89.Visible = False
+        Button86.Visible = True
+        Button87.Visible = False
+
+        Panel99.Height = 16
+        Panel98.Height = 16
+        Panel97.Height = 16
+        Panel96.Height = 16
+        Panel95.Height = 16
+        Panel98.Location = New Point(8, 40)
+        Panel97.Location = New Point(8, 56)
+        Panel96.Location = New Point(8, 72)
+        Panel95.Location = New Point(8, 88)
+
+        Button104.Visible = True
+        Button105.Visible = False
+        Button102.Visible = True
+        Button103.Visible = False
+        Button100.Visible = True
+        Button101.Visible = False
+        Button98.Visible = True
+        Button99.Visible = False
+        Button96.Visible = True
+        Button97.Visible = False
+
+        Panel104.Height = 16
+        Panel103.Height = 16
+        Panel102.Height = 16
+        Panel101.Height = 16
+        Panel100.Height = 16
+        Panel103.Location = New Point(8, 40)
+        Panel102.Location = New Point(8, 56)
+        Panel101.Location = New Point(8, 72)
+        Panel100.Location = New Point(8, 88)
+
+        Button114.Visible = True
+        Button115.Visible = False
+        Button112.Visible = True
+        Button113.Visible = False
+        Button110.Visible = True
+        Button111.Visible = False
+        Button108.Visible = True
+        Button109.Visible = False
+        Button106.Visible = True
+        Button107.Visible = False
+
+        Panel109.Height = 16
+        Panel108.Height = 16
+        Panel107.Height = 16
+        Panel106.Height = 16
+        Panel105.Height = 16
+        Panel108.Location = New Point(8, 40)
+        Panel107.Location = New Point(8, 56)
+        Panel106.Location = New Point(8, 72)
+        Panel105.Location = New Point(8, 88)
+
+        Button124.Visible = True
+        Button125.Visible = False
+        Button122.Visible = True
+        Button123.Visible = False
+        Button120.Visible = True
+        Button121.Visible = False
+        Button118.Visible = True
+        Button119.Visible = False
+        Button116.Visible = True
+        Button117.Visible = False
+
+        Panel114.Height = 16
+        Panel113.Height = 16
+        Panel112.Height = 16
+        Panel111.Height = 16
+        Panel110.Height = 16
+        Panel113.Location = New Point(8, 40)
+        Panel112.Location = New Point(8, 56)
+        Panel111.Location = New Point(8, 72)
+        Panel110.Location = New Point(8, 88)
+
+        Button134.Visible = True
+        Button135.Visible = False
+        Button132.Visible = True
+        Button133.Visible = False
+        Button130.Visible = True
+        Button131.Visible = False
+        Button128.Visible = True
+        Button129.Visible = False
+        Button126.Visible = True
+        Button127.Visible = False
+
+        Panel119.Height = 16
+        Panel118.Height = 16
+        Panel117.Height = 16
+        Panel116.Height = 16
+        Panel115.Height = 16
+        Panel118.Location = New Point(8, 40)
+        Panel117.Location = New Point(8, 56)
+        Panel116.Location = New Point(8, 72)
+        Panel115.Location = New Point(8, 88)
+
+        Button144.Visible = True
+        Button145.Visible = False
+        Button142.Visible = True
+        Button143.Visible = False
+        Button140.Visible = True
+        Button141.Visible = False
+        Button138.Visible = True
+        Button139.Visible = False
+        Button136.Visible = True
+        Button137.Visible = False
+
+        Panel124.Height = 16
+        Panel123.Height = 16
+        Panel122.Height = 16
+        Panel121.Height = 16
+        Panel120.Height = 16
+        Panel123.Location = New Point(8, 40)
+        Panel122.Location = New Point(8, 56)
+        Panel121.Location = New Point(8, 72)
+        Panel120.Location = New Point(8, 88)
+
+        Button154.Visible = True
+        Button155.Visible = False
+        Button152.Visible = True
+        Button153.Visible = False
+        Button150.Visible = True
+        Button151.Visible = False
+        Button148.Visible = True
+        Button149.Visible = False
+        Button146.Visible = True
+        Button147.Visible = False
+
+
+        ' This group starts at x = 16 rather than 8.
+        Panel84.Height = 16
+        Panel85.Height = 16
+        Panel85.Location = New Point(16, 40)
+
+        Button73.Visible = True
+        Button54.Visible = False
+        Button74.Visible = True
+        Button75.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The layout follows the same rule as TabPage10_Click, but starts at y = 24: 24, 40, 56, 72,
+    ''' 88.
+    ''' </summary>
+    Private Sub TabPage9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Panel65.Height = 16
+        Panel66.Height = 16
+        Panel68.Height = 16
+        Panel69.Height = 16
+        Panel70.Height = 16
+        Panel71.Height = 16
+        Button55.Visible = True
+        Button61.Visible = False
+        Button57.Visible = True
+        Button63.Visible = False
+        Button58.Visible = True
+        Button65.Visible = False
+        Button59.Visible = True
+        Button66.Visible = False
+        Button60.Visible = True
+        Button67.Visible = False
+        Button68.Visible = True
+        Button69.Visible = False
+        Panel66.Location = New Point(8, 24)
+        Panel68.Location = New Point(8, 40)
+        Panel69.Location = New Point(8, 56)
+        Panel70.Location = New Point(8, 72)
+        Panel71.Location = New Point(8, 88)
+    End Sub
+
+
+    Private Sub Panel36_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel36.MouseMove
+
+        Label115.Text = ""
+        Label115.Visible = False
+
+    End Sub
+
+
+    Private Sub Panel20_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel20.MouseMove
+        Label571.Text = ""
+        Label571.Visible = False
+    End Sub
+
+    Private Sub Panel22_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel22.MouseMove
+
+        Label113.Text = ""
+        Label113.Visible = False
+
+    End Sub
+
+    Private Sub Panel34_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel34.MouseMove
+        Label114.Text = ""
+        Label114.Visible = False
+
+    End Sub
+
+    ''' <summary>
+    ''' Only Panel37 stays visible. The other section panels are hidden so they do not overlap it.
+    ''' </summary>
+    Private Sub Button159_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button159.Click
+
+
+        Panel78.Visible = False
+        Panel79.Visible = False
+        Panel53.Visible = False
+        Panel54.Visible = False
+        Panel52.Visible = False
+        Panel37.Visible = True
+
+
+    End Sub
+End Class

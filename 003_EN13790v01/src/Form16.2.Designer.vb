@@ -1,0 +1,4 @@
+Partial Class Form16
+    Inherits System.Windows.Forms.Form
+
+End Class
