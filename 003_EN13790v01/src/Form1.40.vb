@@ -6,6 +6,8 @@ Partial Public Class Form1
     Private ETAdh As Double
     Private Qldh As Double
     Private rri As Privetro.Privetro.Raffrescamento_Riscaldamento
+    Private rra As Privetro.Privetro.Raffrescamento_Riscaldamento
+    Private ETAeeh, ETAch, ETAeh, Qleh, ETAgh As Double
 
     Friend WithEvents RadioButton24 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton25 As System.Windows.Forms.RadioButton

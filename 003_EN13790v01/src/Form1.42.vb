@@ -7,6 +7,9 @@ Partial Public Class Form1
 
     Private o As Integer
     Private Kgn_env As Double 'coeff di perdita termica per trasmissione del girante
+    Private PCS, PCI, P_D_ch_on As Single
+    Private COP1, COP2, COP3, COP4, COP5, COP6, COP7, COP8, COP9, COP10, COP11, COP12 As Double
+    Private Ore_impianto As Integer
     ''' <summary>
     ''' Runs one pass of the monthly boiler calculation, months indexed 1 to 12 with index 0 unused.
     ''' It returns True only when the pass completes. Either negative-loss check exits early and

@@ -5,6 +5,8 @@ Partial Public Class Form1
 
     Private flag101 As Boolean
     Private flag105 As Boolean
+    Private flag3, flag15, flag106 As Boolean
+    Dim apri, MemCassonetti, Personalizza_impianto As Boolean
 
     Private Sub Button167_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button167.Click
         ' Returns to Panel55 with Button30 as the only one of its three step buttons enabled, and

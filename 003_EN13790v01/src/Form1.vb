@@ -486,6 +486,8 @@ Partial Public Class Form1
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+
     'Form esegue l'override del metodo Dispose della classe di base per pulire l'elenco dei componenti.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Managed components are released only when disposing is True. The base Dispose always

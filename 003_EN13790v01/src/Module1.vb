@@ -17,6 +17,8 @@ Module Module1
     Public FileDct As New FileZenrotia.File
 
     Public flag_PRIVETRO, flag_Appartamento, flag_Report, flag_Certificato, flag_Esporta_PDF As Boolean
+    Public flag_Anonrisc2, flag_Anonrisc_cantina2, flag_Anonrisc_Sottotetto2, flag_Anonrisc_Vanoscala2, flag_ristrutturazioni2 As Boolean
+    Public flag_ristrutturazione_pareti2, flag_ristrutturazione_copertura2, flag_ristrutturazione_pareti_interne2, flag_ristrutturazione_cantina2, flag_ristrutturazione_sottotetto2, flag_ristrutturazione_terra2, flag_ristrutturazione_serramenti2 As Boolean
     '***************************************************************************************
     Public Quota_parte_elettrico_non_rinn_mensili(12) As Double
     ''' <summary>
@@ -46,10 +48,11 @@ Module Module1
     Public Temperatura_acqua_entrante As Integer
     Public Temperatura_acqua_entrante2 As Integer
     Public ACS_Elettrica, fEP, fEPnR, fe As Double
+    Public fEP_elettrico, fEPnR_elettrico As Double
     Public Quotaparte_termico_elettrico_non_rinn, Quotaparte_termico_elettrico_rinn As Double
     Public Quotaparte_acs_elettrico_non_rinn, Quotaparte_acs_elettrico_rinn As Double
     Public Quotaparte_solo_elettrico_non_rinn, Quotaparte_solo_elettrico_rinn As Double
-    Public Emissioni_CO2 As Double
+    Public Emissioni_CO2, Emissioni_CO2_risc As Double
     Public controllo_raccomandazioni As Integer
     Public b_terra, b_sottotetto, b_cantina, b_scale, ricambi As Double
     Public Sup_Op_ExtN As Double
@@ -137,11 +140,11 @@ Module Module1
     ''' </summary>
     Public Tint, GiorniGen, GiorniFeb, GiorniMar, GiorniApr, GiorniMag, GiorniGiu, GiorniLug, GiorniAgo, GiorniSet, GiorniOtt, GiorniNov, GiorniDic, GiorniGenE, GiorniFebE, GiorniMarE, GiorniAprE, GiorniMagE, GiorniGiuE, GiorniLugE, GiorniAgoE, GiorniSetE, GiorniOttE, GiorniNovE, GiorniDicE As Integer
     ' *******************  Inizio  *******************
-    Public Rrcv1, Rrcv2, Rrcv3, Rrcv4, Rrcv5, Rrcv6, Rrcv7, Rrcv8, Rrcv9, Rrcv10, Rrcv11, Rrcv12 As Single
+    Public Rrcv, Rrcv1, Rrcv2, Rrcv3, Rrcv4, Rrcv5, Rrcv6, Rrcv7, Rrcv8, Rrcv9, Rrcv10, Rrcv11, Rrcv12 As Single
     Public Qdhout, Qlsh As Single
 
     Public Qshout As Single
-    Public Qlgh1, Qlgh2, Qlgh3, Qlgh4, Qlgh5, Qlgh6, Qlgh7, Qlgh8, Qlgh9, Qlgh10, Qlgh11, Qlgh12 As Double
+    Public Qlgh, Qlgh1, Qlgh2, Qlgh3, Qlgh4, Qlgh5, Qlgh6, Qlgh7, Qlgh8, Qlgh9, Qlgh10, Qlgh11, Qlgh12 As Double
     Public Qgh_out1, Qgh_out2, Qgh_out3, Qgh_out4, Qgh_out5, Qgh_out6, Qgh_out7, Qgh_out8, Qgh_out9, Qgh_out10, Qgh_out11, Qgh_out12 As Double
     Public Qgh_out, Qgh_out_PdC, Qnh, Qgh_out_fittizio As Single
     ''' <summary>
@@ -162,7 +165,7 @@ Module Module1
     Public Wgh, Keh, Kdh, Ksh As Single
     Public Wgh_mensili(12) As Single
     Public Check1, Check2, Check3, Check4, Check5, Check6, Check7, Check8 As Boolean
-    Public Kbr, Kaf As Single
+    Public Kbr, Kaf, kgh As Single
     Public tauH, tauC As Double
     Public città, provincia As String
     Public Rapporto_Forma As Double

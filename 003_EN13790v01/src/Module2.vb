@@ -40,7 +40,13 @@ Module Module2
     Public dc As DatiComune
     Public DestUso As DestinazioniUso
     Public cntst As Contesti
+    Public rgn As Regioni
+    Public ra As RangesAnni
+    Public prv As Province
+    Public rst As Ristrutturazioni
+    Public CapTh As CapacitaTermiche
     Public rendimento_produzione As Single
+    Public rendimento_erogazione_ACS, rendimento_distribuzione_ACS As Single
 
     Public idrangeanni As Integer
     Public idristrutturazioni As New ArrayList
