@@ -389,8 +389,8 @@ Public Class Connection
 
                     dbd._DataReaderMysql = dr
 
-                ' For PostgreSQL and Access the recordset goes to the shared field, not into the
-                ' returned DbData, so ReadData and EndOfData read it from this object.
+                ' For PostgreSQL the recordset goes to the shared field, not into the returned
+                ' DbData, so ReadData and EndOfData read it from this object; Access fills both.
                 Case TypeDb.POSTGRESQL
 
                     dbd._DataReaderMysql = Nothing
@@ -404,6 +404,7 @@ Public Class Connection
                     If sql = "commit" Then Exit Select
 
                     DataReaderAccess = DbConnAccess.Execute(sql)
+                    dbd._DataReaderAccess = DataReaderAccess
 
             End Select
 

@@ -52,7 +52,10 @@ Namespace DbAccess
                 End If
             End Set
         End Property
-        WriteOnly Property _DataReaderAccess() As ADODB.Recordset
+        Property _DataReaderAccess() As ADODB.Recordset
+            Get
+                Return DataReaderAccess
+            End Get
             Set(ByVal Value As ADODB.Recordset)
                 DataReaderAccess = Value
                 If Not DataReaderAccess Is Nothing Then
