@@ -36,7 +36,7 @@ Namespace ADODB
                 Dim file = FileJet(Me.ConnectionString)
                 Dim script = Path.ChangeExtension(file, ".sql")
                 Dim crea = Not IO.File.Exists(file) AndAlso IO.File.Exists(script)
-                conn = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
+                conn = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file & ";FailIfMissing=" & Not crea)
                 conn.Open()
                 If crea Then Esegui(script)
             Else
@@ -61,7 +61,6 @@ Namespace ADODB
                 End Using
             Catch
                 Close()
-                Mono.Data.Sqlite.SqliteConnection.ClearAllPools()
                 IO.File.Delete(FileJet(ConnectionString))
                 Throw
             End Try
@@ -84,7 +83,7 @@ Namespace ADODB
         End Function
 
         ' Jet takes column names that start with a digit unquoted (1a, 5_1_aa); SQLite wants them in brackets.
-        Private Shared ReadOnly Inserisci As New Regex("^(\s*insert\s+into\s+[^(]+\()([^)]*)", RegexOptions.IgnoreCase)
+        Private Shared ReadOnly Inserisci As New Regex("^(\s*insert\s+into\s+[^\s(]+\s*\()([^)]*)", RegexOptions.IgnoreCase)
         Friend Shared Function Jet(ByVal sql As String) As String
             Dim m = Inserisci.Match(sql)
             If Not m.Success Then Return sql
@@ -100,9 +99,9 @@ Namespace ADODB
             Return d
         End Function
 
-        ' The Data Source of a Jet string, relative to the current directory.
+        ' The Data Source of a Jet string (backslashes taken as separators), relative to the current directory.
         Friend Shared Function FileJet(ByVal s As String) As String
-            Return Path.GetFullPath(Valori(s)("data source"))
+            Return Path.GetFullPath(Valori(s)("data source").Replace("\"c, Path.DirectorySeparatorChar))
         End Function
     End Class
 

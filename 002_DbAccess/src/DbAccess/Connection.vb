@@ -389,12 +389,13 @@ Public Class Connection
 
                     dbd._DataReaderMysql = dr
 
-                ' For PostgreSQL the recordset goes to the shared field, not into the returned
-                ' DbData, so ReadData and EndOfData read it from this object; Access fills both.
+                ' For PostgreSQL and Access the recordset goes to the shared field and into the
+                ' returned DbData.
                 Case TypeDb.POSTGRESQL
 
                     dbd._DataReaderMysql = Nothing
                     DataReaderPostGreSql = DbConnPostgreSql.Execute(sql)
+                    dbd._DataReaderPostGreSql = DataReaderPostGreSql
 
                 Case TypeDb.ACCESS
 
