@@ -468,6 +468,8 @@ Partial Public Class Form1
         Me.AxMSFlexGrid17.Location = New System.Drawing.Point(8, 32)
         Me.AxMSFlexGrid17.Name = "AxMSFlexGrid17"
         Me.AxMSFlexGrid17.OcxState = CType(resources.GetObject("AxMSFlexGrid17.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid17.Rows = 100
+        Me.AxMSFlexGrid17.Cols = 25
         Me.AxMSFlexGrid17.Size = New System.Drawing.Size(696, 192)
         Me.AxMSFlexGrid17.TabIndex = 89
         Me.AxMSFlexGrid17.TabStop = False

@@ -49,6 +49,8 @@ Partial Public Class Form1
         AxMSFlexGrid1.Location = New System.Drawing.Point(16, 80)
         AxMSFlexGrid1.Name = "AxMSFlexGrid1"
         AxMSFlexGrid1.OcxState = CType(resources.GetObject("AxMSFlexGrid1.OcxState"), System.Windows.Forms.AxHost.State)
+        AxMSFlexGrid1.Rows = 100
+        AxMSFlexGrid1.Cols = 45
         AxMSFlexGrid1.Size = New System.Drawing.Size(696, 192)
         AxMSFlexGrid1.TabIndex = 128
         AxMSFlexGrid1.TabStop = False

@@ -210,6 +210,8 @@ Partial Public Class Form1
         Me.AxMSFlexGrid2.Location = New System.Drawing.Point(8, 8)
         Me.AxMSFlexGrid2.Name = "AxMSFlexGrid2"
         Me.AxMSFlexGrid2.OcxState = CType(resources.GetObject("AxMSFlexGrid2.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid2.Rows = 7
+        Me.AxMSFlexGrid2.Cols = 14
         Me.AxMSFlexGrid2.Size = New System.Drawing.Size(640, 152)
         Me.AxMSFlexGrid2.TabIndex = 179
         Me.AxMSFlexGrid2.TabStop = False

@@ -195,6 +195,8 @@ Partial Public Class Form1
         Me.AxMSFlexGrid15.Location = New System.Drawing.Point(32, 280)
         Me.AxMSFlexGrid15.Name = "AxMSFlexGrid15"
         Me.AxMSFlexGrid15.OcxState = CType(resources.GetObject("AxMSFlexGrid15.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid15.Rows = 12
+        Me.AxMSFlexGrid15.Cols = 4
         Me.AxMSFlexGrid15.Size = New System.Drawing.Size(264, 200)
         Me.AxMSFlexGrid15.TabIndex = 180
         Me.AxMSFlexGrid15.TabStop = False

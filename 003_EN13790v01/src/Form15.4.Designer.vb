@@ -472,6 +472,8 @@ Partial Public Class Form15
         Me.AxMSFlexGrid2.Location = New System.Drawing.Point(8, 192)
         Me.AxMSFlexGrid2.Name = "AxMSFlexGrid2"
         Me.AxMSFlexGrid2.OcxState = CType(resources.GetObject("AxMSFlexGrid2.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid2.Rows = 200
+        Me.AxMSFlexGrid2.Cols = 5
         Me.AxMSFlexGrid2.Size = New System.Drawing.Size(624, 112)
         Me.AxMSFlexGrid2.TabIndex = 92
         Me.AxMSFlexGrid2.TabStop = False

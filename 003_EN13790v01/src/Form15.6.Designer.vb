@@ -408,6 +408,8 @@ Partial Class Form15
         Me.AxMSFlexGrid1.Location = New System.Drawing.Point(8, 376)
         Me.AxMSFlexGrid1.Name = "AxMSFlexGrid1"
         Me.AxMSFlexGrid1.OcxState = CType(resources.GetObject("AxMSFlexGrid1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid1.Rows = 200
+        Me.AxMSFlexGrid1.Cols = 5
         Me.AxMSFlexGrid1.Size = New System.Drawing.Size(624, 112)
         Me.AxMSFlexGrid1.TabIndex = 188
         Me.AxMSFlexGrid1.TabStop = False

@@ -74,6 +74,8 @@ Partial Public Class Form3
         Me.AxMSFlexGrid1.Location = New System.Drawing.Point(8, 16)
         Me.AxMSFlexGrid1.Name = "AxMSFlexGrid1"
         Me.AxMSFlexGrid1.OcxState = CType(resources.GetObject("AxMSFlexGrid1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid1.Rows = 8
+        Me.AxMSFlexGrid1.Cols = 14
         Me.AxMSFlexGrid1.Size = New System.Drawing.Size(968, 136)
         Me.AxMSFlexGrid1.TabIndex = 88
         Me.AxMSFlexGrid1.TabStop = False
@@ -102,6 +104,8 @@ Partial Public Class Form3
         Me.AxMSFlexGrid2.Location = New System.Drawing.Point(0, 160)
         Me.AxMSFlexGrid2.Name = "AxMSFlexGrid2"
         Me.AxMSFlexGrid2.OcxState = CType(resources.GetObject("AxMSFlexGrid2.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid2.Rows = 9
+        Me.AxMSFlexGrid2.Cols = 3
         Me.AxMSFlexGrid2.Size = New System.Drawing.Size(352, 144)
         Me.AxMSFlexGrid2.TabIndex = 91
         Me.AxMSFlexGrid2.TabStop = False
@@ -171,6 +175,8 @@ Partial Public Class Form3
         Me.AxMSFlexGrid3.Location = New System.Drawing.Point(0, 160)
         Me.AxMSFlexGrid3.Name = "AxMSFlexGrid3"
         Me.AxMSFlexGrid3.OcxState = CType(resources.GetObject("AxMSFlexGrid3.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid3.Rows = 9
+        Me.AxMSFlexGrid3.Cols = 3
         Me.AxMSFlexGrid3.Size = New System.Drawing.Size(352, 144)
         Me.AxMSFlexGrid3.TabIndex = 94
         Me.AxMSFlexGrid3.TabStop = False
@@ -181,6 +187,8 @@ Partial Public Class Form3
         Me.AxMSFlexGrid4.Location = New System.Drawing.Point(8, 16)
         Me.AxMSFlexGrid4.Name = "AxMSFlexGrid4"
         Me.AxMSFlexGrid4.OcxState = CType(resources.GetObject("AxMSFlexGrid4.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid4.Rows = 8
+        Me.AxMSFlexGrid4.Cols = 14
         Me.AxMSFlexGrid4.Size = New System.Drawing.Size(968, 136)
         Me.AxMSFlexGrid4.TabIndex = 93
         Me.AxMSFlexGrid4.TabStop = False
