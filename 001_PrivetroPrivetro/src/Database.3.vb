@@ -16,7 +16,7 @@ Partial Public Class Database
     ''' </summary>
     Public Function CaricaContesti() As Contesti
         Dim contesti As Contesti
-        Dim ris As Privetro.Privetro.Fisica.Contesto
+        Dim ris As Contesto
         Dim al_contesti As New System.Collections.ArrayList
         Dim i As Integer
 

@@ -336,7 +336,7 @@ Partial Public Class Database
 #Region "Connect"
 
     Public Function Connetti(ByVal ip As String, ByVal username As String, ByVal password As String) As Boolean
-        _dbconn = New Connection(Connection.TypeDb.Sqlserver)
+        _dbconn = New Connection(Connection.TypeDb.MYSQL)
         _dbconn._database = "privetro"
         _dbconn._ip = ip
         _dbconn._username = username
