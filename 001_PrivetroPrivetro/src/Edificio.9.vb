@@ -14,8 +14,9 @@ Partial Public Class Edificio
     Public Function ImportaXML(ByVal nomefile As String, Optional ByVal withcrc As Boolean = False) As Boolean
         Try
             Dim doc As New XmlDocument
-            ' The writers print through FileOpen, so the text is read back in the same encoding.
-            doc.LoadXml(IO.File.ReadAllText(nomefile, System.Text.Encoding.Default))
+            ' The writers print through FileOpen, which writes UTF-8 here whatever the declaration
+            ' says, so the text is read as UTF-8.
+            doc.LoadXml(IO.File.ReadAllText(nomefile))
             Dim radice As XmlElement = doc.DocumentElement
             If withcrc AndAlso CalcolaCRC(nomefile) <> CLng(radice("crc").InnerText) Then
                 Return False
