@@ -389,12 +389,13 @@ Public Class Connection
 
                     dbd._DataReaderMysql = dr
 
-                ' For PostgreSQL and Access the recordset goes to the shared field, not into the
-                ' returned DbData, so ReadData and EndOfData read it from this object.
+                ' For PostgreSQL and Access the recordset goes to the shared field and into the
+                ' returned DbData.
                 Case TypeDb.POSTGRESQL
 
                     dbd._DataReaderMysql = Nothing
                     DataReaderPostGreSql = DbConnPostgreSql.Execute(sql)
+                    dbd._DataReaderPostGreSql = DataReaderPostGreSql
 
                 Case TypeDb.ACCESS
 
@@ -404,6 +405,7 @@ Public Class Connection
                     If sql = "commit" Then Exit Select
 
                     DataReaderAccess = DbConnAccess.Execute(sql)
+                    dbd._DataReaderAccess = DataReaderAccess
 
             End Select
 
