@@ -615,5 +615,24 @@ Partial Public Class Form1
         Me.Panel37.Visible = False
     End Sub
 
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
+        ' Buttons 36, 37 and 51 switch among Panel61, Panel77 and Panel56, one visible at a time.
+        Me.Panel61.Visible = True
+        Me.Panel77.Visible = False
+        Me.Panel56.Visible = False
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
+        Me.Panel61.Visible = False
+        Me.Panel77.Visible = True
+        Me.Panel56.Visible = False
+    End Sub
+
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
+        Me.Panel61.Visible = False
+        Me.Panel77.Visible = False
+        Me.Panel56.Visible = True
+    End Sub
+
 
 End Class

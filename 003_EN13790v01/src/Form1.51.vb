@@ -174,6 +174,38 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' The inverse of Button53_Click: shows Panel8 and unlocks what it uses, the view buttons and
+    ''' Panel78, GroupBox18 and the menu items.
+    ''' </summary>
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+
+        GroupBox18.Enabled = True
+
+        Button70.Enabled = True
+        Button71.Enabled = True
+        Button31.Enabled = True
+        Button34.Enabled = True
+        Button33.Enabled = True
+        Button159.Enabled = True
+
+        Panel47.Visible = True
+        Panel78.Visible = True
+
+        Button3.Enabled = False
+        Button6.Enabled = True
+
+        Panel33.Visible = False
+
+        Panel8.Visible = True
+
+        MenuItem27.Enabled = True
+        MenuItem29.Enabled = True
+
+        MenuItem3.Enabled = True
+
+    End Sub
+
+    ''' <summary>
     ''' Going back locks the later steps: the navigation buttons, GroupBox18 and the menu items are
     ''' disabled, and only Panel33 is shown. Button3 is the one control enabled here.
     ''' </summary>

@@ -2,6 +2,9 @@ Partial Public Class Form15
 #Region " Codice generato da Progettazione Windows Form "
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata utilizzando Progettazione Windows Form.  Non modificarla mediante l'editor del codice.

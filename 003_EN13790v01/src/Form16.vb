@@ -3,6 +3,10 @@ Partial Public Class Form16
 
 #Region " Codice generato da Progettazione Windows Form "
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form16))
         Me.Button1 = New System.Windows.Forms.Button()

@@ -3,6 +3,10 @@ Partial Public Class Form6
 
 #Region " Codice generato da Progettazione Windows Form "
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'Richiesto da Progettazione Windows Form
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form6))
