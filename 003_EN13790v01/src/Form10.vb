@@ -5,6 +5,8 @@ Imports Privetro.Privetro
 Partial Public Class Form10
     Inherits System.Windows.Forms.Form
 
+    Public aform1 As Form1
+
     ''' <summary>
     ''' Saves a window type. It validates input, derives areas, shading factors, heat loss and
     ''' monthly solar gains, writes a new grid row in add mode or updates the selected element, and

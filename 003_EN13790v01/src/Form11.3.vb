@@ -59,7 +59,7 @@ Partial Public Class Form11
     ''' ReplacePointtoComma takes no argument, so the text is handed over and read back through t.
     ''' The load, the call and the read-back must stay in this order in every handler below.
     ''' </summary>
-    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
         t = TextBox1.Text
         ReplacePointtoComma()
         TextBox1.Text = t
@@ -83,7 +83,7 @@ Partial Public Class Form11
         End If
     End Sub
 
-    Private Sub TextBox11_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox11_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox11.LostFocus
         t = TextBox11.Text
         ReplacePointtoComma()
         TextBox11.Text = t
@@ -101,7 +101,7 @@ Partial Public Class Form11
         End If
     End Sub
 
-    Private Sub TextBox13_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox13_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox13.LostFocus
         t = TextBox13.Text
         ReplacePointtoComma()
         TextBox13.Text = t
@@ -119,7 +119,7 @@ Partial Public Class Form11
         End If
     End Sub
 
-    Private Sub TextBox2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.LostFocus
         t = TextBox2.Text
         ReplacePointtoComma()
         TextBox2.Text = t
@@ -145,7 +145,7 @@ Partial Public Class Form11
             TextBox4.Text = 0
         End If
     End Sub
-    Private Sub TextBox5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.LostFocus
         t = TextBox5.Text
         ReplacePointtoComma()
         TextBox5.Text = t
@@ -154,7 +154,7 @@ Partial Public Class Form11
         End If
     End Sub
 
-    Private Sub TextBox6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox6.LostFocus
         t = TextBox6.Text
         ReplacePointtoComma()
         TextBox6.Text = t
@@ -171,7 +171,7 @@ Partial Public Class Form11
             TextBox7.Text = 0
         End If
     End Sub
-    Private Sub TextBox8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox8.LostFocus
         t = TextBox8.Text
         ReplacePointtoComma()
         TextBox8.Text = t

@@ -1,13 +1,15 @@
 Partial Public Class Form11
     Inherits System.Windows.Forms.Form
 
+    Public aform1 As Form1
+
     ''' <summary>
     ''' Validates the sunspace inputs and fills the derived text boxes. It then computes b_serra,
     ''' Hts_serra and the monthly values PsEs1_serra to PsEs12_serra and Pss1_serra to Pss12_serra.
     ''' Only then does it call salva_serra and close the form. Every failure ends with the same
     ''' error message and leaves the form open.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ' Monthly irradiation values in calendar order, one set per orientation combo: _s from
         ' ComboBox4, _o from ComboBox7, _so from ComboBox8 and _oso from ComboBox9. Each set is
