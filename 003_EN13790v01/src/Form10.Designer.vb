@@ -119,7 +119,6 @@ Partial Public Class Form10
         '
         'ComboBox6
         '
-        Me.ComboBox6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox6.Location = New System.Drawing.Point(168, 8)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(264, 21)
@@ -135,7 +134,6 @@ Partial Public Class Form10
         '
         'ComboBox12
         '
-        Me.ComboBox12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox12.Location = New System.Drawing.Point(168, 8)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(56, 21)
@@ -170,7 +168,6 @@ Partial Public Class Form10
         '
         'ComboBox1
         '
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.Items.AddRange(New Object() {"Legno", "Metallo", "PVC", "Alluminio", "Alluminio-Legno", "Alluminio Taglio Termico"})
         Me.ComboBox1.Location = New System.Drawing.Point(168, 64)
         Me.ComboBox1.Name = "ComboBox1"
@@ -205,7 +202,6 @@ Partial Public Class Form10
         '
         'ComboBox2
         '
-        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox2.DropDownWidth = 256
         Me.ComboBox2.Items.AddRange(New Object() {"Singolo", "Singolo selettivo", "Doppio", "Doppio con rivestimento selettivo pirolitico", "Doppio con rivestimento selettivo catodico", "Triplo", "Triplo con rivestimento selettivo pirolitico", "Triplo con rivestimento selettivo catodico"})
         Me.ComboBox2.Location = New System.Drawing.Point(168, 92)
@@ -258,7 +254,6 @@ Partial Public Class Form10
         '
         'ComboBox3
         '
-        Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox3.Items.AddRange(New Object() {"Metallico", "Plastico"})
         Me.ComboBox3.Location = New System.Drawing.Point(168, 148)
         Me.ComboBox3.Name = "ComboBox3"
@@ -395,7 +390,6 @@ Partial Public Class Form10
         '
         'ComboBox4
         '
-        Me.ComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox4.Items.AddRange(New Object() {"Orizzontale", "Nord", "Nord/Est", "Est", "Sud/Est", "Sud", "Sud/Ovest", "Ovest", "Nord/Ovest"})
         Me.ComboBox4.Location = New System.Drawing.Point(168, 288)
         Me.ComboBox4.Name = "ComboBox4"
@@ -413,7 +407,6 @@ Partial Public Class Form10
         '
         'ComboBox7
         '
-        Me.ComboBox7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox7.Items.AddRange(New Object() {"Isolato", "Non Isolato"})
         Me.ComboBox7.Location = New System.Drawing.Point(168, 316)
         Me.ComboBox7.Name = "ComboBox7"

@@ -190,7 +190,6 @@ Partial Class Form11
         '
         'ComboBox4
         '
-        Me.ComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox4.Items.AddRange(New Object() {"Nord", "Nord/Est", "Est", "Sud/Est", "Sud", "Sud/Ovest", "Ovest", "Nord/Ovest"})
         Me.ComboBox4.Location = New System.Drawing.Point(464, 20)
         Me.ComboBox4.Name = "ComboBox4"
@@ -199,7 +198,6 @@ Partial Class Form11
         '
         'ComboBox6
         '
-        Me.ComboBox6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox6.Items.AddRange(New Object() {"Chiara", "Media", "Scura"})
         Me.ComboBox6.Location = New System.Drawing.Point(568, 20)
         Me.ComboBox6.Name = "ComboBox6"
@@ -242,7 +240,6 @@ Partial Class Form11
         '
         'ComboBox13
         '
-        Me.ComboBox13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox13.Items.AddRange(New Object() {"Chiara", "Media", "Scura"})
         Me.ComboBox13.Location = New System.Drawing.Point(464, 48)
         Me.ComboBox13.Name = "ComboBox13"
@@ -296,7 +293,6 @@ Partial Class Form11
         '
         'ComboBox10
         '
-        Me.ComboBox10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox10.Items.AddRange(New Object() {"Chiara", "Media", "Scura"})
         Me.ComboBox10.Location = New System.Drawing.Point(280, 20)
         Me.ComboBox10.Name = "ComboBox10"
@@ -339,7 +335,6 @@ Partial Class Form11
         '
         'ComboBox7
         '
-        Me.ComboBox7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox7.Items.AddRange(New Object() {"Nord", "Nord/Est", "Est", "Sud/Est", "Sud", "Sud/Ovest", "Ovest", "Nord/Ovest"})
         Me.ComboBox7.Location = New System.Drawing.Point(280, 48)
         Me.ComboBox7.Name = "ComboBox7"
@@ -390,7 +385,6 @@ Partial Class Form11
         '
         'ComboBox8
         '
-        Me.ComboBox8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox8.Items.AddRange(New Object() {"Nord", "Nord/Est", "Est", "Sud/Est", "Sud", "Sud/Ovest", "Ovest", "Nord/Ovest"})
         Me.ComboBox8.Location = New System.Drawing.Point(280, 76)
         Me.ComboBox8.Name = "ComboBox8"
@@ -408,7 +402,6 @@ Partial Class Form11
         '
         'ComboBox14
         '
-        Me.ComboBox14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox14.Items.AddRange(New Object() {"Chiara", "Media", "Scura"})
         Me.ComboBox14.Location = New System.Drawing.Point(552, 76)
         Me.ComboBox14.Name = "ComboBox14"
@@ -434,7 +427,6 @@ Partial Class Form11
         '
         'ComboBox9
         '
-        Me.ComboBox9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox9.Items.AddRange(New Object() {"Nord", "Nord/Est", "Est", "Sud/Est", "Sud", "Sud/Ovest", "Ovest", "Nord/Ovest"})
         Me.ComboBox9.Location = New System.Drawing.Point(280, 104)
         Me.ComboBox9.Name = "ComboBox9"
@@ -539,7 +531,6 @@ Partial Class Form11
         '
         'ComboBox2
         '
-        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox2.Items.AddRange(New Object() {"Legno", "Metallo", "PVC", "Alluminio", "Alluminio-Legno", "Alluminio Taglio Termico"})
         Me.ComboBox2.Location = New System.Drawing.Point(216, 68)
         Me.ComboBox2.Name = "ComboBox2"
@@ -556,7 +547,6 @@ Partial Class Form11
         '
         'ComboBox1
         '
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.Items.AddRange(New Object() {"Legno", "Metallo", "PVC", "Alluminio", "Alluminio-Legno", "Alluminio Taglio Termico"})
         Me.ComboBox1.Location = New System.Drawing.Point(448, 68)
         Me.ComboBox1.Name = "ComboBox1"
@@ -582,7 +572,6 @@ Partial Class Form11
         '
         'ComboBox5
         '
-        Me.ComboBox5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox5.DropDownWidth = 256
         Me.ComboBox5.Items.AddRange(New Object() {"Singolo", "Singolo selettivo", "Doppio", "Doppio con rivestimento selettivo pirolitico", "Doppio con rivestimento selettivo catodico", "Triplo", "Triplo con rivestimento selettivo pirolitico", "Triplo con rivestimento selettivo catodico"})
         Me.ComboBox5.Location = New System.Drawing.Point(216, 96)
@@ -600,7 +589,6 @@ Partial Class Form11
         '
         'ComboBox3
         '
-        Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox3.DropDownWidth = 256
         Me.ComboBox3.Items.AddRange(New Object() {"Singolo", "Singolo selettivo", "Doppio", "Doppio con rivestimento selettivo pirolitico", "Doppio con rivestimento selettivo catodico", "Triplo", "Triplo con rivestimento selettivo pirolitico", "Triplo con rivestimento selettivo catodico"})
         Me.ComboBox3.Location = New System.Drawing.Point(448, 96)
@@ -652,7 +640,6 @@ Partial Class Form11
         '
         'ComboBox11
         '
-        Me.ComboBox11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox11.Items.AddRange(New Object() {"Metallico", "Plastico"})
         Me.ComboBox11.Location = New System.Drawing.Point(216, 152)
         Me.ComboBox11.Name = "ComboBox11"
@@ -669,7 +656,6 @@ Partial Class Form11
         '
         'ComboBox12
         '
-        Me.ComboBox12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox12.Items.AddRange(New Object() {"Metallico", "Plastico"})
         Me.ComboBox12.Location = New System.Drawing.Point(448, 152)
         Me.ComboBox12.Name = "ComboBox12"
