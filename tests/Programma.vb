@@ -1,0 +1,73 @@
+Imports EN_13790_v_01
+
+' The tests share the program's modules (Module1, Module2) as the program does: one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program as Module1.main does, in a fresh folder whose privetro.mdb is made from the
+''' shipped privetro.sql, and answers its message boxes and dialogs the way a user would.
+''' </summary>
+Public Module Programma
+
+    Public Messaggi As New List(Of String)
+    Private risposte As New Queue(Of Action(Of Form))
+    Private WithEvents orologio As New Timer With {.Interval = 40}
+
+    Public Function Avvia() As Form1
+        Dim cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "en13790_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(cartella)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "privetro.sql"), IO.Path.Combine(cartella, "privetro.sql"))
+        Environment.CurrentDirectory = cartella
+        Messaggi.Clear()
+        If mainform IsNot Nothing Then mainform.Dispose()
+        mainform = New Form1
+        mainform.Show()
+        Application.DoEvents()
+        Return mainform
+    End Function
+
+    ''' <summary>Runs azione; each dialog it opens gets the next answer, a plain OK when none is left.</summary>
+    Public Sub Rispondi(ByVal azione As Action, ByVal ParamArray clic() As DialogResult)
+        For Each c As DialogResult In clic
+            Dim r As DialogResult = c
+            risposte.Enqueue(Sub(f) f.DialogResult = r)
+        Next
+        Esegui(azione)
+    End Sub
+
+    ''' <summary>Runs azione; the dialogs it opens are handled in order by gestori.</summary>
+    Public Sub Gestisci(ByVal azione As Action, ByVal ParamArray gestori() As Action(Of Form))
+        For Each g As Action(Of Form) In gestori
+            risposte.Enqueue(g)
+        Next
+        Esegui(azione)
+    End Sub
+
+    Private Sub Esegui(ByVal azione As Action)
+        orologio.Start()
+        Try
+            azione()
+            Application.DoEvents()
+        Finally
+            orologio.Stop()
+            risposte.Clear()
+        End Try
+    End Sub
+
+    Private Sub orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles orologio.Tick
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible Then
+                If f.GetType().Name = "MessageBoxForm" Then
+                    Messaggi.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                End If
+                If risposte.Count > 0 Then
+                    risposte.Dequeue()(f)
+                Else
+                    f.DialogResult = DialogResult.OK
+                End If
+                Exit For
+            End If
+        Next
+    End Sub
+
+End Module
