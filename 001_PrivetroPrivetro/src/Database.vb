@@ -322,8 +322,8 @@ Partial Public Class Database
 
             ' Jet cannot compact a file that is still open, so the connection is closed first.
             _dbconn.Disconnect()
-            motore.CompactDatabase("Data Source=" & path & "\privetro.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>", "Data Source=privetro_compattato.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>")
-            Kill("privetro.mdb")
+            motore.CompactDatabase("Data Source=" & path & "\privetro.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>", "Data Source=" & path & "\privetro_compattato.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>")
+            Kill(path & "\privetro.mdb")
             Rename(path & "\privetro_compattato.mdb", path & "\privetro.mdb")
             motore = Nothing
             Return _dbconn.Connect
