@@ -567,6 +567,8 @@ Partial Public Class Form1
         ElseIf RadioButton26.Checked = True Then
             impianto = Me.RadioButton26.Text
         End If
+        edificio_selezionato.Dati_certificazione.Vettore_energetico = vettore
+        edificio_selezionato.Dati_certificazione.Tipologia_impianto_riscaldamento = impianto
         f.ShowDialog()
     End Sub
 

@@ -203,6 +203,75 @@ Partial Public Class Form1
 
         MenuItem3.Enabled = True
 
+        GroupBox18.Visible = True
+        MenuItem16.Visible = True
+        flag_Certificato = True
+
+        ' The certificate page: climate, shape and the indicators of the earlier screens (per m2 or
+        ' m3 as Superficie_Totale; Q_EP in kWh). The class limits of the scale are nowhere in the
+        ' program, so TextBox416 and Classe stay empty.
+        TextBox75.Text = dc.zona_climatica
+        TextBox74.Text = Superficie_disp_Volume_lordo
+        TextBox409.Text = TextBox61.Text
+        TextBox408.Text = TextBox70.Text
+        TextBox430.Text = TextBox62.Text
+        TextBox414.Text = TextBox444.Text
+        TextBox413.Text = TextBox442.Text
+        TextBox431.Text = TextBox36.Text
+        TextBox410.Text = Int(CDbl(TextBox444.Text) * Superficie_Totale)
+        TextBox51.Text = Int(CDbl(TextBox442.Text) * Superficie_Totale)
+        TextBox411.Text = TextBox165.Text
+        TextBox52.Text = TextBox164.Text
+        TextBox54.Text = CDbl(TextBox165.Text) + CDbl(TextBox164.Text)
+        TextBox412.Text = TextBox35.Text
+        TextBox109.Text = TextBox61.Text
+        TextBox110.Text = TextBox70.Text
+        TextBox445.Text = TextBox72.Text
+        TextBox108.Text = TextBox62.Text
+        TextBox129.Text = TextBox2.Text
+        TextBox128.Text = TextBox47.Text
+        TextBox446.Text = TextBox393.Text
+        TextBox76.Text = TextBox36.Text
+        TextBox77.Text = TextBox42.Text
+        TextBox78.Text = TextBox35.Text
+
+        With edificio_selezionato.Dati_certificazione
+            .Zona_climatica = TextBox75.Text
+            .Gradi_giorno = dc.gradi_giorno
+            .Volume_lordo_riscaldato = TextBox5.Text
+            .Superficie_utile_riscaldata = TextBox1.Text
+            .Rendimento_globale = TextBox394.Text
+            .Trasmittanza_media_involucro = Trasmittanza_media_involucro
+            .Trasmittanza_media_copertura = Trasmittanza_media_copertura
+            .Trasmittanza_media_basamento = Trasmittanza_media_basamento
+            .Trasmittanza_media_serramenti = Trasmittanza_media_serramenti
+            .E_H = TextBox409.Text
+            .E_C = TextBox430.Text
+            .EP_H = TextBox414.Text
+            .EP_W = TextBox413.Text
+            .EP_T = TextBox431.Text
+            .E_FER = TextBox54.Text
+            .CO2 = TextBox412.Text
+        End With
+
+    End Sub
+
+    ''' <summary>
+    ''' "Diagnosi energetica": the recommendations ticked in GroupBox18 (walls, roof, floor, windows,
+    ''' seasonal efficiency) become interventions 1 to 5 of the PDF and of the saved building.
+    ''' </summary>
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
+        opzione_intervento1 = IIf(CheckBox4.Checked, 1, 0)
+        opzione_intervento2 = IIf(CheckBox5.Checked, 1, 0)
+        opzione_intervento3 = IIf(CheckBox9.Checked, 1, 0)
+        opzione_intervento4 = IIf(CheckBox10.Checked, 1, 0)
+        opzione_intervento5 = IIf(CheckBox11.Checked, 1, 0)
+        edificio_selezionato.intervento1 = opzione_intervento1
+        edificio_selezionato.intervento2 = opzione_intervento2
+        edificio_selezionato.intervento3 = opzione_intervento3
+        edificio_selezionato.intervento4 = opzione_intervento4
+        edificio_selezionato.intervento5 = opzione_intervento5
+        db.SalvaEdificio(edificio_selezionato)
     End Sub
 
     ''' <summary>
@@ -243,6 +312,7 @@ Partial Public Class Form1
         MenuItem29.Enabled = False
 
         MenuItem3.Enabled = False
+        MenuItem16.Visible = False
 
 
     End Sub
