@@ -2,6 +2,9 @@ Partial Public Class Form15
 #Region " Codice generato da Progettazione Windows Form "
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata utilizzando Progettazione Windows Form.  Non modificarla mediante l'editor del codice.
@@ -472,6 +475,8 @@ Partial Public Class Form15
         Me.AxMSFlexGrid2.Location = New System.Drawing.Point(8, 192)
         Me.AxMSFlexGrid2.Name = "AxMSFlexGrid2"
         Me.AxMSFlexGrid2.OcxState = CType(resources.GetObject("AxMSFlexGrid2.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid2.Rows = 200
+        Me.AxMSFlexGrid2.Cols = 5
         Me.AxMSFlexGrid2.Size = New System.Drawing.Size(624, 112)
         Me.AxMSFlexGrid2.TabIndex = 92
         Me.AxMSFlexGrid2.TabStop = False
