@@ -316,15 +316,15 @@ Partial Public Class Database
             Dim motore As New JRO.JetEngine
             ' JRO CompactDatabase fails if the destination already exists, so a leftover copy
             ' is deleted first.
-            If File.Exists(path & "\privetro_compattato.mdb") Then
-                Kill(path & "\privetro_compattato.mdb")
+            If File.Exists(IO.Path.Combine(path, "privetro_compattato.mdb")) Then
+                Kill(IO.Path.Combine(path, "privetro_compattato.mdb"))
             End If
 
             ' Jet cannot compact a file that is still open, so the connection is closed first.
             _dbconn.Disconnect()
             motore.CompactDatabase("Data Source=" & path & "\privetro.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>", "Data Source=privetro_compattato.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>")
             Kill("privetro.mdb")
-            Rename(path & "\privetro_compattato.mdb", path & "\privetro.mdb")
+            Rename(IO.Path.Combine(path, "privetro_compattato.mdb"), IO.Path.Combine(path, "privetro.mdb"))
             motore = Nothing
             Return _dbconn.Connect
         Catch ex As Exception
