@@ -174,9 +174,9 @@ Public Class Form9
             iop.Ft = Ft
             iop.Fo = Fo
             iop.Esposizione = ComboBox4.Text
-            ' Ht = U A Ft (1 + Fpt), Fpt being the thermal-bridge share of the wall description, so
-            ' Button170's mean U (sum of Ht / Ft over the sum of A) includes the thermal bridges.
-            iop.Ht = U * superficie * Ft * (1 + iop.DescrizioneParete.Fpt)
+            ' Ht = U A Ft, so that Button170's mean U (sum of Ht / Ft over the sum of A) is the
+            ' area-weighted U.
+            iop.Ht = U * superficie * Ft
 
             ' Solar gains (EN ISO 13790, 11.3): collecting area a = alpha Rse U A with Rse 0.04
             ' m2K/W; the loss to the sky is Fer Rse U A hr dTer with hr 4.5 W/m2K and dTer 11 K, Fer
