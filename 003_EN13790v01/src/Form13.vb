@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 Public Class Form13
 
-    Public aform1 As New Form1
+    Public aform1 As Form1
 
     Public Sub New()
         MyBase.New()
