@@ -129,13 +129,13 @@ Partial Public Class Form1
     Private Sub Button13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button13.Click
 
         Dim Form2 As New Form2
-        ' The height must be present and non-zero before anything on the form or the building is
+        ' The height must be present, a number and non-zero before anything on the form or the building is
         ' changed.
         If TextBox6.Text = "" Then
             MsgBox("Inserire tutti i dati correttamente!", vbCritical, "PRIVETRO")
             Exit Sub
         End If
-        If CDbl(TextBox6.Text) = 0 Then
+        If Not IsNumeric(TextBox6.Text) OrElse CDbl(TextBox6.Text) = 0 Then
             MsgBox("Inserire tutti i dati correttamente!", vbCritical, "PRIVETRO")
             Exit Sub
         End If
