@@ -148,6 +148,102 @@ Public Class NeedsTests
         Assert.Equal("", f.AxMSFlexGrid1.TextMatrix(2, 1))
     End Sub
 
+    ''' <summary>
+    ''' EN ISO 13790 monthly method, heating at 20 °C, worked out for the building of EdificioDiProva from
+    ''' the Milano data of privetro.sql (zone E heating days, monthly mean θe, daily irradiation in
+    ''' MJ/m2 on north, horizontal and south faces):
+    '''   H_tr = Σ b U A, window U by EN ISO 10077-1 from Ug 3.3, Uf 1.6, ψ 0.06 on 7 m, frame 13 %
+    '''   H_ve = ρa ca n V = 0.34 · 0.5 · 270;  Φint = (5.294 - 0.02 · 110) · 110 W (residential, 110 m2, one flat)
+    '''   Φsol,k = A_sol,k I_k - F_r R_se U_k A_k h_r Δθ_er  (R_se 0.04, h_r 4.5, Δθ_er 11, F_r 1 roof, 0.5 walls)
+    '''     window A_sol = F_w g A_glass = 0.85 · 0.7 · 3.48;  opaque A_sol = α R_se U A, α 0.6
+    '''   Q_ht = (H_tr + H_ve)(20 - θe) t;  Q_gn = (Φint + ΣΦsol) t;  γ = Q_gn / Q_ht
+    '''   τ = C_m / (H_tr + H_ve), C_m = 15.3 Wh/(m3 K) · 330 m3;  a = 1 + τ / 15 h
+    '''   η = (1 - γ^a) / (1 - γ^(a+1));  Q_H,nd = Q_ht - η Q_gn  (kWh)
+    ''' </summary>
+    Private Shared Function FabbisognoAMano(ByVal Uparete As Double) As Double()
+        Dim giorni() As Double = {31, 28, 31, 15, 0, 0, 0, 0, 0, 17, 30, 31}
+        Dim te() As Double = {1.7, 4.2, 9.2, 14, 17.9, 22.5, 25.1, 24.1, 20.4, 14, 7.9, 3.1}
+        Dim iNord() As Double = {1.45, 2.29, 3.65, 5.28, 7.34, 8.8, 8.68, 6.29, 4.28, 2.71, 1.67, 1.28}
+        Dim iOriz() As Double = {3.33, 5.8, 9.98, 14.16, 17.59, 19.77, 20.91, 17.02, 12.64, 7.6, 3.99, 2.95}
+        Dim iSud() As Double = {4.12, 6.13, 7.99, 8.12, 7.98, 8.05, 8.72, 8.78, 9.04, 7.82, 4.88, 4.01}
+        Dim Uw As Double = (3.48 * 3.3 + 0.52 * 1.6 + 7 * 0.06) / 4
+        Dim Htr As Double = Uparete * 116 + 0.5 * 100 + 0.45 * 0.6 * 100 + Uw * 4
+        Dim Hve As Double = 0.34 * 0.5 * 270
+        Dim a As Double = 1 + 15.3 * 330 / (Htr + Hve) / 15
+        Dim cielo As Double = 0.04 * 4.5 * 11
+        Dim Q(11) As Double
+        For m As Integer = 0 To 11
+            Dim t As Double = giorni(m) * 24 / 1000
+            ' MJ/m2 a day / 0.0864 = W/m2
+            Dim sole As Double = 0.85 * 0.7 * 3.48 * iSud(m) / 0.0864 - 0.5 * cielo * Uw * 4 +
+                0.6 * 0.04 * Uparete * 116 * iNord(m) / 0.0864 - 0.5 * cielo * Uparete * 116 +
+                0.6 * 0.04 * 0.5 * 100 * iOriz(m) / 0.0864 - 1 * cielo * 0.5 * 100
+            Dim Qgn As Double = ((5.294 - 0.02 * 110) * 110 + sole) * t
+            Dim Qht As Double = (Htr + Hve) * (20 - te(m)) * t
+            If Qht > 0 Then
+                Dim g As Double = Qgn / Qht
+                Q(m) = Qht - (1 - g ^ a) / (1 - g ^ (a + 1)) * Qgn
+            End If
+        Next
+        Return Q
+    End Function
+
+    <Fact>
+    Public Sub IlCalcoloMensileSegueLaNormaEUnaUPiuBassaAbbassaIlFabbisogno()
+        Dim f As Form1 = Avvia()
+        CalcolaEdificioMilano(f, 0.8)
+        Assert.DoesNotContain("Inserire tutti i dati correttamente!", Messaggi)
+        Dim atteso() As Double = FabbisognoAMano(0.8)
+        Dim calcolato() As Double = {Qtotale1, Qtotale2, Qtotale3, Qtotale4, Qtotale5, Qtotale6, Qtotale7, Qtotale8, Qtotale9, Qtotale10, Qtotale11, Qtotale12}
+        For m As Integer = 0 To 11
+            Assert.InRange(calcolato(m), atteso(m) - 1, atteso(m) + 1)
+        Next
+        Assert.Equal(atteso.Sum() / 100, CDbl(f.TextBox61.Text), 1)
+        Dim fabbisogno As Double = CDbl(f.TextBox61.Text)
+        ' the result views: cooling, hot water, heating (ventilation, lighting, other loads stay off)
+        f.Button20.PerformClick()
+        Assert.True(f.Panel3.Visible)
+        f.Button2.PerformClick()
+        Assert.True(f.Panel6.Visible)
+        f.Button18.PerformClick()
+        Assert.True(f.Panel21.Visible And Not f.Panel3.Visible And Not f.Panel6.Visible)
+        Assert.False(f.Button19.Enabled Or f.Button17.Enabled Or f.Button7.Enabled)
+        ' the same building with walls of U 0.4 instead of 0.8
+        f = Avvia()
+        CalcolaEdificioMilano(f, 0.4)
+        Assert.InRange(Qtotale1, FabbisognoAMano(0.4)(0) - 1, FabbisognoAMano(0.4)(0) + 1)
+        Assert.True(CDbl(f.TextBox61.Text) < fabbisogno - 20)
+    End Sub
+
+    <Fact>
+    Public Sub LaSerraSolareSiDefinisceSiSalvaEEntraNelCalcolo()
+        Dim f As Form1 = Avvia()
+        CalcolaEdificioMilano(f)
+        Dim senza As Double = Qtotale1
+        ' a sunspace on the south: boundary wall 10 m2 and a 4 m2 window, single-glazed skin of 12 m2
+        Gestisci(Sub() f.Button29.PerformClick(),
+                 Sub(d As Form)
+                     Dim s As Form11 = CType(d, Form11)
+                     s.TextBox4.Text = "10" : s.TextBox7.Text = "1" : s.ComboBox4.SelectedItem = "Sud" : s.ComboBox6.SelectedItem = "Media"
+                     s.TextBox5.Text = "0.5" : s.ComboBox10.SelectedItem = "Media" : s.TextBox29.Text = "30"
+                     s.TextBox6.Text = "6" : s.ComboBox7.SelectedItem = "Est" : s.TextBox1.Text = "6" : s.ComboBox8.SelectedItem = "Ovest"
+                     s.TextBox28.Text = "10" : s.TextBox27.Text = "0.5" : s.ComboBox14.SelectedItem = "Media"
+                     s.TextBox10.Text = "4" : s.ComboBox2.SelectedItem = "Legno" : s.TextBox12.Text = "1.6" : s.ComboBox5.SelectedItem = "Doppio"
+                     s.TextBox3.Text = "3.3" : s.TextBox17.Text = "0.7" : s.ComboBox11.SelectedItem = "Metallico" : s.TextBox14.Text = "7"
+                     s.TextBox13.Text = "12" : s.ComboBox1.SelectedItem = "Legno" : s.TextBox8.Text = "1.6" : s.ComboBox3.SelectedItem = "Singolo" : s.TextBox9.Text = "10"
+                     Clicca(s.Button1)
+                 End Sub)
+        Assert.Equal("La serra è stata creata correttamente!", Messaggi.Last())
+        Assert.True(f.CheckBox1.Checked)
+        Dim serra As Privetro.Privetro.Dati_serra_solare = db.CaricaEdificio(edificio_selezionato.Id).Dati_serra_solare
+        Assert.True(serra.Hts > 0)
+        ' the direct gains follow the south irradiation of each month (November above December)
+        Assert.True(serra.Pss11_serra > serra.Pss12_serra)
+        Rispondi(Sub() f.Button27.PerformClick())
+        Assert.True(edificio_selezionato.SerraSolare)
+        Assert.NotEqual(senza, Qtotale1)
+    End Sub
+
     <Fact>
     Public Sub IlRiquadroSuggerimentiSiChiudeESiRiapre()
         Dim f As Form1 = Avvia()

@@ -171,8 +171,8 @@ Partial Public Class Form11
         edificio_selezionato.Dati_serra_solare.Pss8_serra = Pss8_serra
         edificio_selezionato.Dati_serra_solare.Pss9_serra = Pss9_serra
         edificio_selezionato.Dati_serra_solare.Pss10_serra = Pss10_serra
-        edificio_selezionato.Dati_serra_solare.Pss11_serra = Pss12_serra
-        edificio_selezionato.Dati_serra_solare.Pss12_serra = Pss11_serra
+        edificio_selezionato.Dati_serra_solare.Pss11_serra = Pss11_serra
+        edificio_selezionato.Dati_serra_solare.Pss12_serra = Pss12_serra
         ' Hts is copied alongside the monthly gains and depends on the same timing.
         edificio_selezionato.Dati_serra_solare.Hts = Hts_serra
 
