@@ -77,17 +77,17 @@ Partial Public Class Form1
             Else
                 ' Other generator types use the single coefficient kgh for the electric deduction.
                 Qgh_fabbisogno_rinnovabile_mensile(1) = Qgh_out1 + Qlgh1 - kgh * Wgh_mensili(1)
-                Qgh_fabbisogno_rinnovabile_mensile(2) = Qgh_out2 + Qlgh2 - kgh * Wbr_mensili(2)
-                Qgh_fabbisogno_rinnovabile_mensile(3) = Qgh_out3 + Qlgh3 - kgh * Wbr_mensili(3)
-                Qgh_fabbisogno_rinnovabile_mensile(4) = Qgh_out4 + Qlgh4 - kgh * Wbr_mensili(4)
-                Qgh_fabbisogno_rinnovabile_mensile(5) = Qgh_out5 + Qlgh5 - kgh * Wbr_mensili(5)
-                Qgh_fabbisogno_rinnovabile_mensile(6) = Qgh_out6 + Qlgh6 - kgh * Wbr_mensili(6)
-                Qgh_fabbisogno_rinnovabile_mensile(7) = Qgh_out7 + Qlgh7 - kgh * Wbr_mensili(7)
-                Qgh_fabbisogno_rinnovabile_mensile(8) = Qgh_out8 + Qlgh8 - kgh * Wbr_mensili(8)
-                Qgh_fabbisogno_rinnovabile_mensile(9) = Qgh_out9 + Qlgh9 - kgh * Wbr_mensili(9)
-                Qgh_fabbisogno_rinnovabile_mensile(10) = Qgh_out10 + Qlgh10 - kgh * Wbr_mensili(10)
-                Qgh_fabbisogno_rinnovabile_mensile(11) = Qgh_out11 + Qlgh11 - kgh * Wbr_mensili(11)
-                Qgh_fabbisogno_rinnovabile_mensile(12) = Qgh_out12 + Qlgh12 - kgh * Wbr_mensili(12)
+                Qgh_fabbisogno_rinnovabile_mensile(2) = Qgh_out2 + Qlgh2 - kgh * Wgh_mensili(2)
+                Qgh_fabbisogno_rinnovabile_mensile(3) = Qgh_out3 + Qlgh3 - kgh * Wgh_mensili(3)
+                Qgh_fabbisogno_rinnovabile_mensile(4) = Qgh_out4 + Qlgh4 - kgh * Wgh_mensili(4)
+                Qgh_fabbisogno_rinnovabile_mensile(5) = Qgh_out5 + Qlgh5 - kgh * Wgh_mensili(5)
+                Qgh_fabbisogno_rinnovabile_mensile(6) = Qgh_out6 + Qlgh6 - kgh * Wgh_mensili(6)
+                Qgh_fabbisogno_rinnovabile_mensile(7) = Qgh_out7 + Qlgh7 - kgh * Wgh_mensili(7)
+                Qgh_fabbisogno_rinnovabile_mensile(8) = Qgh_out8 + Qlgh8 - kgh * Wgh_mensili(8)
+                Qgh_fabbisogno_rinnovabile_mensile(9) = Qgh_out9 + Qlgh9 - kgh * Wgh_mensili(9)
+                Qgh_fabbisogno_rinnovabile_mensile(10) = Qgh_out10 + Qlgh10 - kgh * Wgh_mensili(10)
+                Qgh_fabbisogno_rinnovabile_mensile(11) = Qgh_out11 + Qlgh11 - kgh * Wgh_mensili(11)
+                Qgh_fabbisogno_rinnovabile_mensile(12) = Qgh_out12 + Qlgh12 - kgh * Wgh_mensili(12)
                 Qgh_out_fittizio = Qgh_fabbisogno_rinnovabile_mensile(1) + Qgh_fabbisogno_rinnovabile_mensile(2) + Qgh_fabbisogno_rinnovabile_mensile(3) + Qgh_fabbisogno_rinnovabile_mensile(4) + Qgh_fabbisogno_rinnovabile_mensile(5) + Qgh_fabbisogno_rinnovabile_mensile(6) + Qgh_fabbisogno_rinnovabile_mensile(7) + Qgh_fabbisogno_rinnovabile_mensile(8) + Qgh_fabbisogno_rinnovabile_mensile(9) + Qgh_fabbisogno_rinnovabile_mensile(10) + Qgh_fabbisogno_rinnovabile_mensile(11) + Qgh_fabbisogno_rinnovabile_mensile(12)
                 Qgh_out = Qgh_out1 + Qgh_out2 + Qgh_out3 + Qgh_out4 + Qgh_out5 + Qgh_out6 + Qgh_out7 + Qgh_out8 + Qgh_out9 + Qgh_out10 + Qgh_out11 + Qgh_out12
             End If

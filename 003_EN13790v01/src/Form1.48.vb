@@ -261,9 +261,9 @@ Partial Public Class Form1
 
         Try
 
-            ' When GroupBox34 is disabled nothing is checked and combustibile is not written, so
-            ' the building keeps whatever fuel code it had.
-            If Me.GroupBox34.Enabled = True Then
+            ' For a heat pump GroupBox34 is disabled with nothing checked and combustibile is not
+            ' written. A condensing boiler's fuel, chosen in Form13, is written though its group is locked.
+            If Me.GroupBox34.Enabled = True Or Me.RadioButton45.Checked = True Then
                 If RadioButton37.Checked = False And RadioButton42.Checked = False And RadioButton14.Checked = False And RadioButton15.Checked = False And RadioButton41.Checked = False And RadioButton36.Checked = False And RadioButton38.Checked = False And RadioButton6.Checked = False And RadioButton19.Checked = False Then
                     MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
                     Exit Sub
