@@ -57,13 +57,13 @@ Public Class ImpiantiTests
         Rispondi(Sub() f.Button35.PerformClick())
     End Sub
 
-    ''' <summary>Hot water from an instantaneous type C gas heater, own distribution; optionally 4 m2 of
+    ''' <summary>Hot water from an instantaneous type C gas heater (or generatore), own distribution; optionally 4 m2 of
     ''' glazed collectors at 30 degrees south (Button180); then Button49.</summary>
-    Private Shared Sub AcquaCalda(ByVal f As Form1, Optional ByVal solare As Boolean = False)
+    Private Shared Sub AcquaCalda(ByVal f As Form1, Optional ByVal solare As Boolean = False, Optional ByVal generatore As String = "Generatore a gas di tipo istantaneo")
         f.TabControl1.SelectedTab = f.TabPage17
         f.ComboBox59.SelectedItem = "Sistema autonomo con generatore combinato o dedicato con portata termica <35kW"
         f.TabControl1.SelectedTab = f.TabPage7
-        f.ComboBox56.SelectedItem = "Generatore a gas di tipo istantaneo"
+        f.ComboBox56.SelectedItem = generatore
         f.ComboBox52.SelectedItem = "Tipo C senza pilota"
         If solare Then
             f.CheckBox52.Checked = True
@@ -307,6 +307,26 @@ Public Class ImpiantiTests
         Assert.True(f.Panel8.Visible)
         Assert.False(f.Panel33.Visible)
         Assert.True(f.Button6.Enabled And f.GroupBox18.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub IlBollitoreElettricoNonConverteDueVolteInEnergiaPrimaria()
+        Dim f As Form1 = SchermoImpianti()
+        Riscaldamento(f)
+        AcquaCalda(f, generatore:="Bollitore elettrico ad accumulo")
+        Elettrico(f)
+        Rispondi(Sub() f.Button45.PerformClick())
+        Assert.False(f.RadioButton44.Enabled)
+        Messaggi.Clear()
+        f.RadioButton37.Checked = True
+        Rispondi(Sub() f.Button38.PerformClick())
+        Rispondi(Sub() f.Button41.PerformClick())
+        Rispondi(Sub() f.Button72.PerformClick())
+        Assert.Empty(Messaggi)
+        Assert.Equal(CDbl(f.AxMSFlexGrid15.TextMatrix(9, 1)), CDbl(f.TextBox396.Text))
+        ' Button49 already divided the boiler's energy by Rsen: the electric factor is not applied again.
+        Assert.Equal(Int(CDbl(f.TextBox47.Text) * 10) / 10, CDbl(f.TextBox442.Text))
+        Assert.Equal(Int(CDbl(f.TextBox47.Text) * 10) / 10, CDbl(f.TextBox438.Text))
     End Sub
 
     <Fact>

@@ -35,16 +35,15 @@ Partial Public Class Form1
             ' decimal separator. Text that is not a number throws and ends up in the Catch below.
             TextBox444.Text = Int(TextBox2.Text * TextBox395.Text * 10) / 10
 
-            ' The test converts the text to Double and checks exact equality with 1 / Rsen. When
-            ' they match, a factor of 1 is used in place of the typed factor. Text that parses to
-            ' a slightly different value does not match.
-            If TextBox395.Text = 1 / Rsen Then
+            ' The electric factor (grid row 9, 1 / Rsen to two decimals) is replaced by 1: these
+            ' energies are already primary, divided by Rsen.
+            If TextBox395.Text = CInt(1 / Rsen * 100) / 100 Then
                 TextBox444.Text = Int(TextBox2.Text * 1 * 10) / 10
             End If
             ' The solar thermal energy, weighted by its own factor, is added to the thermal use
             ' before the cut to one decimal.
             TextBox442.Text = Int((TextBox47.Text * TextBox396.Text + Energia_termica_fornita_pannelli_solari * TextBox447.Text) * 10) / 10
-            If TextBox396.Text = 1 / Rsen Then
+            If TextBox396.Text = CInt(1 / Rsen * 100) / 100 Then
                 TextBox442.Text = Int((TextBox47.Text * 1 + Energia_termica_fornita_pannelli_solari * TextBox447.Text) * 10) / 10
             End If
             ' This converts the text to a number, so blank or non-numeric text throws here. When
@@ -60,11 +59,11 @@ Partial Public Class Form1
             EP_H_O_prec_estivo = Int((CDbl(TextBox444.Text) + CDbl(TextBox442.Text) + CDbl(TextBox443.Text)) * 10) / 10
             TextBox36.Text = EP_H_O_prec_estivo
             TextBox436.Text = Int(TextBox2.Text * TextBox398.Text * 10) / 10
-            If TextBox398.Text = 1 / Rsen Then
+            If TextBox398.Text = CInt(1 / Rsen * 100) / 100 Then
                 TextBox436.Text = Int(TextBox2.Text * 1 * 10) / 10
             End If
             TextBox438.Text = Int((TextBox47.Text * TextBox400.Text + Energia_termica_fornita_pannelli_solari * TextBox448.Text) * 10) / 10
-            If TextBox400.Text = 1 / Rsen Then
+            If TextBox400.Text = CInt(1 / Rsen * 100) / 100 Then
                 TextBox438.Text = Int((TextBox47.Text * 1 + Energia_termica_fornita_pannelli_solari * TextBox448.Text) * 10) / 10
             End If
             If TextBox393.Text <> 0 Then
