@@ -41,6 +41,18 @@ Public Class NeedsTests
     End Sub
 
     <Fact>
+    Public Sub DopoUnaCompattazioneFallitaLArchivioRestaAperto()
+        Dim f As Form1 = Avvia()
+        Entra(f)
+        Dim compattato As Boolean = True
+        Rispondi(Sub() compattato = db.CompattaDbAccess(IO.Path.Combine(Environment.CurrentDirectory, "manca")))
+        Assert.False(compattato)
+        DatiEdificio(f)
+        Assert.Equal("PRIVETRO - Casa di prova", f.Text)
+        Assert.Equal(1, db.CaricaEdifici().Totale)
+    End Sub
+
+    <Fact>
     Public Sub DatiCostruzioneSalvanoPeriodoStrutturaEAltezza()
         Dim f As Form1 = Avvia()
         Entra(f)
