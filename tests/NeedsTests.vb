@@ -278,6 +278,10 @@ Public Class NeedsTests
         Assert.True(CBool(GetType(Form1).GetField("flag_distribuzione", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
     End Sub
 
+    Private Shared Sub EsceDa(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub UnCampoVuotoONonNumericoERifiutatoColMessaggioDelProgramma()
         Dim f As Form1 = Avvia()
@@ -289,6 +293,42 @@ Public Class NeedsTests
         Rispondi(Sub() f.Button13.PerformClick())
         Assert.Equal({"Inserire tutti i dati correttamente!", "Inserire tutti i dati correttamente!"}, Messaggi)
         Assert.True(f.Panel18.Visible)
+        DatiCostruzione(f)
+        ZonaRiscaldata(f)
+        ' back to step 3: air changes that are not a number become the minimum, a net area that is not
+        ' a number is refused
+        f.Button169.PerformClick()
+        f.TextBox170.Text = "mezzo"
+        EsceDa(f.TextBox170)
+        Assert.Equal(0.5, CDbl(f.TextBox170.Text))
+        f.TextBox1.Text = "cento"
+        Rispondi(Sub() f.Button15.PerformClick())
+        Assert.Equal("Inserire tutti i dati correttamente!", Messaggi.Last())
+        Assert.True(f.Panel16.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub UnaTrasmittanzaDelSerramentoNonNumericaERifiutata()
+        Dim f As Form1 = Avvia()
+        Entra(f)
+        DatiEdificio(f)
+        DatiCostruzione(f)
+        ZonaRiscaldata(f)
+        InvolucroOpaco(f, 0.8)
+        Gestisci(Sub() f.Button26.PerformClick(),
+                 Sub(d As Form)
+                     Dim f10 As Form10 = CType(d, Form10)
+                     f10.TextBox15.Text = "Finestra"
+                     f10.ComboBox1.SelectedItem = "Legno"
+                     f10.ComboBox2.SelectedItem = "Singolo"
+                     f10.TextBox2.Text = "4"
+                     f10.ComboBox4.SelectedItem = "Sud"
+                     f10.TextBox13.Text = "tre"
+                     EsceDa(f10.TextBox13)
+                     Clicca(f10.Button1)
+                 End Sub, Sub(d) d.Close())
+        Assert.Equal("Inserire tutti i dati correttamente!", Messaggi.Last())
+        Assert.Equal(0, edificio_selezionato.Involucri_trasparenti.Totale)
     End Sub
 
 End Class

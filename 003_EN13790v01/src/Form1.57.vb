@@ -98,14 +98,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' The text is routed through the shared field t around ReplacePointtoComma. The minimum
     ''' applies only when ComboBox11 is on its first item: 0.3 when CheckBox2 is checked, otherwise
-    ''' 0.5. An empty box becomes 0 and is then raised to that minimum.
+    ''' 0.5. An empty box or one that is not a number becomes 0 and is then raised to that minimum.
     ''' </summary>
     Private Sub TextBox170_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox170.LostFocus
         t = TextBox170.Text
         ReplacePointtoComma()
         TextBox170.Text = t
         If ComboBox11.SelectedIndex = 0 Then
-            If TextBox170.Text = "" Then TextBox170.Text = 0
+            If Not IsNumeric(TextBox170.Text) Then TextBox170.Text = 0
             If CheckBox2.CheckState = CheckState.Checked Then
                 If CDbl(TextBox170.Text) < 0.3 Then TextBox170.Text = 0.3
             Else

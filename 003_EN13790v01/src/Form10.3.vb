@@ -107,7 +107,8 @@ Partial Public Class Form10
         t = Me.TextBox13.Text
         ReplacePointtoComma()
         Me.TextBox13.Text = t
-        ' The result is kept within 0 to 10.
+        ' Empty or not a number counts as 0, which Salva refuses; the result is kept within 0 to 10.
+        If Not IsNumeric(Me.TextBox13.Text) Then Me.TextBox13.Text = 0
         If CDbl(Me.TextBox13.Text) < 0 Then Me.TextBox13.Text = 0
         If CDbl(Me.TextBox13.Text) > 10 Then Me.TextBox13.Text = 10
     End Sub
