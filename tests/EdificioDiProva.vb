@@ -5,7 +5,8 @@ Imports EN_13790_v_01
 ''' and its monthly EN 13790 calculation (Button27). Shared by the job tests.
 ''' One storey, 10 x 10 m, 3 m high: walls 116 m2 to the north, flat roof 100 m2, floor on the ground
 ''' 100 m2, one double-glazed wooden window of 4 m2 facing south. Residential, one bathroom,
-''' 0.5 air changes, thermal capacity "Media", context "Campagna".
+''' 0.5 air changes, thermal capacity "Media", context "Campagna". No wall description is chosen in
+''' Form9, so no thermal-bridge share is added.
 ''' </summary>
 Public Module EdificioDiProva
 
@@ -97,7 +98,6 @@ Public Module EdificioDiProva
                    For i As Integer = 0 To f9.ComboBox2.Items.Count - 1
                        If CStr(f9.ComboBox2.Items(i)).StartsWith(ambiente & ":") Then f9.ComboBox2.SelectedIndex = i
                    Next
-                   f9.ComboBox3.SelectedIndex = 0
                    f9.ComboBox4.SelectedItem = esposizione
                    f9.ComboBox5.SelectedItem = "Media"
                    f9.TextBox2.Text = CStr(superficie)
