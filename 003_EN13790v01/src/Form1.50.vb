@@ -406,9 +406,10 @@ Partial Public Class Form1
         TextBox391.Text = t
     End Sub
     Private Sub Button56_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button56.Click
-        ' Compaction uses the startup folder. A failure only shows a message and the method
-        ' carries on, so the start page below is set up whether or not compaction worked.
-        If db.CompattaDbAccess(Application.StartupPath) = False Then
+        ' Compaction works on privetro.mdb in the current folder, the file ConnettiAccess opened.
+        ' A failure only shows a message and the method carries on, so the start page below is set
+        ' up whether or not compaction worked.
+        If db.CompattaDbAccess(CurDir()) = False Then
             MsgBox("Errore nella compattazione del Database!", MsgBoxStyle.Critical, "PRIVETRO")
         End If
         ' Panel165 is hidden on every path, including after a failed compaction.

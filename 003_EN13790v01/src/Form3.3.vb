@@ -33,8 +33,8 @@ Partial Public Class Form3
 
             ' Output mode creates the file or overwrites an existing one with the same name, so
             ' exporting the same building again replaces the previous export. The Relazioni folder
-            ' must already exist under the application folder, otherwise FileOpen raises an error
-            ' and the Catch shows the failure message.
+            ' under the application folder is made on the first export.
+            IO.Directory.CreateDirectory(Application.StartupPath & "\Relazioni")
             FileOpen(f, Application.StartupPath & "\Relazioni\" & nome_file & "_Qh.csv", OpenMode.Output)
 
             Dim riga As String
