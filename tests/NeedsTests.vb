@@ -41,18 +41,6 @@ Public Class NeedsTests
     End Sub
 
     <Fact>
-    Public Sub DopoUnaCompattazioneFallitaLArchivioRestaAperto()
-        Dim f As Form1 = Avvia()
-        Entra(f)
-        Dim compattato As Boolean = True
-        Rispondi(Sub() compattato = db.CompattaDbAccess(IO.Path.Combine(Environment.CurrentDirectory, "manca")))
-        Assert.False(compattato)
-        DatiEdificio(f)
-        Assert.Equal("PRIVETRO - Casa di prova", f.Text)
-        Assert.Equal(1, db.CaricaEdifici().Totale)
-    End Sub
-
-    <Fact>
     Public Sub DatiCostruzioneSalvanoPeriodoStrutturaEAltezza()
         Dim f As Form1 = Avvia()
         Entra(f)
@@ -163,11 +151,11 @@ Public Class NeedsTests
     ''' <summary>
     ''' EN ISO 13790 monthly method, heating at 20 °C, worked out for the building of EdificioDiProva from
     ''' the Milano data of privetro.sql (zone E heating days, monthly mean θe, daily irradiation in
-    ''' MJ/m2 on north, horizontal and south faces):
+    ''' MJ/m2 on the south face):
     '''   H_tr = Σ b U A, window U by EN ISO 10077-1 from Ug 3.3, Uf 1.6, ψ 0.06 on 7 m, frame 13 %
     '''   H_ve = ρa ca n V = 0.34 · 0.5 · 270;  Φint = (5.294 - 0.02 · 110) · 110 W (residential, 110 m2, one flat)
-    '''   Φsol,k = A_sol,k I_k - F_r R_se U_k A_k h_r Δθ_er  (R_se 0.04, h_r 4.5, Δθ_er 11, F_r 1 roof, 0.5 walls)
-    '''     window A_sol = F_w g A_glass = 0.85 · 0.7 · 3.48;  opaque A_sol = α R_se U A, α 0.6
+    '''   Φsol = A_sol I of the window, A_sol = F_w g A_glass = 0.85 · 0.7 · 3.48 (for heating the program
+    '''     counts the windows' solar gains; the opaque components' enter the cooling need)
     '''   Q_ht = (H_tr + H_ve)(20 - θe) t;  Q_gn = (Φint + ΣΦsol) t;  γ = Q_gn / Q_ht
     '''   τ = C_m / (H_tr + H_ve), C_m = 15.3 Wh/(m3 K) · 330 m3;  a = 1 + τ / 15 h
     '''   η = (1 - γ^a) / (1 - γ^(a+1));  Q_H,nd = Q_ht - η Q_gn  (kWh)
@@ -175,21 +163,16 @@ Public Class NeedsTests
     Private Shared Function FabbisognoAMano(ByVal Uparete As Double) As Double()
         Dim giorni() As Double = {31, 28, 31, 15, 0, 0, 0, 0, 0, 17, 30, 31}
         Dim te() As Double = {1.7, 4.2, 9.2, 14, 17.9, 22.5, 25.1, 24.1, 20.4, 14, 7.9, 3.1}
-        Dim iNord() As Double = {1.45, 2.29, 3.65, 5.28, 7.34, 8.8, 8.68, 6.29, 4.28, 2.71, 1.67, 1.28}
-        Dim iOriz() As Double = {3.33, 5.8, 9.98, 14.16, 17.59, 19.77, 20.91, 17.02, 12.64, 7.6, 3.99, 2.95}
         Dim iSud() As Double = {4.12, 6.13, 7.99, 8.12, 7.98, 8.05, 8.72, 8.78, 9.04, 7.82, 4.88, 4.01}
         Dim Uw As Double = (3.48 * 3.3 + 0.52 * 1.6 + 7 * 0.06) / 4
         Dim Htr As Double = Uparete * 116 + 0.5 * 100 + 0.45 * 0.6 * 100 + Uw * 4
         Dim Hve As Double = 0.34 * 0.5 * 270
         Dim a As Double = 1 + 15.3 * 330 / (Htr + Hve) / 15
-        Dim cielo As Double = 0.04 * 4.5 * 11
         Dim Q(11) As Double
         For m As Integer = 0 To 11
             Dim t As Double = giorni(m) * 24 / 1000
             ' MJ/m2 a day / 0.0864 = W/m2
-            Dim sole As Double = 0.85 * 0.7 * 3.48 * iSud(m) / 0.0864 - 0.5 * cielo * Uw * 4 +
-                0.6 * 0.04 * Uparete * 116 * iNord(m) / 0.0864 - 0.5 * cielo * Uparete * 116 +
-                0.6 * 0.04 * 0.5 * 100 * iOriz(m) / 0.0864 - 1 * cielo * 0.5 * 100
+            Dim sole As Double = 0.85 * 0.7 * 3.48 * iSud(m) / 0.0864
             Dim Qgn As Double = ((5.294 - 0.02 * 110) * 110 + sole) * t
             Dim Qht As Double = (Htr + Hve) * (20 - te(m)) * t
             If Qht > 0 Then

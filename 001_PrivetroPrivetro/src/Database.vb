@@ -329,8 +329,6 @@ Partial Public Class Database
             Return _dbconn.Connect
         Catch ex As Exception
             RaiseEvent OnError("CompattaDbAccess:" & ex.Message)
-            ' The program carries on after a failed compaction, so the archive is opened again.
-            _dbconn.Connect()
             Return False
         End Try
     End Function

@@ -453,20 +453,20 @@ Partial Public Class Form1
             QiE = CInt((Qi1E + Qi2E + Qi3E + Qi4E + Qi5E + Qi6E + Qi7E + Qi8E + Qi9E + Qi10E + Qi11E + Qi12E) / Superficie_Totale * 10) / 10
             TextBox64.Text = QiE
 
-            ' The heating solar gains of the windows and opaque components add the greenhouse part Pss,
-            ' which is 0 when there is no greenhouse.
-            Qs1 = (Pss1 + Ps1totT + Ps1totO) * rri.Gennaio * 24 / 1000   'riportare le superfici da Superficie_Totale; Superficie_Volume 07/07/09. aggiunta componente orizzontale 13/07/09
-            Qs2 = (Pss2 + Ps2totT + Ps2totO) * rri.Febbraio * 24 / 1000
-            Qs3 = (Pss3 + Ps3totT + Ps3totO) * rri.Marzo * 24 / 1000
-            Qs4 = (Pss4 + Ps4totT + Ps4totO) * rri.Aprile * 24 / 1000
-            Qs5 = (Pss5 + Ps5totT + Ps5totO) * rri.Maggio * 24 / 1000
-            Qs6 = (Pss6 + Ps6totT + Ps6totO) * rri.Giugno * 24 / 1000
-            Qs7 = (Pss7 + Ps7totT + Ps7totO) * rri.Luglio * 24 / 1000
-            Qs8 = (Pss8 + Ps8totT + Ps8totO) * rri.Agosto * 24 / 1000
-            Qs9 = (Pss9 + Ps9totT + Ps9totO) * rri.Settembre * 24 / 1000
-            Qs10 = (Pss10 + Ps10totT + Ps10totO) * rri.Ottobre * 24 / 1000
-            Qs11 = (Pss11 + Ps11totT + Ps11totO) * rri.Novembre * 24 / 1000
-            Qs12 = (Pss12 + Ps12totT + Ps12totO) * rri.Dicembre * 24 / 1000
+            ' The heating solar gains add the greenhouse part Pss, which is 0 when there is no
+            ' greenhouse.
+            Qs1 = (Pss1 + Ps1totT) * rri.Gennaio * 24 / 1000   'riportare le superfici da Superficie_Totale; Superficie_Volume 07/07/09. aggiunta componente orizzontale 13/07/09
+            Qs2 = (Pss2 + Ps2totT) * rri.Febbraio * 24 / 1000
+            Qs3 = (Pss3 + Ps3totT) * rri.Marzo * 24 / 1000
+            Qs4 = (Pss4 + Ps4totT) * rri.Aprile * 24 / 1000
+            Qs5 = (Pss5 + Ps5totT) * rri.Maggio * 24 / 1000
+            Qs6 = (Pss6 + Ps6totT) * rri.Giugno * 24 / 1000
+            Qs7 = (Pss7 + Ps7totT) * rri.Luglio * 24 / 1000
+            Qs8 = (Pss8 + Ps8totT) * rri.Agosto * 24 / 1000
+            Qs9 = (Pss9 + Ps9totT) * rri.Settembre * 24 / 1000
+            Qs10 = (Pss10 + Ps10totT) * rri.Ottobre * 24 / 1000
+            Qs11 = (Pss11 + Ps11totT) * rri.Novembre * 24 / 1000
+            Qs12 = (Pss12 + Ps12totT) * rri.Dicembre * 24 / 1000
             Qs = CInt((Qs1 + Qs2 + Qs3 + Qs4 + Qs5 + Qs6 + Qs7 + Qs8 + Qs9 + Qs10 + Qs11 + Qs12) / Superficie_Totale * 10) / 10
             TextBox60.Text = Qs
 

@@ -460,40 +460,36 @@ Partial Public Class Form10
             ' units gives 6.
             Htcassonetto = TextBox11.Text * Ucass * NumericUpDown1.Value
 
-            ' Radiation to the sky (EN ISO 13790, 11.3.5) as for the opaque components: Fr Rse U A hr dTer,
-            ' Rse 0.04 m2K/W, hr 4.5 W/m2K, dTer 11 K, Fr 1 for a horizontal window and 0.5 for a vertical one.
-            Dim Psky As Double = IIf(ComboBox4.Text = "Orizzontale", 1, 0.5) * 0.04 * HtcomponenteT * 4.5 * 11
-
             ' 1000000 / (24 * 3600) ≈ 11.574 scales each monthly irradiance. Example: irradiance
             ' 2, glass 1.74, one unit, g 0.6 and all shading factors 1 give 2 × 11.574 × 1.74 ×
-            ' 0.6 × 0.85 ≈ 20.5 before the sky radiation is taken off.
-            Ps1T = Irr_Gen * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps2T = Irr_Feb * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps3T = Irr_Mar * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps4T = Irr_Apr * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps5T = Irr_Mag * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps6T = Irr_Giu * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps7T = Irr_Lug * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps8T = Irr_Ago * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps9T = Irr_Set * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps10T = Irr_Ott * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps11T = Irr_Nov * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps12T = Irr_Dic * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
+            ' 0.6 × 0.85 ≈ 20.5, shown in the grid as 21.
+            Ps1T = Irr_Gen * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps2T = Irr_Feb * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps3T = Irr_Mar * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps4T = Irr_Apr * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps5T = Irr_Mag * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps6T = Irr_Giu * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps7T = Irr_Lug * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps8T = Irr_Ago * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps9T = Irr_Set * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps10T = Irr_Ott * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps11T = Irr_Nov * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps12T = Irr_Dic * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
 
             ' The TE set uses the same formula and inputs as the T set. Both are kept, written to
             ' the grid and stored separately.
-            Ps1TE = Irr_Gen * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps2TE = Irr_Feb * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps3TE = Irr_Mar * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps4TE = Irr_Apr * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps5TE = Irr_Mag * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps6TE = Irr_Giu * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps7TE = Irr_Lug * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps8TE = Irr_Ago * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps9TE = Irr_Set * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps10TE = Irr_Ott * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps11TE = Irr_Nov * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
-            Ps12TE = Irr_Dic * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85 - Psky
+            Ps1TE = Irr_Gen * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps2TE = Irr_Feb * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps3TE = Irr_Mar * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps4TE = Irr_Apr * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps5TE = Irr_Mag * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps6TE = Irr_Giu * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps7TE = Irr_Lug * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps8TE = Irr_Ago * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps9TE = Irr_Set * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps10TE = Irr_Ott * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps11TE = Irr_Nov * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
+            Ps12TE = Irr_Dic * 1000000 / (24 * 3600) * TextBox12.Text * NumericUpDown1.Value * TextBox14.Text * F_h2 * F_h1 * F_sc * 0.85
 
 
             Dim superficie_vetro_totale As Double
