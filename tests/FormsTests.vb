@@ -2,34 +2,14 @@ Imports EN_13790_v_01
 
 Public Class FormsTests
 
-    ' The start page's "Entra", then step 1 saved (Button14) for a new building in Milano.
-    Private Function NuovoEdificio() As Form1
-        Dim f As Form1 = Avvia()
-        Rispondi(Sub()
-                     f.Button56.PerformClick()
-                     f.ComboBox9.SelectedIndex = 0
-                     f.TextBox107.Text = "Casa Bianchi"
-                     f.ComboBox3.SelectedItem = "Milano"
-                     f.ComboBox34.SelectedItem = "Milano"
-                     f.ComboBox46.SelectedIndex = 0
-                     f.Button14.PerformClick()
-                 End Sub)
-        Assert.Equal("PRIVETRO - Casa Bianchi", f.Text)
-        Assert.Empty(Messaggi)
-        Return f
-    End Function
-
-    ' Form9 as Button181 makes it, shown without blocking so that the test can fill it.
-    Private Function Editor() As Form9
-        Dim d As New Form9
-        d.Show()
-        Return d
-    End Function
-
     <Fact>
     Public Sub IComponentiOpachiAggiuntiConForm9VannoNellEdificioENellaGriglia()
-        Dim f As Form1 = NuovoEdificio()
-        Dim d As Form9 = Editor()
+        Dim f As Form1 = Avvia()
+        Entra(f)
+        DatiEdificio(f)
+        ' Form9 as Button181 makes it, shown without blocking so that the test can fill it.
+        Dim d As New Form9
+        d.Show()
         d.TextBox1.Text = "Parete sud"
         d.ComboBox1.SelectedItem = "1:Parete verso esterno"
         d.ComboBox2.SelectedItem = "1:Esterno"
@@ -70,7 +50,7 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub IlReportEnergiaPrimariaMostraIValoriDellUltimoCalcoloOgniVolta()
+    Public Sub Form14RiusatoDaForm1MostraOgniVoltaIValoriDellUltimoCalcolo()
         Dim f As Form1 = Avvia()
         Dim letti As New List(Of String)
         For Each gennaio As Double In {12.5, 40.25}
