@@ -174,7 +174,7 @@ Public Class Form9
             iop.Ft = Ft
             iop.Fo = Fo
             iop.Esposizione = ComboBox4.Text
-            ' Ht = U A Ft, so that Button170's mean U (sum of Ht / Ft over the sum of A) is the
+            ' Ht = U A Ft, so that Button170's mean U, the sum of Ht / Ft over the sum of A, is the
             ' area-weighted U.
             iop.Ht = U * superficie * Ft
 
