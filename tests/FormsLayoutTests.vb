@@ -24,7 +24,7 @@ Public Class FormsLayoutTests
         For Each tb As TextBox In New TextBox() {f.TextBox2, f.TextBox47, f.TextBox393}
             tb.Text = "1000"
         Next
-        For Each tb As TextBox In New TextBox() {f.TextBox395, f.TextBox396, f.TextBox398, f.TextBox400, f.TextBox402, f.TextBox403, f.TextBox447, f.TextBox448, f.TextBox450, f.TextBox451}
+        For Each tb As TextBox In New TextBox() {f.TextBox395, f.TextBox396, f.TextBox398, f.TextBox400, f.TextBox402, f.TextBox403, f.TextBox447, f.TextBox448, f.TextBox450, f.TextBox451, f.TextBox1, f.TextBox5, f.TextBox61, f.TextBox62, f.TextBox70, f.TextBox164, f.TextBox165, f.TextBox394}
             tb.Text = "1"
         Next
         Rispondi(Sub() f.Button72.PerformClick())
