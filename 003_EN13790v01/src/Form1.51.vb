@@ -174,7 +174,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The inverse of Button53_Click: shows Panel8 and unlocks what it uses, the view buttons and
-    ''' Panel78, GroupBox18 and the menu items.
+    ''' Panel78, GroupBox18 and the menu items (Attestato among them), then fills the certificate page
+    ''' and the building's Dati_certificazione.
     ''' </summary>
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
