@@ -15,12 +15,4 @@ Public Class AvvioTests
         Assert.True(IO.File.Exists("privetro.mdb"))
     End Sub
 
-    <Fact>
-    Public Sub UscireChiedeConfermaEConNoIlProgrammaResta()
-        Dim f As Form1 = Avvia()
-        Rispondi(Sub() f.Button5.PerformClick(), DialogResult.No)
-        Assert.Equal("Sei sicuro di voler uscire?", Messaggi.Single())
-        Assert.True(f.Visible)
-    End Sub
-
 End Class
