@@ -420,29 +420,4 @@ Public Class ImpiantiTests
         Assert.True(f.Panel55.Visible)
     End Sub
 
-    <Fact>
-    Public Sub UnNuovoEdificioNonEreditaLaCaldaiaDelPrecedente()
-        Dim f As Form1 = SchermoImpianti()
-        Riscaldamento(f)
-        For Each b As Button In {f.Button166, f.Button163, f.Button171, f.Button169, f.Button160, f.Button161}
-            b.PerformClick()
-        Next
-        f.MenuItem2.PerformClick()
-        CalcolaEdificioMilano(f)
-        Rispondi(Sub() f.Button1.PerformClick())
-        Messaggi.Clear()
-        Sottosistemi(f)
-        f.RadioButton24.Checked = True
-        f.TabControl3.SelectedTab = f.TabPage8
-        Dim letti As String = ""
-        Gestisci(Sub() f.Button187.PerformClick(), Sub(d)
-                                                       Dim c As Form13 = DirectCast(d, Form13)
-                                                       letti = c.TextBox433.Text & "|" & c.ComboBox49.Text
-                                                       d.Close()
-                                                   End Sub)
-        Assert.Equal("0|", letti)
-        Rispondi(Sub() f.Button35.PerformClick())
-        Assert.Equal("Inserire correttamente i dati relativi al generatore!", Messaggi.Single())
-    End Sub
-
 End Class

@@ -167,8 +167,9 @@ Partial Public Class Form1
         ComboBox48.SelectedItem = edificio_selezionato.ImpiantoRiscaldamento.sc5_1_valore_accumulo
         TextBox19.Text = edificio_selezionato.ImpiantoRiscaldamento.sc5_1_potenza_ausiliari
 
-        ' These boiler values go into form fields, not controls. PulisciControlli empties them for
-        ' a new building.
+        ' These boiler values go into form fields, not controls. PulisciControlli never assigns
+        ' any *_CALDAIA field, so they keep the last loaded building's values until this method
+        ' runs again.
         Circolazione_CALDAIA = edificio_selezionato.ImpiantoRiscaldamento.tipo_circolazione
         Peso_gen_CALDAIA = edificio_selezionato.ImpiantoRiscaldamento.peso_generatore
         Ubicazione_CALDAIA = edificio_selezionato.ImpiantoRiscaldamento.ubicazione_caldaia
@@ -430,11 +431,6 @@ Partial Public Class Form1
         '------------------------------------------------------------------------------
         TextBox394.Text = ""
         TextBox435.Text = ""
-
-        ' A new building starts without the boiler data (Form13) of the one before.
-        Circolazione_CALDAIA = 0 : Peso_gen_CALDAIA = 0 : Ubicazione_CALDAIA = 0 : Combustibile_CALDAIA = 0 : Tipo_gen_CALDAIA = "" : Installazione_CALDAIA = "" : Altezza_CALDAIA = "" : Età_CALDAIA = ""
-        Potenza_Focolare_CALDAIA = 0 : Potenza_bruciatore_CALDAIA = 0 : Potenza_pompe_CALDAIA = 0 : P1chon_CALDAIA = 0 : P1gnenv_CALDAIA = 0 : P1choff_CALDAIA = 0
-        teta_gnav_CALDAIA = 0 : Rendimento_tu_CALDAIA = 0 : teta_gntest_C_CALDAIA = 40 : Personalizza_C_CALDAIA = False
 
         ' The defaults match the load codes: RadioButton24 is heating plant code 1. RadioButton73,
         ' 75 and 77 are code 2 for emission, distribution and storage operation. RadioButton53 is
