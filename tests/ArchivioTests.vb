@@ -47,21 +47,6 @@ Public Class ArchivioTests
         Return Sub(d) azione(Application.OpenForms(Application.OpenForms.Count - 1))
     End Function
 
-    ''' <summary>Types the file's name into a file dialog and clicks its Open/Save button, as the user does
-    ''' (Mono's file dialog takes a closing without that button as Cancel).</summary>
-    Private Shared Sub ScegliFile(ByVal d As Form, ByVal file As String)
-        Dim tutti As New List(Of Control)
-        Dim visita As Action(Of Control) = Sub(c)
-                                               tutti.Add(c)
-                                               For Each x As Control In c.Controls
-                                                   visita(x)
-                                               Next
-                                           End Sub
-        visita(d)
-        tutti.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-        tutti.OfType(Of Button)().First(Function(c) c.Text.Replace("&", "") = "Save" Or c.Text.Replace("&", "") = "Open").PerformClick()
-    End Sub
-
     Private Shared Function Colonna(ByVal g As AxMSFlexGridLib.AxMSFlexGrid, ByVal c As Integer) As List(Of String)
         Dim l As New List(Of String)
         For r As Integer = 1 To g.Rows - 1

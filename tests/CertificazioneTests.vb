@@ -27,13 +27,6 @@ Public Class CertificazioneTests
         t.Stop()
     End Sub
 
-    ''' <summary>Answers Mono's file dialog as the user does: types the file name and presses Save.</summary>
-    Private Shared Sub Scegli(ByVal dialogo As FileDialog, ByVal file As String)
-        Dim campo = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialogo)
-        CType(campo("fileNameComboBox"), ComboBox).Text = file
-        CType(campo("openSaveButton"), Button).PerformClick()
-    End Sub
-
     ''' <summary>
     ''' The building calculated, then Energia Fornita (district heating, radiators, climatic control,
     ''' own distribution; instantaneous gas water heater), Tipo di Approvvigionamento and Button8.
@@ -80,7 +73,7 @@ Public Class CertificazioneTests
         Dim file As String = IO.Path.GetFullPath("casa.xml")
         Gestisci(Sub() f.Button4.PerformClick(),
                  Sub(d) Pagina(AddressOf CType(d, Form8).Button3.PerformClick,
-                               Sub(s) Scegli(CType(d, Form8).SaveFileDialog1, file),
+                               Sub(s) ScegliFile(s, file),
                                Sub(m) m.DialogResult = DialogResult.OK))
         Assert.Contains("<EP_T>" & f.TextBox36.Text & "</EP_T>", IO.File.ReadAllText(file))
     End Sub

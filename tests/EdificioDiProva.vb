@@ -80,7 +80,7 @@ Public Module EdificioDiProva
     Private Sub chiusura_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles chiusura.Tick
         For Each m As Form In Application.OpenForms
             If m.GetType().Name = "MessageBoxForm" AndAlso m.Visible Then
-                Messaggi.Add(CStr(m.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)))
+                Annota(m)
                 m.DialogResult = DialogResult.OK
                 Exit For
             End If

@@ -58,7 +58,7 @@ Public Module Programma
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible Then
                 If f.GetType().Name = "MessageBoxForm" Then
-                    Messaggi.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                    Annota(f)
                 End If
                 If risposte.Count > 0 Then
                     risposte.Dequeue()(f)
@@ -68,6 +68,26 @@ Public Module Programma
                 Exit For
             End If
         Next
+    End Sub
+
+    ''' <summary>Keeps the text of a message box (Mono's MessageBoxForm) in Messaggi.</summary>
+    Public Sub Annota(ByVal m As Form)
+        Messaggi.Add(CStr(m.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)))
+    End Sub
+
+    ''' <summary>Types the file's name into a file dialog and clicks its Open/Save button, as the user does
+    ''' (Mono's file dialog takes a closing without that button as Cancel).</summary>
+    Public Sub ScegliFile(ByVal d As Form, ByVal file As String)
+        Dim tutti As New List(Of Control)
+        Dim visita As Action(Of Control) = Sub(c)
+                                               tutti.Add(c)
+                                               For Each x As Control In c.Controls
+                                                   visita(x)
+                                               Next
+                                           End Sub
+        visita(d)
+        tutti.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        tutti.OfType(Of Button)().First(Function(c) c.Text.Replace("&", "") = "Save" Or c.Text.Replace("&", "") = "Open").PerformClick()
     End Sub
 
 End Module
