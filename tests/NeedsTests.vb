@@ -223,15 +223,17 @@ Public Class NeedsTests
                      s.TextBox5.Text = "0.5" : s.ComboBox10.SelectedItem = "Media" : s.TextBox29.Text = "30"
                      s.TextBox6.Text = "6" : s.ComboBox7.SelectedItem = "Est" : s.TextBox1.Text = "6" : s.ComboBox8.SelectedItem = "Ovest"
                      s.TextBox28.Text = "10" : s.TextBox27.Text = "0.5" : s.ComboBox14.SelectedItem = "Media"
-                     s.TextBox10.Text = "4" : s.ComboBox2.SelectedItem = "Legno" : s.TextBox12.Text = "1.6" : s.ComboBox5.SelectedItem = "Doppio"
+                     s.TextBox10.Text = "4" : s.ComboBox2.SelectedItem = "Alluminio" : s.TextBox12.Text = "5.5" : s.ComboBox5.SelectedItem = "Doppio"
                      s.TextBox3.Text = "3.3" : s.TextBox17.Text = "0.7" : s.ComboBox11.SelectedItem = "Metallico" : s.TextBox14.Text = "7"
-                     s.TextBox13.Text = "12" : s.ComboBox1.SelectedItem = "Legno" : s.TextBox8.Text = "1.6" : s.ComboBox3.SelectedItem = "Singolo" : s.TextBox9.Text = "10"
+                     s.TextBox13.Text = "12" : s.ComboBox1.SelectedItem = "PVC" : s.TextBox8.Text = "1.7" : s.ComboBox3.SelectedItem = "Singolo" : s.TextBox9.Text = "10"
                      Clicca(s.Button1)
                  End Sub)
         Assert.Equal("La serra è stata creata correttamente!", Messaggi.Last())
         Assert.True(f.CheckBox1.Checked)
         Dim serra As Privetro.Privetro.Dati_serra_solare = db.CaricaEdificio(edificio_selezionato.Id).Dati_serra_solare
         Assert.True(serra.Hts > 0)
+        ' frames and glass come back from the archive as chosen
+        Assert.Equal({"Alluminio", "Doppio", "PVC", "Singolo"}, {serra.telaio_risc_serra.Descrizione, serra.fattore_solare_risc_serra.Tipo_vetratura, serra.telaio_serra_ext.Descrizione, serra.fattore_solare_serra_ext.Tipo_vetratura})
         ' the direct gains follow the south irradiation of each month (November above December)
         Assert.True(serra.Pss11_serra > serra.Pss12_serra)
         Rispondi(Sub() f.Button27.PerformClick())

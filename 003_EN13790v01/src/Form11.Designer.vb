@@ -531,7 +531,7 @@ Partial Class Form11
         '
         'ComboBox2
         '
-        Me.ComboBox2.Items.AddRange(New Object() {"Legno", "Metallo", "PVC", "Alluminio", "Alluminio-Legno", "Alluminio Taglio Termico"})
+        Me.ComboBox2.Items.AddRange(New Object() {"", "Legno", "Metallo", "PVC", "Alluminio", "Alluminio-Legno", "Alluminio Taglio Termico"})
         Me.ComboBox2.Location = New System.Drawing.Point(216, 68)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(152, 21)
@@ -547,7 +547,7 @@ Partial Class Form11
         '
         'ComboBox1
         '
-        Me.ComboBox1.Items.AddRange(New Object() {"Legno", "Metallo", "PVC", "Alluminio", "Alluminio-Legno", "Alluminio Taglio Termico"})
+        Me.ComboBox1.Items.AddRange(New Object() {"", "Legno", "Metallo", "PVC", "Alluminio", "Alluminio-Legno", "Alluminio Taglio Termico"})
         Me.ComboBox1.Location = New System.Drawing.Point(448, 68)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(152, 21)
@@ -573,7 +573,7 @@ Partial Class Form11
         'ComboBox5
         '
         Me.ComboBox5.DropDownWidth = 256
-        Me.ComboBox5.Items.AddRange(New Object() {"Singolo", "Singolo selettivo", "Doppio", "Doppio con rivestimento selettivo pirolitico", "Doppio con rivestimento selettivo catodico", "Triplo", "Triplo con rivestimento selettivo pirolitico", "Triplo con rivestimento selettivo catodico"})
+        Me.ComboBox5.Items.AddRange(New Object() {"", "Singolo", "Singolo selettivo", "Doppio", "Doppio con rivestimento selettivo pirolitico", "Doppio con rivestimento selettivo catodico", "Triplo", "Triplo con rivestimento selettivo pirolitico", "Triplo con rivestimento selettivo catodico"})
         Me.ComboBox5.Location = New System.Drawing.Point(216, 96)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(152, 21)
@@ -590,7 +590,7 @@ Partial Class Form11
         'ComboBox3
         '
         Me.ComboBox3.DropDownWidth = 256
-        Me.ComboBox3.Items.AddRange(New Object() {"Singolo", "Singolo selettivo", "Doppio", "Doppio con rivestimento selettivo pirolitico", "Doppio con rivestimento selettivo catodico", "Triplo", "Triplo con rivestimento selettivo pirolitico", "Triplo con rivestimento selettivo catodico"})
+        Me.ComboBox3.Items.AddRange(New Object() {"", "Singolo", "Singolo selettivo", "Doppio", "Doppio con rivestimento selettivo pirolitico", "Doppio con rivestimento selettivo catodico", "Triplo", "Triplo con rivestimento selettivo pirolitico", "Triplo con rivestimento selettivo catodico"})
         Me.ComboBox3.Location = New System.Drawing.Point(448, 96)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(152, 21)
