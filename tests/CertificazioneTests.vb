@@ -19,6 +19,7 @@ Public Class CertificazioneTests
                                Dim d As Form = Application.OpenForms(Application.OpenForms.Count - 1)
                                If Application.OpenForms.Count > aperte AndAlso d.Visible AndAlso d IsNot ultima AndAlso coda.Count > 0 Then
                                    ultima = d
+                                   Dialoghi.Add(d)
                                    coda.Dequeue()(d)
                                End If
                            End Sub
@@ -31,8 +32,8 @@ Public Class CertificazioneTests
     ''' The building calculated, then Energia Fornita (district heating, radiators, climatic control,
     ''' own distribution; instantaneous gas water heater), Tipo di Approvvigionamento and Button8.
     ''' </summary>
-    Private Shared Function Certificato() As Form1
-        Dim f As Form1 = Avvia()
+    Private Shared Function Certificato(Optional ByVal f As Form1 = Nothing) As Form1
+        If f Is Nothing Then f = Avvia()
         CalcolaEdificioMilano(f)
         Rispondi(Sub() f.Button1.PerformClick())
         f.RadioButton55.Checked = True
@@ -142,45 +143,51 @@ Public Class CertificazioneTests
         Assert.False(f.MenuItem27.Enabled Or f.MenuItem29.Enabled Or f.MenuItem3.Enabled Or f.MenuItem16.Visible)
     End Sub
 
+    ''' <summary>Started as Module1.main starts it: leafing 5, 6, 7, 6, 5 and closing leaves Form1 usable.</summary>
     <Fact>
     Public Sub LAttestatoMostraLEdificioESiSfogliaTraLePagine()
-        Dim f As Form1 = Certificato()
-        Dim letti As New List(Of String)
-        Gestisci(Sub() f.MenuItem16.PerformClick(),
-                 Sub(p1)
-                     letti.AddRange({CType(p1, Form5).Label18.Text, CType(p1, Form5).Label28.Text})
-                     Pagina(AddressOf CType(p1, Form5).Button1.PerformClick,
-                            Sub(p2)
-                                Dim f6 As Form6 = CType(p2, Form6)
-                                letti.AddRange({f6.Label61.Text, f6.Label75.Text, f6.Label101.Text, f6.Label103.Text})
-                                Pagina(AddressOf f6.Button1.PerformClick,
-                                       Sub(p3)
-                                           letti.Add(CType(p3, Form7).Label13.Text)
-                                           Pagina(AddressOf CType(p3, Form7).Button1.PerformClick,
-                                                  Sub(p4) Pagina(AddressOf CType(p4, Form6).Button2.PerformClick,
-                                                                 Sub(p5)
-                                                                     letti.Add(p5.Text)
-                                                                     p5.Close()
-                                                                 End Sub))
-                                       End Sub)
-                            End Sub)
+        ComeMain(Sub(f)
+                     Certificato(f)
+                     Dim letti As New List(Of String)
+                     Gestisci(Sub() f.MenuItem16.PerformClick(),
+                              Sub(p1)
+                                  letti.AddRange({CType(p1, Form5).Label18.Text, CType(p1, Form5).Label28.Text})
+                                  Pagina(AddressOf CType(p1, Form5).Button1.PerformClick,
+                                         Sub(p2)
+                                             Dim f6 As Form6 = CType(p2, Form6)
+                                             letti.AddRange({f6.Label61.Text, f6.Label75.Text, f6.Label101.Text, f6.Label103.Text})
+                                             Pagina(AddressOf f6.Button1.PerformClick,
+                                                    Sub(p3)
+                                                        letti.Add(CType(p3, Form7).Label13.Text)
+                                                        Pagina(AddressOf CType(p3, Form7).Button1.PerformClick,
+                                                               Sub(p4) Pagina(AddressOf CType(p4, Form6).Button2.PerformClick,
+                                                                              Sub(p5)
+                                                                                  letti.Add(p5.Text)
+                                                                                  p5.Close()
+                                                                              End Sub))
+                                                    End Sub)
+                                         End Sub)
+                              End Sub)
+                     Assert.Equal({"E", f.TextBox36.Text, f.TextBox61.Text, f.TextBox36.Text, "Teleriscaldamento", f.RadioButton37.Text, edificio_selezionato.DatiAmministrativi.Certificatore, New Form5().Text}, letti)
                  End Sub)
-        Assert.Equal({"E", f.TextBox36.Text, f.TextBox61.Text, f.TextBox36.Text, "Teleriscaldamento", f.RadioButton37.Text, edificio_selezionato.DatiAmministrativi.Certificatore, New Form5().Text}, letti)
     End Sub
 
+    ''' <summary>Started as Module1.main starts it: after "Salva" Form1 is usable again.</summary>
     <Fact>
     Public Sub LaRelazioneTecnicaSalvaPagineEVerifiche()
-        Dim f As Form1 = Certificato()
-        Gestisci(Sub() f.MenuItem27.PerformClick(),
-                 Sub(d)
-                     Dim r As Form15 = CType(d, Form15)
-                     r.TextBox1.Text = "Nuova costruzione"
-                     r.TabControl1.SelectedTab = r.TabPage4
-                     r.Button2.PerformClick()
-                     r.AxMSFlexGrid2.TextMatrix(1, 3) = "0,34"
-                     r.AxMSFlexGrid2.TextMatrix(1, 4) = "NO"
-                     r.AxMSFlexGrid1.TextMatrix(1, 2) = "Verificata"
-                     r.Button1.PerformClick()
+        ComeMain(Sub(f)
+                     Certificato(f)
+                     Gestisci(Sub() f.MenuItem27.PerformClick(),
+                              Sub(d)
+                                  Dim r As Form15 = CType(d, Form15)
+                                  r.TextBox1.Text = "Nuova costruzione"
+                                  r.TabControl1.SelectedTab = r.TabPage4
+                                  r.Button2.PerformClick()
+                                  r.AxMSFlexGrid2.TextMatrix(1, 3) = "0,34"
+                                  r.AxMSFlexGrid2.TextMatrix(1, 4) = "NO"
+                                  r.AxMSFlexGrid1.TextMatrix(1, 2) = "Verificata"
+                                  r.Button1.PerformClick()
+                              End Sub)
                  End Sub)
         Dim salvato = db.CaricaEdificio(edificio_selezionato.Id)
         Assert.Equal("Nuova costruzione", salvato.Relazione_tecnica._1a)
@@ -190,14 +197,17 @@ Public Class CertificazioneTests
         Assert.Equal(4, salvato.Verifiche_Trasmittanze.Totale)
     End Sub
 
+    ''' <summary>Started as Module1.main starts it: after "Salva" Form1 is usable again.</summary>
     <Fact>
     Public Sub LAllegatoESiSalvaConLEdificio()
-        Dim f As Form1 = Certificato()
-        Gestisci(Sub() f.MenuItem29.PerformClick(),
-                 Sub(d)
-                     CType(d, Form16).TextBox1.Text = "Mario Rossi"
-                     CType(d, Form16).CheckBox4.Checked = True
-                     CType(d, Form16).Button1.PerformClick()
+        ComeMain(Sub(f)
+                     Certificato(f)
+                     Gestisci(Sub() f.MenuItem29.PerformClick(),
+                              Sub(d)
+                                  CType(d, Form16).TextBox1.Text = "Mario Rossi"
+                                  CType(d, Form16).CheckBox4.Checked = True
+                                  CType(d, Form16).Button1.PerformClick()
+                              End Sub)
                  End Sub)
         Dim salvato = db.CaricaEdificio(edificio_selezionato.Id)
         Assert.Equal("Mario Rossi", salvato.Allegato_E._1aa)

@@ -117,7 +117,7 @@ Public Module EdificioDiProva
         Rispondi(Sub() f.Button170.PerformClick())
     End Sub
 
-    ''' <summary>Step 5: one wooden double-glazed window of 2 x 2 m facing south, through Form10.</summary>
+    ''' <summary>Step 5: one wooden double-glazed window of 2 x 2 m facing south, through Form10 and its Chiudi.</summary>
     Public Sub InvolucroTrasparente(ByVal f As Form1)
         Gestisci(Sub() f.Button26.PerformClick(),
                  Sub(d As Form)
@@ -133,8 +133,8 @@ Public Module EdificioDiProva
                      f10.ComboBox7.SelectedIndex = -1
                      Clicca(f10.Button4)
                      Clicca(f10.Button1)
-                 End Sub,
-                 Sub(d) d.Close())
+                     f10.Button2.PerformClick()
+                 End Sub)
     End Sub
 
     ''' <summary>The whole small building, from the start page to the monthly calculation (Button27).</summary>

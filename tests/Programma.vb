@@ -14,17 +14,69 @@ Public Module Programma
     Private WithEvents orologio As New Timer With {.Interval = 40}
 
     Public Function Avvia() As Form1
-        Dim cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "en13790_" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(cartella)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "privetro.sql"), IO.Path.Combine(cartella, "privetro.sql"))
-        Environment.CurrentDirectory = cartella
-        Messaggi.Clear()
-        If mainform IsNot Nothing Then mainform.Dispose()
+        NuovaCartella()
         mainform = New Form1
         mainform.Show()
         Application.DoEvents()
         Return mainform
     End Function
+
+    Private Sub NuovaCartella()
+        Dim cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "en13790_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(cartella)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "privetro.sql"), IO.Path.Combine(cartella, "privetro.sql"))
+        Environment.CurrentDirectory = cartella
+        Messaggi.Clear()
+        Dialoghi.Clear()
+        Nascosti.Clear()
+        If mainform IsNot Nothing Then mainform.Dispose()
+    End Sub
+
+    ''' <summary>The dialogs the harness answered, and those it found hidden while still modal (and ended).</summary>
+    Public Dialoghi As New List(Of Form), Nascosti As New List(Of String)
+
+    ''' <summary>
+    ''' Starts the program with Module1.main itself (Form1 modal) and runs azione in it as the user would.
+    ''' Then Form1 must be usable, with no other window left open, and every dialog the harness answered
+    ''' disposed; Form1 is closed.
+    ''' </summary>
+    Public Sub ComeMain(ByVal azione As Action(Of Form1))
+        NuovaCartella()
+        Dim errore As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        Dim abilitata, fatto As Boolean, aperte As New List(Of String)
+        Dim avvio As New Timer With {.Interval = 40}
+        AddHandler avvio.Tick, Sub()
+                                   If fatto Then
+                                       For Each m As Form In Application.OpenForms
+                                           If m.GetType().Name = "MessageBoxForm" Then
+                                               m.DialogResult = DialogResult.No
+                                               Exit For
+                                           End If
+                                       Next
+                                       Return
+                                   End If
+                                   fatto = True
+                                   Try
+                                       azione(mainform)
+                                   Catch ex As Exception
+                                       errore = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                                   End Try
+                                   Application.DoEvents()
+                                   aperte.AddRange(From x As Form In Application.OpenForms Where x IsNot mainform AndAlso x.Visible Select x.Name)
+                                   abilitata = mainform.Enabled
+                                   ' Mono ends Form1's modal loop on its closing flag; the exit question that follows is
+                                   ' answered No on a later tick, since its Yes ends the process.
+                                   GetType(Form).GetField("closing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(mainform, True)
+                               End Sub
+        avvio.Start()
+        Module1.main()
+        avvio.Dispose()
+        If errore IsNot Nothing Then errore.Throw()
+        Assert.True(abilitata, "Form1 is left disabled")
+        Assert.Empty(aperte)
+        Assert.Empty(Nascosti)
+        Assert.Empty(Dialoghi.Where(Function(d) Not d.IsDisposed).Select(Function(d) d.Name))
+    End Sub
 
     ''' <summary>Runs azione; each dialog it opens gets the next answer, a plain OK when none is left.</summary>
     Public Sub Rispondi(ByVal azione As Action, ByVal ParamArray clic() As DialogResult)
@@ -56,9 +108,17 @@ Public Module Programma
 
     Private Sub orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles orologio.Tick
         For Each f As Form In Application.OpenForms
+            If f Is mainform Then Continue For
+            If f.Modal AndAlso Not f.Visible Then
+                Nascosti.Add(f.Name)
+                f.DialogResult = DialogResult.Cancel
+                Exit For
+            End If
             If f.Modal AndAlso f.Visible Then
                 If f.GetType().Name = "MessageBoxForm" Then
                     Annota(f)
+                ElseIf Not Dialoghi.Contains(f) Then
+                    Dialoghi.Add(f)
                 End If
                 If risposte.Count > 0 Then
                     risposte.Dequeue()(f)

@@ -570,6 +570,7 @@ Partial Public Class Form1
         edificio_selezionato.Dati_certificazione.Vettore_energetico = vettore
         edificio_selezionato.Dati_certificazione.Tipologia_impianto_riscaldamento = impianto
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click

@@ -67,6 +67,7 @@ Partial Public Class Form1
     Private Sub MenuItem18_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
         Dim Dlg As New Form8
         Dlg.ShowDialog()
+        Dlg.Dispose()
     End Sub
 
     Private Sub PictureBox97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox97.Click
@@ -173,6 +174,7 @@ Partial Public Class Form1
     Private Sub Button181_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button181.Click
         Dim Dlg As New Form9
         Dlg.ShowDialog()
+        Dlg.Dispose()
 
     End Sub
 
@@ -318,6 +320,7 @@ Partial Public Class Form1
         Dim Dlg As New Form10
         Dlg.aform1 = Me
         Dlg.ShowDialog()
+        Dlg.Dispose()
     End Sub
 
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
@@ -327,6 +330,7 @@ Partial Public Class Form1
         CheckBox1.CheckState = CheckState.Checked
         Dlg.aform1 = Me
         Dlg.ShowDialog()
+        Dlg.Dispose()
     End Sub
 
     Private Sub ComboBox11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox11.SelectedIndexChanged

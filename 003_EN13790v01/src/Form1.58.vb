@@ -97,6 +97,7 @@ Partial Public Class Form1
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
         Dim f12 As New Form12
         f12.ShowDialog()
+        f12.Dispose()
     End Sub
 
     Private Sub TextBox171_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox171.LostFocus

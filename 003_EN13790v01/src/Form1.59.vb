@@ -85,6 +85,7 @@ Partial Public Class Form1
         ' Form13 receives a reference to this form before it opens modally.
         Aform13.aform1 = Me
         Aform13.ShowDialog()
+        Aform13.Dispose()
     End Sub
 
     Private Sub TextBox182_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox182.LostFocus
@@ -110,6 +111,7 @@ Partial Public Class Form1
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
         Dim Aform15 As New Form15
         Aform15.ShowDialog()
+        Aform15.Dispose()
     End Sub
 
     Private Sub Button189_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button189.Click
@@ -152,6 +154,7 @@ Partial Public Class Form1
     Private Sub MenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem29.Click
         Dim Aform16 As New Form16
         Aform16.ShowDialog()
+        Aform16.Dispose()
     End Sub
 
     Private Sub LinkLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel2.Click

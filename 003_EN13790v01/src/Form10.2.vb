@@ -190,9 +190,8 @@ Partial Public Class Form10
     End Sub
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Hides instead of closing, so the instance and its field values remain. Load does not run
-        ' again when the form is shown later.
-        Me.Visible = False
+        ' Closing ends the dialog, so the main window works again.
+        Me.Close()
     End Sub
 
     Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged

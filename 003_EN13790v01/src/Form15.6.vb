@@ -292,9 +292,8 @@ Partial Public Class Form15
         ' whole form's contents.
         db.SalvaEdificio(edificio_selezionato)
 
-        ' The form is only hidden, not closed, so its controls keep their text when it is shown
-        ' again.
-        Me.Visible = False
+        ' Closing ends the dialog, so the main window works again.
+        Me.Close()
         mainform.Visible = True
     End Sub
 #End Region

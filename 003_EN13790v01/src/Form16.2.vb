@@ -300,11 +300,9 @@ Partial Public Class Form16
         ' lines below then do not run, so this form stays visible and the main window is not made
         ' visible.
         EN_13790_v_01.Module2.db.SalvaEdificio(EN_13790_v_01.Module2.edificio_selezionato)
-        ' Hidden, not closed: the instance and its control values survive. That is why the
-        ' load-only-once behaviour of Form16_Load matters when this form is shown again.
-        Me.Visible = False
-        ' The main window is reached through Module2.mainform. This form neither closes nor
-        ' disposes itself here.
+        ' Closing ends the dialog, so the main window works again.
+        Me.Close()
+        ' The main window is reached through Module2.mainform.
         EN_13790_v_01.Module2.mainform.Visible = True
     End Sub
 End Class

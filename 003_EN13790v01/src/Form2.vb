@@ -3,4 +3,12 @@
 ''' </summary>
 Public Class Form2
 
+    ''' <summary>
+    ''' Ends the wait window. Under Mono a form closed while a modal Form1 is the active window stays
+    ''' on screen, so the window is disposed instead.
+    ''' </summary>
+    Public Shadows Sub Close()
+        Dispose()
+    End Sub
+
 End Class

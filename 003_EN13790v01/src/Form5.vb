@@ -3,7 +3,7 @@ Imports Privetro.Privetro
 ''' <summary>
 ''' Page 1 of the energy certificate (Visualizza > "Attestato", and Form6's Button2): the selected
 ''' building's general data, climate and size data and its class. Button1 goes on to page 2 the way
-''' Form6 moves between pages: this page is hidden, not closed, while the next one runs modally.
+''' Form6 moves between pages: this page is hidden while the next one runs modally, then closed.
 ''' </summary>
 Public Class Form5
 
@@ -30,6 +30,8 @@ Public Class Form5
         Dim f6 As New Form6
         Me.Visible = False
         f6.ShowDialog()
+        f6.Dispose()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
 End Class

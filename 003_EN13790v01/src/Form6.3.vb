@@ -40,15 +40,18 @@ Partial Public Class Form6
     
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim f5 As New Form5
-        ' Hidden, not closed, so it stays alive while the next page runs modally.
+        ' Hidden while the next page runs modally, then closed with it.
         Me.Visible = False
-        ' Blocks until Form5 closes; this form is not shown again.
         f5.ShowDialog()
+        f5.Dispose()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
     
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim f7 As New Form7
         Me.Visible = False
         f7.ShowDialog()
+        f7.Dispose()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 End Class

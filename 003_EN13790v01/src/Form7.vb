@@ -3,7 +3,7 @@ Imports Privetro.Privetro
 ''' <summary>
 ''' Page 3 of the energy certificate (Form6's Button1): the certifier's notes and recommendations
 ''' kept with the building (Form12) and the certifier. Button1 goes back to page 2 the way Form6
-''' moves between pages: this page is hidden, not closed, while page 2 runs modally.
+''' moves between pages: this page is hidden while page 2 runs modally, then closed.
 ''' </summary>
 Public Class Form7
 
@@ -24,6 +24,8 @@ Public Class Form7
         Dim f6 As New Form6
         Me.Visible = False
         f6.ShowDialog()
+        f6.Dispose()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
 End Class
