@@ -498,9 +498,9 @@ Partial Public Class Form6
         '
         Me.Label105.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label105.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label105.Location = New System.Drawing.Point(448, 460)
+        Me.Label105.Location = New System.Drawing.Point(448, 458)
         Me.Label105.Name = "Label105"
-        Me.Label105.Size = New System.Drawing.Size(80, 8)
+        Me.Label105.Size = New System.Drawing.Size(80, 12)
         Me.Label105.TabIndex = 148
         Me.Label105.Text = "Label105"
         Me.Label105.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -509,9 +509,9 @@ Partial Public Class Form6
         '
         Me.Label104.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label104.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label104.Location = New System.Drawing.Point(448, 444)
+        Me.Label104.Location = New System.Drawing.Point(448, 442)
         Me.Label104.Name = "Label104"
-        Me.Label104.Size = New System.Drawing.Size(80, 8)
+        Me.Label104.Size = New System.Drawing.Size(80, 12)
         Me.Label104.TabIndex = 147
         Me.Label104.Text = "Label104"
         Me.Label104.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -520,9 +520,9 @@ Partial Public Class Form6
         '
         Me.Label103.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label103.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label103.Location = New System.Drawing.Point(176, 476)
+        Me.Label103.Location = New System.Drawing.Point(176, 474)
         Me.Label103.Name = "Label103"
-        Me.Label103.Size = New System.Drawing.Size(80, 8)
+        Me.Label103.Size = New System.Drawing.Size(80, 12)
         Me.Label103.TabIndex = 146
         Me.Label103.Text = "Label103"
         Me.Label103.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -531,9 +531,9 @@ Partial Public Class Form6
         '
         Me.Label102.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label102.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label102.Location = New System.Drawing.Point(176, 460)
+        Me.Label102.Location = New System.Drawing.Point(176, 458)
         Me.Label102.Name = "Label102"
-        Me.Label102.Size = New System.Drawing.Size(80, 8)
+        Me.Label102.Size = New System.Drawing.Size(80, 12)
         Me.Label102.TabIndex = 145
         Me.Label102.Text = "Label102"
         Me.Label102.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -542,9 +542,9 @@ Partial Public Class Form6
         '
         Me.Label101.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label101.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label101.Location = New System.Drawing.Point(176, 444)
+        Me.Label101.Location = New System.Drawing.Point(176, 442)
         Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(80, 8)
+        Me.Label101.Size = New System.Drawing.Size(80, 12)
         Me.Label101.TabIndex = 144
         Me.Label101.Text = "Label101"
         Me.Label101.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -553,9 +553,9 @@ Partial Public Class Form6
         '
         Me.Label100.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label100.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label100.Location = New System.Drawing.Point(456, 372)
+        Me.Label100.Location = New System.Drawing.Point(456, 370)
         Me.Label100.Name = "Label100"
-        Me.Label100.Size = New System.Drawing.Size(72, 8)
+        Me.Label100.Size = New System.Drawing.Size(72, 12)
         Me.Label100.TabIndex = 143
         Me.Label100.Text = "Label100"
         Me.Label100.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -564,9 +564,9 @@ Partial Public Class Form6
         '
         Me.Label99.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label99.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label99.Location = New System.Drawing.Point(456, 356)
+        Me.Label99.Location = New System.Drawing.Point(456, 354)
         Me.Label99.Name = "Label99"
-        Me.Label99.Size = New System.Drawing.Size(72, 8)
+        Me.Label99.Size = New System.Drawing.Size(72, 12)
         Me.Label99.TabIndex = 142
         Me.Label99.Text = "Label99"
         Me.Label99.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -575,9 +575,9 @@ Partial Public Class Form6
         '
         Me.Label98.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label98.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label98.Location = New System.Drawing.Point(456, 324)
+        Me.Label98.Location = New System.Drawing.Point(456, 322)
         Me.Label98.Name = "Label98"
-        Me.Label98.Size = New System.Drawing.Size(72, 8)
+        Me.Label98.Size = New System.Drawing.Size(72, 12)
         Me.Label98.TabIndex = 141
         Me.Label98.Text = "Label98"
         Me.Label98.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -586,9 +586,9 @@ Partial Public Class Form6
         '
         Me.Label97.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label97.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label97.Location = New System.Drawing.Point(456, 308)
+        Me.Label97.Location = New System.Drawing.Point(456, 306)
         Me.Label97.Name = "Label97"
-        Me.Label97.Size = New System.Drawing.Size(72, 8)
+        Me.Label97.Size = New System.Drawing.Size(72, 12)
         Me.Label97.TabIndex = 140
         Me.Label97.Text = "Label97"
         Me.Label97.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -597,9 +597,9 @@ Partial Public Class Form6
         '
         Me.Label96.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label96.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label96.Location = New System.Drawing.Point(176, 388)
+        Me.Label96.Location = New System.Drawing.Point(176, 386)
         Me.Label96.Name = "Label96"
-        Me.Label96.Size = New System.Drawing.Size(80, 8)
+        Me.Label96.Size = New System.Drawing.Size(80, 12)
         Me.Label96.TabIndex = 139
         Me.Label96.Text = "Label96"
         Me.Label96.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -608,9 +608,9 @@ Partial Public Class Form6
         '
         Me.Label95.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label95.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label95.Location = New System.Drawing.Point(176, 372)
+        Me.Label95.Location = New System.Drawing.Point(176, 370)
         Me.Label95.Name = "Label95"
-        Me.Label95.Size = New System.Drawing.Size(80, 8)
+        Me.Label95.Size = New System.Drawing.Size(80, 12)
         Me.Label95.TabIndex = 138
         Me.Label95.Text = "Label95"
         Me.Label95.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -619,9 +619,9 @@ Partial Public Class Form6
         '
         Me.Label94.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label94.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label94.Location = New System.Drawing.Point(176, 356)
+        Me.Label94.Location = New System.Drawing.Point(176, 354)
         Me.Label94.Name = "Label94"
-        Me.Label94.Size = New System.Drawing.Size(80, 8)
+        Me.Label94.Size = New System.Drawing.Size(80, 12)
         Me.Label94.TabIndex = 137
         Me.Label94.Text = "Label94"
         Me.Label94.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -630,9 +630,9 @@ Partial Public Class Form6
         '
         Me.Label93.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label93.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label93.Location = New System.Drawing.Point(176, 340)
+        Me.Label93.Location = New System.Drawing.Point(176, 338)
         Me.Label93.Name = "Label93"
-        Me.Label93.Size = New System.Drawing.Size(80, 8)
+        Me.Label93.Size = New System.Drawing.Size(80, 12)
         Me.Label93.TabIndex = 136
         Me.Label93.Text = "Label93"
         Me.Label93.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -641,9 +641,9 @@ Partial Public Class Form6
         '
         Me.Label92.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label92.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label92.Location = New System.Drawing.Point(176, 324)
+        Me.Label92.Location = New System.Drawing.Point(176, 322)
         Me.Label92.Name = "Label92"
-        Me.Label92.Size = New System.Drawing.Size(80, 8)
+        Me.Label92.Size = New System.Drawing.Size(80, 12)
         Me.Label92.TabIndex = 135
         Me.Label92.Text = "Label92"
         Me.Label92.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -652,9 +652,9 @@ Partial Public Class Form6
         '
         Me.Label91.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label91.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label91.Location = New System.Drawing.Point(176, 308)
+        Me.Label91.Location = New System.Drawing.Point(176, 306)
         Me.Label91.Name = "Label91"
-        Me.Label91.Size = New System.Drawing.Size(80, 8)
+        Me.Label91.Size = New System.Drawing.Size(80, 12)
         Me.Label91.TabIndex = 134
         Me.Label91.Text = "Label91"
         Me.Label91.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -663,9 +663,9 @@ Partial Public Class Form6
         '
         Me.Label35.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label35.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label35.Location = New System.Drawing.Point(176, 292)
+        Me.Label35.Location = New System.Drawing.Point(176, 290)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(80, 8)
+        Me.Label35.Size = New System.Drawing.Size(80, 12)
         Me.Label35.TabIndex = 133
         Me.Label35.Text = "Label35"
         Me.Label35.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
