@@ -90,6 +90,19 @@ Public Class CertificazioneTests
     End Sub
 
     <Fact>
+    Public Sub LeVisteELeRaccomandazioniStannoAccantoAlPannelloSenzaCoprirsi()
+        Dim f As Form1 = Certificato()
+        For Each v As Control In {f.Panel47, f.Panel48, f.GroupBox18}
+            Assert.True(f.Panel8.ClientRectangle.Contains(v.Bounds), v.Name)
+            For Each c As Control In f.Panel8.Controls
+                Assert.False(c IsNot v AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(v.Bounds), c.Name & " copre " & v.Name)
+            Next
+        Next
+        ' GroupBox21 is reached by scrolling Panel58, which must lie whole inside Panel57.
+        Assert.True(f.Panel57.ClientRectangle.Contains(f.Panel58.Bounds))
+    End Sub
+
+    <Fact>
     Public Sub LaDiagnosiSalvaLeRaccomandazioniScelte()
         Dim f As Form1 = Certificato()
         Assert.True(f.GroupBox18.Visible AndAlso f.GroupBox18.Enabled)

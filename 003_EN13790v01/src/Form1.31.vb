@@ -217,7 +217,7 @@ Partial Public Class Form1
         Button4.ForeColor = System.Drawing.SystemColors.ActiveBorder
         Button4.Image = CType(resources.GetObject("Button4.Image"), System.Drawing.Image)
         Button4.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Button4.Location = New System.Drawing.Point(568, 8)
+        Button4.Location = New System.Drawing.Point(312, 8)
         Button4.Name = "Button4"
         Button4.Size = New System.Drawing.Size(48, 32)
         Button4.TabIndex = 0
@@ -553,7 +553,7 @@ Partial Public Class Form1
         Panel36.Controls.Add(Label115)
         Panel36.Location = New System.Drawing.Point(384, 576)
         Panel36.Name = "Panel36"
-        Panel36.Size = New System.Drawing.Size(624, 48)
+        Panel36.Size = New System.Drawing.Size(368, 48)
         Panel36.TabIndex = 1
         Panel36.TabStop = True
         '
@@ -566,7 +566,7 @@ Partial Public Class Form1
         Label115.ForeColor = System.Drawing.SystemColors.HotTrack
         Label115.Location = New System.Drawing.Point(64, 8)
         Label115.Name = "Label115"
-        Label115.Size = New System.Drawing.Size(496, 32)
+        Label115.Size = New System.Drawing.Size(240, 32)
         Label115.TabIndex = 39
         Label115.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -582,7 +582,7 @@ Partial Public Class Form1
         Panel57.Controls.Add(Panel59)
         Panel57.Location = New System.Drawing.Point(0, 56)
         Panel57.Name = "Panel57"
-        Panel57.Size = New System.Drawing.Size(1008, 520)
+        Panel57.Size = New System.Drawing.Size(752, 520)
         Panel57.TabIndex = 10
         '
         'Panel58
@@ -599,7 +599,7 @@ Partial Public Class Form1
         Panel58.Controls.Add(GroupBox21)
         Panel58.Location = New System.Drawing.Point(8, 8)
         Panel58.Name = "Panel58"
-        Panel58.Size = New System.Drawing.Size(984, 496)
+        Panel58.Size = New System.Drawing.Size(728, 496)
         Panel58.TabIndex = 0
         '
         'GroupBox28

@@ -678,7 +678,7 @@ Partial Public Class Form1
         Me.Panel60.Controls.Add(Me.Label139)
         Me.Panel60.Location = New System.Drawing.Point(0, 0)
         Me.Panel60.Name = "Panel60"
-        Me.Panel60.Size = New System.Drawing.Size(1008, 48)
+        Me.Panel60.Size = New System.Drawing.Size(752, 48)
         Me.Panel60.TabIndex = 9
         '
         'Label139
@@ -689,7 +689,7 @@ Partial Public Class Form1
         Me.Label139.ForeColor = System.Drawing.SystemColors.ActiveBorder
         Me.Label139.Location = New System.Drawing.Point(288, 0)
         Me.Label139.Name = "Label139"
-        Me.Label139.Size = New System.Drawing.Size(712, 40)
+        Me.Label139.Size = New System.Drawing.Size(456, 40)
         Me.Label139.TabIndex = 52
         Me.Label139.Text = "Certificazione Energetica"
         Me.Label139.TextAlign = System.Drawing.ContentAlignment.BottomRight
