@@ -115,6 +115,14 @@ Public Class CertificazioneTests
     End Sub
 
     <Fact>
+    Public Sub IDatiDellAttestatoRestanoDopoUnSalvataggio()
+        Dim f As Form1 = Certificato()
+        Rispondi(Sub() f.Button52.PerformClick())
+        Dim dati = edificio_selezionato.Dati_certificazione
+        Assert.Equal({"E", CStr(CSng(f.TextBox36.Text))}, {dati.Zona_climatica, CStr(dati.EP_T)})
+    End Sub
+
+    <Fact>
     Public Sub EsportaCreaIlPdfDellAttestato()
         Dim f As Form1 = Certificato()
         ' The converter is started from the program's folder: under the test host that is the host's.

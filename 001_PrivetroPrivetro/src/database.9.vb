@@ -246,6 +246,7 @@ Partial Public Class Database
         If ed.Id > 0 Then
             Dim copia_dati_raffr As KWh_Raffrescamento
             Dim copia_dati_risc As KWh_Riscaldamento
+            Dim copia_dati_cert As Certificazione
             Try
 
                 Dim dati_ed As New ArrayList
@@ -293,17 +294,19 @@ Partial Public Class Database
             SalvaVerificheTrasmittanze(ed)
             SalvaAllegatoE(ed)
 
-            ' CaricaEdificio builds a new object, so the heating and cooling data are copied first
-            ' and put back afterwards. Without the copies, the reloaded building would hold
+            ' CaricaEdificio builds a new object, so the heating, cooling and certificate data are copied
+            ' first and put back afterwards. Without the copies, the reloaded building would hold
             ' whatever CaricaEdificio sets for them instead of the in-memory values.
             copia_dati_risc = ed.Dati_riscaldamento.Duplica
             copia_dati_raffr = ed.Dati_raffrescamento.Duplica
+            copia_dati_cert = ed.Dati_certificazione
 
             ' ed is ByRef, so the caller's variable now points at the reloaded object. Other
             ' references to the old object keep the old state.
             ed = CaricaEdificio(ed.Id)
             ed.Dati_riscaldamento = copia_dati_risc
             ed.Dati_raffrescamento = copia_dati_raffr
+            ed.Dati_certificazione = copia_dati_cert
             Return True
         Else
 
