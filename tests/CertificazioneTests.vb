@@ -67,9 +67,9 @@ Public Class CertificazioneTests
         Dim dati = edificio_selezionato.Dati_certificazione
         Assert.Equal({"E", "2404", "100", "330"}, {dati.Zona_climatica, CStr(dati.Gradi_giorno), CStr(dati.Superficie_utile_riscaldata), CStr(dati.Volume_lordo_riscaldato)})
         Assert.Equal({CSng(f.TextBox409.Text), CSng(f.TextBox414.Text), CSng(f.TextBox431.Text), CSng(f.TextBox35.Text)}, {dati.E_H, dati.EP_H, dati.EP_T, dati.CO2})
-        ' No class limits in the program: the class stays unset.
-        Assert.Equal("", f.TextBox416.Text)
-        Assert.Equal("", dati.Classe)
+        ' Residential in zone E: EP_H 83.5 kWh/m2 stays under the limit of C, the fourth class.
+        Assert.Equal({"14", "29", "58", "87", "116", "145", "175"}, {f.TextBox407.Text, f.TextBox406.Text, f.TextBox405.Text, f.TextBox43.Text, f.TextBox44.Text, f.TextBox53.Text, f.TextBox45.Text})
+        Assert.Equal({"83.5", "C", "C", "4"}, {f.TextBox414.Text, f.TextBox416.Text, dati.Classe, CStr(Classe)})
         Dim file As String = IO.Path.GetFullPath("casa.xml")
         Gestisci(Sub() f.Button4.PerformClick(),
                  Sub(d) Pagina(AddressOf CType(d, Form8).Button3.PerformClick,
@@ -119,7 +119,7 @@ Public Class CertificazioneTests
         Dim f As Form1 = Certificato()
         Rispondi(Sub() f.Button52.PerformClick())
         Dim dati = edificio_selezionato.Dati_certificazione
-        Assert.Equal({"E", CStr(CSng(f.TextBox36.Text))}, {dati.Zona_climatica, CStr(dati.EP_T)})
+        Assert.Equal({"E", CStr(CSng(f.TextBox36.Text)), "C"}, {dati.Zona_climatica, CStr(dati.EP_T), dati.Classe})
     End Sub
 
     <Fact>

@@ -172,10 +172,17 @@ Partial Public Class Form1
         Label114.Visible = False
     End Sub
 
+    ' The limits of EP_H of the classes A+, A, B, C, D, E and F (G from the last up) set by the
+    ' Lombardia rule, DGR VIII/8745 of 2008, for climate zone E, the zone of every comune the
+    ' program ships: kWh/m2 a year for residential uses, kWh/m3 a year for the others.
+    Private Limiti_classe_residenziale() As Double = {14, 29, 58, 87, 116, 145, 175}
+    Private Limiti_classe_altri_usi() As Double = {3, 6, 11, 27, 43, 54, 67}
+    Private Nomi_classe() As String = {"", "A+", "A", "B", "C", "D", "E", "F", "G"}
+
     ''' <summary>
     ''' The inverse of Button53_Click: shows Panel8 and unlocks what it uses, the view buttons and
-    ''' Panel78, GroupBox18 and the menu items (Attestato among them), then fills the certificate page
-    ''' and the building's Dati_certificazione.
+    ''' Panel78, GroupBox18 and the menu items (Attestato among them), then fills the certificate page,
+    ''' the energy class and the building's Dati_certificazione.
     ''' </summary>
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
@@ -208,8 +215,7 @@ Partial Public Class Form1
         flag_Certificato = True
 
         ' The certificate page: climate, shape and the indicators of the earlier screens (per m2 or
-        ' m3 as Superficie_Totale; Q_EP in kWh). The class limits of the scale are nowhere in the
-        ' program, so TextBox416 and Classe stay empty.
+        ' m3 as Superficie_Totale; Q_EP in kWh).
         TextBox75.Text = dc.zona_climatica
         TextBox74.Text = Superficie_disp_Volume_lordo
         TextBox409.Text = TextBox61.Text
@@ -235,6 +241,22 @@ Partial Public Class Form1
         TextBox77.Text = TextBox42.Text
         TextBox78.Text = TextBox35.Text
 
+        ' The class of EP_H is the first whose limit EP_H stays under (Classe: A+ = 1 ... G = 8). The
+        ' program holds the limits of zone E only: another zone gets neither limits nor class.
+        Dim limiti() As Double = Limiti_classe_altri_usi
+        If ComboBox11.SelectedIndex = 0 Or ComboBox11.SelectedIndex = 2 Or ComboBox11.SelectedIndex = 3 Or ComboBox11.SelectedIndex = 4 Then limiti = Limiti_classe_residenziale
+        Dim caselle() As TextBox = {TextBox407, TextBox406, TextBox405, TextBox43, TextBox44, TextBox53, TextBox45}
+        Classe = 0
+        If dc.zona_climatica = "E" Then Classe = 1
+        For i As Integer = 0 To caselle.Length - 1
+            caselle(i).Text = ""
+            If Classe > 0 Then
+                caselle(i).Text = limiti(i)
+                If CDbl(TextBox414.Text) >= limiti(i) Then Classe = i + 2
+            End If
+        Next
+        TextBox416.Text = Nomi_classe(Classe)
+
         With edificio_selezionato.Dati_certificazione
             .Zona_climatica = TextBox75.Text
             .Gradi_giorno = dc.gradi_giorno
@@ -252,6 +274,7 @@ Partial Public Class Form1
             .EP_T = TextBox431.Text
             .E_FER = TextBox54.Text
             .CO2 = TextBox412.Text
+            .Classe = TextBox416.Text
         End With
 
     End Sub
