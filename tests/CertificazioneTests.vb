@@ -68,9 +68,9 @@ Public Class CertificazioneTests
         Dim dati = edificio_selezionato.Dati_certificazione
         Assert.Equal({"E", "2404", "100", "330"}, {dati.Zona_climatica, CStr(dati.Gradi_giorno), CStr(dati.Superficie_utile_riscaldata), CStr(dati.Volume_lordo_riscaldato)})
         Assert.Equal({CSng(f.TextBox409.Text), CSng(f.TextBox414.Text), CSng(f.TextBox431.Text), CSng(f.TextBox35.Text)}, {dati.E_H, dati.EP_H, dati.EP_T, dati.CO2})
-        ' No class limits in the program: the class stays unset.
-        Assert.Equal("", f.TextBox416.Text)
-        Assert.Equal("", dati.Classe)
+        ' Residential in zone E: EP_H 83.5 kWh/m2 stays under the limit of C, the fourth class.
+        Assert.Equal({"14", "29", "58", "87", "116", "145", "175"}, {f.TextBox407.Text, f.TextBox406.Text, f.TextBox405.Text, f.TextBox43.Text, f.TextBox44.Text, f.TextBox53.Text, f.TextBox45.Text})
+        Assert.Equal({"83.5", "C", "C", "4"}, {f.TextBox414.Text, f.TextBox416.Text, dati.Classe, CStr(Classe)})
         Dim file As String = IO.Path.GetFullPath("casa.xml")
         Gestisci(Sub() f.Button4.PerformClick(),
                  Sub(d) Pagina(AddressOf CType(d, Form8).Button3.PerformClick,
@@ -91,6 +91,19 @@ Public Class CertificazioneTests
     End Sub
 
     <Fact>
+    Public Sub LeVisteELeRaccomandazioniStannoAccantoAlPannelloSenzaCoprirsi()
+        Dim f As Form1 = Certificato()
+        For Each v As Control In {f.Panel47, f.Panel48, f.GroupBox18}
+            Assert.True(f.Panel8.ClientRectangle.Contains(v.Bounds), v.Name)
+            For Each c As Control In f.Panel8.Controls
+                Assert.False(c IsNot v AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(v.Bounds), c.Name & " copre " & v.Name)
+            Next
+        Next
+        ' GroupBox21 is reached by scrolling Panel58, which must lie whole inside Panel57.
+        Assert.True(f.Panel57.ClientRectangle.Contains(f.Panel58.Bounds))
+    End Sub
+
+    <Fact>
     Public Sub LaDiagnosiSalvaLeRaccomandazioniScelte()
         Dim f As Form1 = Certificato()
         Assert.True(f.GroupBox18.Visible AndAlso f.GroupBox18.Enabled)
@@ -100,6 +113,14 @@ Public Class CertificazioneTests
         Assert.Equal({1, 0, 0, 1, 0}, {opzione_intervento1, opzione_intervento2, opzione_intervento3, opzione_intervento4, opzione_intervento5})
         Dim salvato = db.CaricaEdificio(edificio_selezionato.Id)
         Assert.Equal({1, 0, 0, 1}, {salvato.intervento1, salvato.intervento2, salvato.intervento3, salvato.intervento4})
+    End Sub
+
+    <Fact>
+    Public Sub IDatiDellAttestatoRestanoDopoUnSalvataggio()
+        Dim f As Form1 = Certificato()
+        Rispondi(Sub() f.Button52.PerformClick())
+        Dim dati = edificio_selezionato.Dati_certificazione
+        Assert.Equal({"E", CStr(CSng(f.TextBox36.Text)), "C"}, {dati.Zona_climatica, CStr(dati.EP_T), dati.Classe})
     End Sub
 
     <Fact>
