@@ -29,10 +29,11 @@ Public Class CertificazioneTests
     End Sub
 
     ''' <summary>
-    ''' The building calculated, then Energia Fornita (district heating, radiators, climatic control,
-    ''' own distribution; instantaneous gas water heater), Tipo di Approvvigionamento and Button8.
+    ''' The building calculated, then Energia Fornita (district heating, or an electric air-water heat
+    ''' pump of COP 3.5 at 7 degrees; radiators, climatic control, own distribution; instantaneous gas
+    ''' water heater), Tipo di Approvvigionamento and Button8.
     ''' </summary>
-    Private Shared Function Certificato(Optional ByVal f As Form1 = Nothing) As Form1
+    Private Shared Function Certificato(Optional ByVal f As Form1 = Nothing, Optional ByVal pompaDiCalore As Boolean = False) As Form1
         If f Is Nothing Then f = Avvia()
         CalcolaEdificioMilano(f)
         Rispondi(Sub() f.Button1.PerformClick())
@@ -40,7 +41,13 @@ Public Class CertificazioneTests
         f.ComboBox32.SelectedItem = "Climatica centralizzata"
         f.ComboBox45.SelectedItem = "Autonomo"
         f.ComboBox47.SelectedItem = "prima del 1976"
-        f.RadioButton26.Checked = True
+        f.RadioButton26.Checked = Not pompaDiCalore
+        If pompaDiCalore Then
+            f.RadioButton9.Checked = True
+            f.RadioButton53.Checked = True
+            f.TextBox29.Text = "3.5"
+            f.TextBox30.Text = "7"
+        End If
         Rispondi(Sub() f.Button35.PerformClick())
         f.ComboBox56.SelectedItem = "Generatore a gas di tipo istantaneo"
         f.ComboBox52.SelectedItem = "Tipo C senza pilota"
@@ -77,6 +84,16 @@ Public Class CertificazioneTests
                                Sub(s) ScegliFile(s, file),
                                Sub(m) m.DialogResult = DialogResult.OK))
         Assert.Contains("<EP_T>" & f.TextBox36.Text & "</EP_T>", IO.File.ReadAllText(file))
+    End Sub
+
+    <Fact>
+    Public Sub UnaPompaDiCaloreHaLEP_HELaClasseDellaSuaEnergiaElettrica()
+        Dim f As Form1 = Certificato(pompaDiCalore:=True)
+        Assert.Equal({"0", "103.2"}, {f.TextBox444.Text, f.TextBox443.Text})
+        Dim dati = edificio_selezionato.Dati_certificazione
+        ' Residential in zone E: 103.2 kWh/m2 passes the limit of C (87) and stays under that of D (116).
+        Assert.Equal({"103.2", "10320", "D", "5"}, {f.TextBox414.Text, f.TextBox410.Text, f.TextBox416.Text, CStr(Classe)})
+        Assert.Equal({"103.2", "D"}, {CStr(dati.EP_H), dati.Classe})
     End Sub
 
     <Fact>

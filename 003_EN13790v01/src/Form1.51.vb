@@ -221,10 +221,11 @@ Partial Public Class Form1
         TextBox409.Text = TextBox61.Text
         TextBox408.Text = TextBox70.Text
         TextBox430.Text = TextBox62.Text
-        TextBox414.Text = TextBox444.Text
+        ' EP_H is the heating energy: for a heat pump it is delivered as electricity, in TextBox443.
+        TextBox414.Text = Int((CDbl(TextBox444.Text) + CDbl(TextBox443.Text)) * 10) / 10
         TextBox413.Text = TextBox442.Text
         TextBox431.Text = TextBox36.Text
-        TextBox410.Text = Int(CDbl(TextBox444.Text) * Superficie_Totale)
+        TextBox410.Text = Int(CDbl(TextBox414.Text) * Superficie_Totale)
         TextBox51.Text = Int(CDbl(TextBox442.Text) * Superficie_Totale)
         TextBox411.Text = TextBox165.Text
         TextBox52.Text = TextBox164.Text
