@@ -41,12 +41,13 @@ Public Class CertificazioneTests
         f.ComboBox32.SelectedItem = "Climatica centralizzata"
         f.ComboBox45.SelectedItem = "Autonomo"
         f.ComboBox47.SelectedItem = "prima del 1976"
-        f.RadioButton26.Checked = Not pompaDiCalore
         If pompaDiCalore Then
             f.RadioButton9.Checked = True
             f.RadioButton53.Checked = True
             f.TextBox29.Text = "3.5"
             f.TextBox30.Text = "7"
+        Else
+            f.RadioButton26.Checked = True
         End If
         Rispondi(Sub() f.Button35.PerformClick())
         f.ComboBox56.SelectedItem = "Generatore a gas di tipo istantaneo"
