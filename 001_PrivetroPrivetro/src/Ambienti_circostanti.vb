@@ -39,8 +39,8 @@ Public Class Ambiente_circostante
     End Property
 End Class
 ''' <summary>
-''' Surrounding environments keyed by id in a SortedList. An auto id is Count + 1, free only while
-''' the keys are exactly 1 to Count. With keys 2 and 3 it is 3, and Add throws ArgumentException.
+''' Surrounding environments keyed by id in a SortedList. An auto id is Count + 1, or one past the
+''' highest key when that key is not below Count + 1.
 ''' </summary>
 Public Class Ambienti_circostanti
     Private _items As SortedList
@@ -63,6 +63,9 @@ Public Class Ambienti_circostanti
     Public Sub Aggiungi(ByVal ac As Ambiente_circostante)
         If ac.Id = 0 Then
             Dim id As Integer = _items.Count + 1
+            If _items.Count > 0 AndAlso CInt(_items.GetKey(_items.Count - 1)) >= id Then
+                id = CInt(_items.GetKey(_items.Count - 1)) + 1
+            End If
             _items.Add(id, ac)
             _items(id).id = id
         Else
