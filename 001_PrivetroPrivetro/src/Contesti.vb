@@ -19,8 +19,11 @@ Public Class Contesti
     ' come argomento
     Sub Aggiungi(ByVal cn As Contesto)
         Dim chiave As Integer
-        ' The new key is Count+1, and the next line replaces the caller's id in cn with it.
+        ' The new key is Count+1 (or the first free key above it), and the last line replaces the caller's id in cn with it.
         chiave = _items.Count + 1
+        Do While _items.ContainsKey(chiave)
+            chiave += 1
+        Loop
         _items.Add(chiave, cn)
         _items(chiave).id = chiave
     End Sub
