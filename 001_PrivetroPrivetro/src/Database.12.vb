@@ -50,6 +50,7 @@ Partial Public Class Database
                 End If
 
             Catch ex As Exception
+                Me.ExecuteQueryNoData("rollback")
                 RaiseEvent OnError("SalvaInvolucriOpachi:" & ex.Message)
                 Return False
             End Try
@@ -108,6 +109,7 @@ Partial Public Class Database
                 End If
 
             Catch ex As Exception
+                Me.ExecuteQueryNoData("rollback")
                 RaiseEvent OnError("SalvaInvolucriTrasparenti:" & ex.Message)
                 Return False
             End Try
@@ -138,6 +140,7 @@ Partial Public Class Database
                 End If
 
             Catch ex As Exception
+                Me.ExecuteQueryNoData("rollback")
                 RaiseEvent OnError("SalvaAmbientiRiscaldati:" & ex.Message)
                 Return False
             End Try
