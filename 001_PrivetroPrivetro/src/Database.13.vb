@@ -30,6 +30,7 @@ Partial Public Class Database
                 Return False
             End If
         Catch ex As Exception
+            ExecuteQueryNoData("rollback")
             RaiseEvent OnError("SalvaDatiSerraSolare:" & ex.Message)
             Return False
         End Try
