@@ -139,8 +139,8 @@ Partial Public Class Database
                     DBdati = ExecuteQuery("SELECT involucro_opaco.*, ambienti_circostanti.descrizione, ambienti_circostanti.ft, tipologie.descrizione, tipologie.trasmittanza, tipo_componenti.descrizione, descrizione_pareti.descrizione, descrizione_pareti.fpt FROM (((involucro_opaco LEFT JOIN tipologie ON involucro_opaco.id_tipologia = tipologie.id) LEFT JOIN ambienti_circostanti ON involucro_opaco.id_ambiente_circostante = ambienti_circostanti.id) LEFT JOIN tipo_componenti ON involucro_opaco.id_tipo_componente = tipo_componenti.id) LEFT JOIN descrizione_pareti ON involucro_opaco.id_descrizione_parete = descrizione_pareti.id where involucro_opaco.id_edificio = " & id_edificio.ToString & " order by involucro_opaco.id")
                     For ii = 0 To DBdati.Count - 1
                         ' Each opaque element is loaded inside its own Try. A row that fails to
-                        ' convert is dropped without any error and the loop moves on, so the list
-                        ' can silently hold fewer elements than the table.
+                        ' convert is dropped, OnError is raised and the loop moves on, so the list
+                        ' can hold fewer elements than the table.
                         Try
                             ' The second constructor argument is column 6 of involucro_opaco. The
                             ' same position is not assigned again below.
@@ -200,6 +200,7 @@ Partial Public Class Database
                             Io.Codice = DBdati.Item(ii)(28)
                             edif.Involucri_opachi.Aggiungi(Io)
                         Catch d As Exception
+                            RaiseEvent OnError("CaricaEdificio:" & d.Message)
                         End Try
                     Next
 
@@ -313,7 +314,7 @@ Partial Public Class Database
 
                         '''''''''tipo_componenti
                         Iot.TipoComponente.Id = DBdati.Item(ii)(4)
-                        Iot.TipoComponente.Descrizione = DBdati.Item(ii)(63)
+                        Iot.TipoComponente.Descrizione = DBdati.Item(ii)(65)
 
                         '''''''''fattori_solari
                         Iot.FattoreSolare.Id = DBdati.Item(ii)(5)
