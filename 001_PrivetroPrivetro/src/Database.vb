@@ -209,9 +209,10 @@ Partial Public Class Database
             xmlex = ex
             smsg = xmlex.Message
             ris = False
+        Finally
+            If fs IsNot Nothing Then fs.Close()
         End Try
         msg = smsg
-        fs.Close()
         Return ris
     End Function
 
@@ -322,8 +323,8 @@ Partial Public Class Database
 
             ' Jet cannot compact a file that is still open, so the connection is closed first.
             _dbconn.Disconnect()
-            motore.CompactDatabase("Data Source=" & path & "\privetro.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>", "Data Source=privetro_compattato.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>")
-            Kill("privetro.mdb")
+            motore.CompactDatabase("Data Source=" & path & "\privetro.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>", "Data Source=" & path & "\privetro_compattato.mdb;Jet OLEDB:Database Password=<DB_PASSWORD>")
+            Kill(path & "\privetro.mdb")
             Rename(IO.Path.Combine(path, "privetro_compattato.mdb"), IO.Path.Combine(path, "privetro.mdb"))
             motore = Nothing
             Return _dbconn.Connect
