@@ -41,9 +41,8 @@ Public Class Descrizione_parete
     End Property
 End Class
 ''' <summary>
-''' Wall descriptions keyed by id in a SortedList. An auto id is Count + 1, which is free only while
-''' the keys are exactly 1 to Count. With keys 1 and 3, the next auto id is 3 and Add throws
-''' ArgumentException.
+''' Wall descriptions keyed by id in a SortedList. An auto id is Count + 1, or the first id above it
+''' that is not already a key.
 ''' </summary>
 Public Class Descrizioni_pareti
     Private _items As SortedList
@@ -66,6 +65,9 @@ Public Class Descrizioni_pareti
     Public Sub Aggiungi(ByVal dp As Descrizione_parete)
         If dp.Id = 0 Then
             Dim id As Integer = _items.Count + 1
+            Do While _items.ContainsKey(id)
+                id += 1
+            Loop
             _items.Add(id, dp)
             _items(id).id = id
         Else
