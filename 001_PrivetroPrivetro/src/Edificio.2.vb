@@ -54,7 +54,7 @@ Partial Public Class Edificio
             ' only under a culture whose decimal separator is the comma.
             _destinazione_uso.Affollamento_ns = Replace(CStr(data(cont + 3)(0)), ".", ",")
             _destinazione_uso.Apporti_interni = Replace(CStr(data(cont + 4)(0)), ".", ",")
-            _destinazione_uso.Codice = Replace(CStr(data(cont + 5)(0)), ".", ",")
+            _destinazione_uso.Codice = data(cont + 5)(0)
             _destinazione_uso.Descrizione = Replace(CStr(data(cont + 6)(0)), ".", ",")
             _destinazione_uso.Occupazione_foc = Replace(CStr(data(cont + 7)(0)), ".", ",")
             _destinazione_uso.Portata_aria_vop = Replace(CStr(data(cont + 8)(0)), ".", ",")
