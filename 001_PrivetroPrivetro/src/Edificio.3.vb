@@ -37,6 +37,7 @@ Partial Public Class Edificio
                     oldtype = True
                 End If
             Else
+                fl.Close()
                 Return False
             End If
             fl.Close()
