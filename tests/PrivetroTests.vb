@@ -117,9 +117,12 @@ Public Class PrivetroTests
         Directory.CreateDirectory(cartella)
         Dim copia As New Edificio(2, "Import")
         Assert.False(copia.ImportaXML(Path.Combine(cartella, "a.xml")))
-        Dim originale As String = XML(Casa(1), "a.xml")
+        Dim ed As Edificio = Casa(1)
+        ed.Descrizione = "Casa Rossi & Bianchi <2>"
+        Dim originale As String = XML(ed, "a.xml")
         Assert.True(copia.ImportaXML(Path.Combine(cartella, "a.xml")))
         Assert.Equal(originale, XML(copia, "b.xml"))
+        Assert.Equal("Casa Rossi & Bianchi <2>", copia.Descrizione)
         Assert.Equal("Mario Rossi & figli, città", copia.DatiAmministrativi.Intestatario)
         Assert.Equal(12.25F, copia.Involucri_trasparenti.TrovaIndice(0).Psolare_Tr_gen_I)
         Dim schema As New XmlReaderSettings With {.ValidationType = ValidationType.Schema}

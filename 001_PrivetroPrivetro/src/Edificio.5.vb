@@ -41,7 +41,7 @@ Partial Public Class Edificio
             strWriterList.Add("    <versione>" & version & "</versione>")
         End If
         strWriterList.Add("    <edificio>")
-        strWriterList.Add("        <Nome_edificio>" & _descrizione & "</Nome_edificio>")
+        strWriterList.Add("        <Nome_edificio>" & String2XML(_descrizione, True) & "</Nome_edificio>")
 
         strWriterList.Add("        <regione>" & _regione & "</regione>")
         strWriterList.Add("        <provincia>" & _provincia & "</provincia>")
@@ -167,7 +167,7 @@ Partial Public Class Edificio
             strWriterList.Add("        <involucro>")
             strWriterList.Add("            <Assorbimento>" & Replace(pareteopaca.Assorbimento, ",", ".") & "</Assorbimento>")
             strWriterList.Add("            <Codice>" & pareteopaca.Codice & "</Codice>")
-            strWriterList.Add("            <Descrizione>" & pareteopaca.Descrizione & "</Descrizione>")
+            strWriterList.Add("            <Descrizione>" & String2XML(pareteopaca.Descrizione, True) & "</Descrizione>")
             strWriterList.Add("            <Esposizione>" & pareteopaca.Esposizione & "</Esposizione>")
             strWriterList.Add("            <Fer>" & Replace(pareteopaca.Fer, ",", ".") & "</Fer>")
             strWriterList.Add("            <Fo>" & Replace(pareteopaca.Fo, ",", ".") & "</Fo>")
@@ -240,7 +240,7 @@ Partial Public Class Edificio
 
 
             strWriterList.Add("        <involucro>")
-            strWriterList.Add("            <Descrizione>" & trasparente.Descrizione & "</Descrizione>")
+            strWriterList.Add("            <Descrizione>" & String2XML(trasparente.Descrizione, True) & "</Descrizione>")
 
             strWriterList.Add("            <Distanza_orizzontale>" & Replace(trasparente.Dist_orizz, ",", ".") & "</Distanza_orizzontale>")
             strWriterList.Add("            <Distanza_verticale>" & Replace(trasparente.Dist_vert, ",", ".") & "</Distanza_verticale>")
