@@ -29,17 +29,20 @@ Partial Public Class Edificio
         ff = FreeFile()
         ' Output mode replaces any existing file.
         FileOpen(ff, nomefile, OpenMode.Output)
-        Elenco = CreaDatiXML(withcrc, version)
-        For i = 0 To Elenco.Count - 1
-            Print(ff, Elenco(i) & vbCrLf)
-        Next
-        FileClose(ff)
+        Try
+            Elenco = CreaDatiXML(withcrc, version)
+            For i = 0 To Elenco.Count - 1
+                Print(ff, Elenco(i) & vbCrLf)
+            Next
+        Finally
+            FileClose(ff)
+        End Try
         ' Errors are not caught here, so False is never returned.
         Return True
     End Function
     Public Function Esporta(ByVal nomefile As String, Optional ByVal version As String = "") As Boolean
         Dim Elenco As ArrayList
-        Dim objFile As FileZenrotia.File
+        Dim objFile As FileZenrotia.File = Nothing
         Dim i As Integer
         Try
             ' No checksum lines are requested because the library writes its own CRC.
@@ -55,6 +58,7 @@ Partial Public Class Edificio
             objFile.Close()
             Return True
         Catch ex As Exception
+            If objFile IsNot Nothing Then objFile.Close()
             Return False
         End Try
 
