@@ -12,8 +12,9 @@ Partial Public Class Edificio
     ''' closed.
     ''' </summary>
     Public Function EsportaOld(ByVal nomefile As String) As Boolean
+        Dim f As FileZenrotia.File = Nothing
         Try
-            Dim f As New FileZenrotia.File
+            f = New FileZenrotia.File
             f.OpenWrite(nomefile)
 
             f.Write(_id.ToString + vbCrLf)
@@ -400,6 +401,7 @@ Partial Public Class Edificio
             ' _datiamministrativi or an element's AmbienteCircostante being Nothing. The exception
             ' is discarded, so the caller gets no cause. Lines already written are not removed
             ' here.
+            If f IsNot Nothing Then f.Close()
             Return False
         End Try
     End Function
