@@ -25,16 +25,16 @@ Public Class Edifici
         Dim cn As New Edificio(id, "")
         ' SortedList.Add throws ArgumentException if id is already a key.
         _items.Add(id, cn)
-        ' nextid follows the last explicit id, not the highest one. Adding ids 5 and then 2 leaves
-        ' nextid at 3.
-        nextid = id + 1
+        ' nextid stays past the highest explicit id. Adding ids 5 and then 2 leaves
+        ' nextid at 6.
+        nextid = Math.Max(nextid, id + 1)
         Return cn
     End Function
     Public Function Aggiungi(ByVal id As Integer, ByVal desc As String) As Edificio
         Dim cn As New Edificio(id, desc)
         _items.Add(id, cn)
-        ' Same rule as the id-only overload: the counter follows the last explicit id.
-        nextid = id + 1
+        ' Same rule as the id-only overload: the counter stays past the highest explicit id.
+        nextid = Math.Max(nextid, id + 1)
         Return cn
     End Function
     Public Function Aggiungi(ByVal desc As String) As Edificio
@@ -183,9 +183,10 @@ Public Class DestinazioniUso
     End Function
 
     Public Sub Aggiungi(ByVal cn As Contesto)
-        ' Keys come from Count + 1 as in CapacitaTermiche, so after a removal the new key can
-        ' repeat an existing one and Add throws ArgumentException.
-        Dim id As Integer = _items.Count + 1
+        ' Keys come from the highest existing key + 1 as in CapacitaTermiche, so a removal does
+        ' not make the new key repeat an existing one.
+        Dim id As Integer = 1
+        If _items.Count > 0 Then id = CInt(_items.GetKey(_items.Count - 1)) + 1
         _items.Add(id, cn)
         ' This is late-bound through Object, so it needs Option Strict Off, and the stored object
         ' must expose an id member at run time.
@@ -282,10 +283,10 @@ Public Class CapacitaTermiche
     End Function
 
     Public Sub Aggiungi(ByVal ct As CapacitaTermica)
-        ' The key is Count + 1, which is unique only while the keys are exactly 1 to Count. With
-        ' keys 1, 2 and 3 and the first one removed, Count + 1 is 3, which already exists, so
-        ' SortedList.Add throws ArgumentException.
-        Dim id As Integer = _items.Count + 1
+        ' The key is the highest existing key + 1, or 1 when the list is empty. With
+        ' keys 1, 2 and 3 and the first one removed, the new key is 4, which does not exist yet.
+        Dim id As Integer = 1
+        If _items.Count > 0 Then id = CInt(_items.GetKey(_items.Count - 1)) + 1
         _items.Add(id, ct)
         ' Item returns Object, so this assignment is late-bound and needs Option Strict Off. It
         ' overwrites the Id of the added item with its new key, and any Id it came with is lost.
@@ -588,14 +589,14 @@ Public Class Ambienti_riscaldati
         Dim cst As New Ambiente_riscaldato(id)
         ' SortedList.Add throws ArgumentException if id is already a key.
         _items.Add(id, cst)
-        nextid = id + 1
+        nextid = Math.Max(nextid, id + 1)
         Return cst
     End Function
     Public Sub Aggiungi(ByVal ar As Ambiente_riscaldato)
         Dim id As Integer
         ' An Id of 0 means the item has no id yet, so it gets the next counter value, which is
         ' written back into the item. Any other Id is kept as the key, and the counter moves to
-        ' just after it.
+        ' just after it if it is not already past it.
         If ar.Id = 0 Then
             id = nextid
             nextid = nextid + 1
@@ -603,9 +604,9 @@ Public Class Ambienti_riscaldati
             _items.Item(id).id = id
         Else
             _items.Add(ar.Id, ar)
-            ' The counter follows the last explicit Id, not the highest. Adding Ids 7 and then 3
-            ' leaves nextid at 4.
-            nextid = ar.Id + 1
+            ' The counter stays past the highest explicit Id. Adding Ids 7 and then 3
+            ' leaves nextid at 8.
+            nextid = Math.Max(nextid, ar.Id + 1)
         End If
     End Sub
     Public Function Trova(ByVal id As Integer) As Ambiente_riscaldato
