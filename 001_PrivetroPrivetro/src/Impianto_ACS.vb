@@ -297,8 +297,8 @@ End Class
 Public Class Impianti_acs
     Private _items As SortedList
     ''' <summary>
-    ''' Id given to the next system added with id 0. It starts at 1 and is reset to one past the
-    ''' last id added.
+    ''' Id given to the next system added with id 0. It starts at 1 and is moved past the ids
+    ''' that are added.
     ''' </summary>
     Private nextid As Integer
 
@@ -320,8 +320,8 @@ Public Class Impianti_acs
     Public Function Aggiungi(ByVal id As Integer) As Impianto_acs
         Dim a As New Impianto_acs(id)
         _items.Add(id, a)
-        ' After adding id 5 the counter is 6, so the next auto-numbered system receives 6.
-        nextid = id + 1
+        ' After adding id 5 as the highest id the counter is 6, so the next auto-numbered system receives 6.
+        nextid = Math.Max(nextid, id + 1)
         Return a
     End Function
     ''' <summary>
@@ -335,8 +335,8 @@ Public Class Impianti_acs
             _items.Add(id, ar)
             _items(id).id = id
         Else
-            _items.Add(ar.id, ar)
-            nextid = ar.id + 1
+            _items.Add(CInt(ar.id), ar)
+            nextid = Math.Max(nextid, CInt(ar.id + 1))
         End If
     End Sub
     ''' <summary>
