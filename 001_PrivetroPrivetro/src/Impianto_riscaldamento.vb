@@ -694,8 +694,8 @@ Public Class Impianti_riscaldamento
 	Private _items As SortedList
 	''' <summary>
 	''' This is the id given to an item added with id 0. It starts at 1, so automatic assignment
-	''' never uses 0 as a key. Each add sets it to one past the id just added, not one past the
-	''' largest key in the list.
+	''' never uses 0 as a key. Each add raises it to one past the id just added when that is
+	''' larger, so it stays above every id added so far.
 	''' </summary>
 	Private nextid As Integer
 
@@ -714,7 +714,7 @@ Public Class Impianti_riscaldamento
 		' Keys are always boxed Integers. A Long key would make SortedList's comparisons throw,
 		' because an Int32 cannot be compared to an Int64.
 		_items.Add(id, iv)
-		nextid = id + 1
+		nextid = Math.Max(nextid, id + 1)
 		Return iv
 	End Function
 
@@ -735,7 +735,7 @@ Public Class Impianti_riscaldamento
 			' CInt keeps the key an Integer so it compares with the other keys. An id beyond
 			' Integer range throws OverflowException here.
 			_items.Add(CInt(ar.id), ar)
-			nextid = CInt(ar.id + 1)
+			nextid = Math.Max(nextid, CInt(ar.id + 1))
 		End If
 	End Sub
 
