@@ -308,12 +308,12 @@ Public Class Involucri_opachi
 
     ''' <summary>
     ''' Adding an id that is already stored throws ArgumentException. The counter then becomes id +
-    ''' 1, so after id 12 the next auto id is 13.
+    ''' 1 when that is higher, so after id 12 the next auto id is at least 13.
     ''' </summary>
     Public Function Aggiungi(ByVal id As Integer, ByVal descrizione As String) As Involucro_opaco
         Dim io As New Involucro_opaco(id, descrizione)
         _items.Add(id, io)
-        nextid = id + 1
+        nextid = Math.Max(nextid, id + 1)
         Return io
     End Function
     ''' <summary>
@@ -328,7 +328,7 @@ Public Class Involucri_opachi
             _items(id).id = id
         Else
             _items.Add(io.Id, io)
-            nextid = io.Id + 1
+            nextid = Math.Max(nextid, io.Id + 1)
         End If
     End Sub
     ''' <summary>
