@@ -573,7 +573,7 @@ End Class
 Public Class Involucri_trasparenti
     Private _items As SortedList
     ''' <summary>
-    ''' Id given to the next element added with id 0. It starts at 1 and becomes one past the last
+    ''' Id given to the next element added with id 0. It starts at 1 and becomes one past the highest
     ''' id added.
     ''' </summary>
     Private nextid As Integer
@@ -596,8 +596,8 @@ Public Class Involucri_trasparenti
     Public Function Aggiungi(ByVal id As Integer, ByVal descrizione As String) As Involucro_trasparente
         Dim it As New Involucro_trasparente(id, descrizione)
         _items.Add(id, it)
-        ' After adding id 8 the counter is 9, so the next auto-numbered element receives 9.
-        nextid = id + 1
+        ' After adding id 8 as the highest id the counter is 9, so the next auto-numbered element receives 9.
+        nextid = Math.Max(nextid, id + 1)
         Return it
     End Function
     ''' <summary>
@@ -614,7 +614,7 @@ Public Class Involucri_trasparenti
             _items(id).id = id
         Else
             _items.Add(iv.Id, iv)
-            nextid = iv.Id + 1
+            nextid = Math.Max(nextid, iv.Id + 1)
         End If
     End Sub
 
