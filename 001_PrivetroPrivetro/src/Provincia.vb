@@ -46,8 +46,7 @@ Public Class Province
 
     Public Sub Aggiungi(ByVal pr As Provincia)
         Dim idx As Integer = _items.Count + 1
-        _items.Add(idx, pr)
-        _items(idx).id = idx
+        _items.Add(idx, New Provincia(idx, pr.Nome))
     End Sub
 
     Public Function Trova(ByVal id As Integer) As Provincia
