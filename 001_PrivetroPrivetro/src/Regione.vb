@@ -49,8 +49,7 @@ Public Class Regioni
         ' The key is Count + 1. If an id added explicitly already uses that key, Add throws
         ' ArgumentException.
         Dim idx As Integer = _items.Count + 1
-        _items.Add(idx, rg)
-        _items(idx).id = idx
+        _items.Add(idx, New Regione(idx, rg.Nome))
     End Sub
 
     Public Function Trova(ByVal id As Integer) As Regione
