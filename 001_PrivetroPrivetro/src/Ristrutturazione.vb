@@ -43,9 +43,12 @@ Public Class Ristrutturazioni
         End Get
     End Property
     Public Sub Aggiungi(ByVal rst As Ristrutturazione)
-        ' Uses the same Count + 1 numbering as the other lists. A collision with an id added
-        ' explicitly throws ArgumentException.
+        ' Uses the same Count + 1 numbering as the other lists, moving on to the next free id
+        ' when that one is already in use.
         Dim idx As Integer = _items.Count + 1
+        While _items.ContainsKey(idx)
+            idx += 1
+        End While
         _items.Add(idx, rst)
         _items(idx).id = idx
     End Sub
