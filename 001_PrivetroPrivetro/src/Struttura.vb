@@ -42,11 +42,14 @@ Public Class Strutture
 	End Function
 
 	''' <summary>
-	''' Numbers the entry Count + 1 and rewrites its Id to match. If an id added through the other
-	''' overload already holds that key, ArgumentException is thrown.
+	''' Numbers the entry Count + 1 and rewrites its Id to match. If that key is already
+	''' in use, the next free key above it is taken instead.
 	''' </summary>
 	Public Function Aggiungi(ByVal str As Struttura)
 		Dim idx As Integer = _items.Count + 1
+		Do While _items.ContainsKey(idx)
+			idx += 1
+		Loop
 		_items.Add(idx, str)
 		_items(idx).id = idx
 	End Function
