@@ -122,12 +122,12 @@ Public Class Aggetti
     End Function
 
     ''' <summary>
-    ''' The id is taken as Count + 1 and overwrites the object's own Id. This only gives a new key
-    ''' while the keys are exactly 1..Count. For example, with ids 1, 2 and 3, removing one leaves
-    ''' Count 2, the next id is 3, and Add throws ArgumentException.
+    ''' The id is taken as the largest existing key + 1 (1 when the list is empty) and overwrites
+    ''' the object's own Id.
     ''' </summary>
     Public Sub Aggiungi(ByVal cn As Aggetto)
-        Dim Id As Integer = _items.Count + 1
+        Dim Id As Integer = 1
+        If _items.Count > 0 Then Id = CInt(_items.GetKey(_items.Count - 1)) + 1
         _items.Add(Id, cn)
         _items(Id).id = Id
     End Sub
