@@ -64,11 +64,13 @@ Public Class Telai
         Return tl
     End Function
     ''' <summary>
-    ''' The id is Count + 1 and replaces the frame's own Id. Once keys have gaps or exceed Count,
-    ''' this can hit an existing key and throw ArgumentException.
+    ''' The id is the first unused key from Count + 1 upward and replaces the frame's own Id.
     ''' </summary>
     Public Sub Aggiungi(ByVal tl As Telaio)
         Dim Id As Integer = _items.Count + 1
+        Do While _items.ContainsKey(Id)
+            Id += 1
+        Loop
         _items.Add(Id, tl)
         _items(Id).id = Id
     End Sub
