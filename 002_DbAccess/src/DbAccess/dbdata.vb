@@ -65,6 +65,11 @@ Namespace DbAccess
                 End If
             End Set
         End Property
+        Private Function CurrentRecordset() As ADODB.Recordset
+            If DataReaderPostGreSql Is Nothing Then Return DataReaderAccess
+            Return DataReaderPostGreSql
+        End Function
+
         ''' <summary>
         ''' Call this once before each row, as in "While Not EndOfData()". For MySQL it reads the
         ''' next row. For the recordset, the first call stays on the current record and later calls
@@ -75,9 +80,9 @@ Namespace DbAccess
                 If FirstRead Then
                     FirstRead = False
                 Else
-                    DataReaderPostGreSql.MoveNext()
+                    CurrentRecordset().MoveNext()
                 End If
-                Return DataReaderPostGreSql.EOF
+                Return CurrentRecordset().EOF
             Else
                 If Not DataReaderMysql.Read Then
                     Return True
@@ -89,9 +94,9 @@ Namespace DbAccess
 
         Function ReadData(ByVal i As Integer)
              Try
-                ' With no MySQL reader, only the PostGreSql recordset is read.
+                ' With no MySQL reader, the assigned recordset is read.
                 If DataReaderMysql Is Nothing Then
-                    Return DataReaderPostGreSql.Fields(i).Value
+                    Return CurrentRecordset().Fields(i).Value
                 Else
                     Dim res
                     Try
@@ -117,7 +122,7 @@ Namespace DbAccess
         Function ReadData(ByVal name As String)
               Try
                 If DataReaderMysql Is Nothing Then
-                    Return DataReaderPostGreSql.Fields(name).Value
+                    Return CurrentRecordset().Fields(name).Value
                 Else
                     Dim res
                     Try
@@ -138,7 +143,7 @@ Namespace DbAccess
         Function GetFieldName(ByVal i As Integer) As String
             Try
                 If DataReaderMysql Is Nothing Then
-                    Return DataReaderPostGreSql.Fields(i).Name
+                    Return CurrentRecordset().Fields(i).Name
                 Else
                     Return DataReaderMysql.GetName(i)
                 End If
