@@ -289,11 +289,13 @@ Public Class Keys
 		Return size
 	End Function
 	''' <summary>
-	''' Entries are numbered size+1, so without deletes the ids run 1..n in insertion order, which
-	''' is how TableStructure.GetSql walks them.
+	''' Entries are numbered one past the highest id, so without deletes the ids run 1..n in
+	''' insertion order, which is how TableStructure.GetSql walks them.
 	''' </summary>
 	Sub Add(ByVal k As Key)
-		items.Add(size + 1, k)
+		Dim nextId As Integer = 1
+		If items.Count > 0 Then nextId = CInt(items.GetKey(items.Count - 1)) + 1
+		items.Add(nextId, k)
 		size = items.Count
 
 	End Sub
@@ -320,7 +322,7 @@ Public Class TableStructure
 	End Property
 	ReadOnly Property _items_ordered() As Object
 		Get
-			Return items.Values
+			Return items_ordered.Values
 		End Get
 	End Property
 	ReadOnly Property _fieldstring() As Object
@@ -395,9 +397,7 @@ Public Class TableStructure
 			' (idx_a,c2) give "index idx_a(c1,c2)".
 			For i = 1 To keys.GetSize
 				Dim k As Key = keys.GetItem(i)
-				If k._name = "PRIMARY" Then
-					s = s & "primary key(" & k._column & ")," & vbCrLf
-				ElseIf prev_index = k._name Then
+				If prev_index = k._name Then
 					sindex = sindex & "," & k._column
 				Else
 					If sindex <> "" Then
@@ -405,7 +405,9 @@ Public Class TableStructure
 						sindex = ""
 					End If
 					' A true non_unique value gives a plain index, otherwise a unique key.
-					If k._non_unique Then
+					If k._name = "PRIMARY" Then
+						sindex = "primary key(" & k._column
+					ElseIf k._non_unique Then
 						sindex = "index " & k._name & "(" & k._column
 					Else
 						sindex = "unique key " & k._name & "(" & k._column
@@ -431,10 +433,10 @@ Public Class TableStructure
     Sub Save(ByVal filename As String)
         Dim dir As String = System.IO.Path.GetDirectoryName(filename)
         Dim myFile As String = System.IO.Path.GetFileName(filename)
-        If Not Directory.Exists(dir) Then
+        If dir <> "" AndAlso Not Directory.Exists(dir) Then
             Directory.CreateDirectory(dir)
         End If
-        Dim outFile As Stream = File.OpenWrite(filename)
+        Dim outFile As Stream = File.Create(filename)
         Dim serialize As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         ' Only the field Hashtable is written; the table name and keys are not.
         serialize.Serialize(outFile, items)
