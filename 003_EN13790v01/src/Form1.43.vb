@@ -394,7 +394,7 @@ Partial Public Class Form1
 		ElseIf RadioButton9.Checked = True Then
 			
 			
-			COP1 = COP2 = COP3 = COP4 = COP5 = COP6 = COP7 = COP8 = COP9 = COP10 = COP11 = COP12 = 0
+			COP1 = 0 : COP2 = 0 : COP3 = 0 : COP4 = 0 : COP5 = 0 : COP6 = 0 : COP7 = 0 : COP8 = 0 : COP9 = 0 : COP10 = 0 : COP11 = 0 : COP12 = 0
 			
 			
 			If RadioButton53.Checked = True Then
