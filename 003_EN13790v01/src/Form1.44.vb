@@ -16,8 +16,12 @@ Partial Public Class Form1
         ' shown.
         Dim f2 As New Form2
         Try
-            ' Hours are capped at 24, one day. An empty or non-numeric TextBox181 makes CDbl throw
-            ' here, before any other check, and ends in the generic message.
+            ' Hours are capped at 24, one day. A blank TextBox181 is written back as 0. A
+            ' non-numeric one makes CDbl throw here, before any other check, and ends in the
+            ' generic message.
+            If TextBox181.Text = "" Then
+                TextBox181.Text = 0
+            End If
             If CDbl(TextBox181.Text) > 24 Then
                 TextBox181.Text = 24
             End If
