@@ -129,14 +129,18 @@ End Sub
 
 ''' <summary>
 ''' Looks up the control efficiency from a table keyed by installation height, controller type,
-''' control scheme and emitter option. TextBox6 must hold a number: its text is converted for the
-''' comparisons and there is no Try here. Every leaf assigns a Double to Text, so the factor is
+''' control scheme and emitter option. If TextBox6 does not hold a number the factor is blanked;
+''' otherwise its text is converted for the comparisons. Every leaf assigns a Double to Text, so the factor is
 ''' written with the current culture's decimal separator, e.g. "0,84" under an Italian culture.
 ''' </summary>
 Private Sub ComboBox24_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox24.SelectedIndexChanged 'Compilare TextBox14 in base al tipo di regolatore e impianto
     ' Up to 4 m, the emitter options fall into three tiers. RadioButton13, 55, 12, 35 and 56 share
     ' the highest value, RadioButton57 is one step lower, and RadioButton58 and 59 are the lowest.
     ' Example: on-off controller, "Singolo ambiente" scheme, RadioButton57 gives 0.92.
+    If Not IsNumeric(TextBox6.Text) Then
+        TextBox14.Text = ""
+        Exit Sub
+    End If
     If TextBox6.Text <= 4 Then 'Altezza <= 4 m
         ' The boiler thermostat and the climatic regulator do not depend on the scheme. The other
         ' three controller types branch on ComboBox32 below.
