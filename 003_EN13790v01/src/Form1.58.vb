@@ -444,9 +444,13 @@ Partial Public Class Form1
         ReplacePointtoComma()
         TextBox181.Text = t
         If TextBox181.Text = "" Then TextBox181.Text = "0"
-        ' Values above 24 are clamped to 24 with no message, e.g. 30 becomes 24. There is no Try
-        ' here, so text CDbl cannot convert raises an exception from this handler.
-        If CDbl(TextBox181.Text) > 24 Then TextBox181.Text = 24
+        ' Values above 24 are clamped to 24 with no message, e.g. 30 becomes 24. Text CDbl
+        ' cannot convert is reset to 0.
+        Try
+            If CDbl(TextBox181.Text) > 24 Then TextBox181.Text = 24
+        Catch
+            TextBox181.Text = 0
+        End Try
     End Sub
 
 
