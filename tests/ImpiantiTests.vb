@@ -110,6 +110,10 @@ Public Class ImpiantiTests
     Public Sub C1_ImpiantoDiRiscaldamentoConvergeRiempieLaGrigliaMensileESalva()
         Dim f As Form1 = SchermoImpianti()
         f.TabControl3.SelectedTab = f.TabPage4
+        f.TextBox18.Text = ""
+        Rispondi(Sub() f.Button186.PerformClick())
+        Assert.Equal("Inserire l'efficienza del recuperatore di calore!", Messaggi.Single())
+        Messaggi.Clear()
         f.TextBox18.Text = "0.5"
         f.TextBox180.Text = "0.03"
         Rispondi(Sub() f.Button186.PerformClick())

@@ -7,9 +7,9 @@ Partial Public Class Form1
     Private ETArcv As Double 'Variabile in cui inserisco il valore dell'efficienza del recuperatore di calore
 
     Private Sub Button186_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button186.Click
-        ' With Option Strict Off the text is converted to a number for this test. Text that is not
-        ' numeric raises an exception, because this handler has no Try.
-        If TextBox18.Text = 0 Then
+        ' With Option Strict Off the text is converted to a number for this test. Text that is
+        ' empty or not numeric shows the same message.
+        If Not IsNumeric(TextBox18.Text) OrElse TextBox18.Text = 0 Then
             MsgBox("Inserire l'efficienza del recuperatore di calore!", 16, "PRIVETRO")
         Else
             ' This flag records whether any month was reported. Each month is checked on its own,
