@@ -300,6 +300,7 @@ Public Class NeedsTests
         DatiCostruzione(f)
         ZonaRiscaldata(f)
         InvolucroOpaco(f, 0.8)
+        InvolucroTrasparente(f)
         Gestisci(Sub() f.Button26.PerformClick(),
                  Sub(d As Form)
                      Dim f10 As Form10 = CType(d, Form10)
@@ -311,9 +312,14 @@ Public Class NeedsTests
                      f10.TextBox13.Text = "tre"
                      EsceDa(f10.TextBox13)
                      Clicca(f10.Button1)
+                     Assert.Equal("Inserire tutti i dati correttamente!", Messaggi.Last())
+                     f10.TextBox13.Text = "2"
+                     f10.TextBox8.Text = "x"
+                     Clicca(f10.Button1)
                  End Sub, Sub(d) d.Close())
-        Assert.Equal("Inserire tutti i dati correttamente!", Messaggi.Last())
-        Assert.Equal(0, edificio_selezionato.Involucri_trasparenti.Totale)
+        Assert.Equal("Inserire correttamente tutti i dati!", Messaggi.Last())
+        Assert.Equal("", f.AxMSFlexGrid1.TextMatrix(2, 1))
+        Assert.Equal(1, edificio_selezionato.Involucri_trasparenti.Totale)
     End Sub
 
 End Class

@@ -69,6 +69,15 @@ Partial Public Class Form10
                 End If
             End If
 
+            ' The values that are converted only when the element is stored are tried here first,
+            ' so a bad entry reaches the Catch before the grid and the totals are touched.
+            Dim prova As New Involucro_trasparente
+            prova.PSIg = CType(TextBox8.Text, Double)
+            prova.Dist_orizz = TextBox5.Text
+            prova.Prof_orizz = TextBox1.Text
+            prova.Dist_vert = TextBox7.Text
+            prova.Prof_vert = TextBox6.Text
+
             Dim Ht_assonetto As Single
 
             Dim Ht_componente As Single
