@@ -12,11 +12,12 @@ Partial Public Class Form3
     ''' index outside the grid raises an error that ends in the failure message.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim f As Integer = 0
         Try
             Dim nome_file As String
             ' FreeFile gives a file number that no open file is using. The same number must be
             ' passed to every PrintLine call and to FileClose.
-            Dim f As Integer = FreeFile()
+            f = FreeFile()
             ' Characters that Windows forbids in file names are each replaced with "_" so the
             ' building description can be used as a file name. Replacing "\" and "/" also stops
             ' the description from pointing into a subfolder. Example: "Lotto 3/A" gives "Lotto
@@ -181,6 +182,7 @@ Partial Public Class Form3
             ' Every error from opening the file, reading the grids or writing lines ends up here,
             ' and the user sees one generic message with no details. The file may then hold only
             ' the lines written before the error.
+            If f <> 0 Then FileClose(f)
             MsgBox("Impossibile esportare in formato csv i dati!", MsgBoxStyle.Critical, "Privetro")
         End Try
     End Sub
