@@ -46,6 +46,7 @@ Partial Public Class Form3
         xlApp.Worksheets.Item("Foglio1").Range("K1").value = AxMSFlexGrid1.TextMatrix(0, 10)
         xlApp.Worksheets.Item("Foglio1").Range("L1").value = AxMSFlexGrid1.TextMatrix(0, 11)
         xlApp.Worksheets.Item("Foglio1").Range("M1").value = AxMSFlexGrid1.TextMatrix(0, 12)
+        xlApp.Worksheets.Item("Foglio1").Range("N1").value = AxMSFlexGrid1.TextMatrix(0, 13)
 
         'RIGA 1
         xlApp.Worksheets.Item("Foglio1").Range("A2").value = AxMSFlexGrid1.TextMatrix(1, 0)
@@ -235,7 +236,7 @@ Partial Public Class Form3
         xlApp.Worksheets.Item("Foglio2").Range("A1").value = "Raffrescamento"
 
         ' AxMSFlexGrid4 holds the monthly cooling table and has the same layout as AxMSFlexGrid1.
-        ' Header columns 1 to 12 go to B1 to M1.
+        ' Header columns 1 to 13 go to B1 to N1.
         xlApp.Worksheets.Item("Foglio2").Range("B1").value = AxMSFlexGrid4.TextMatrix(0, 1)
         xlApp.Worksheets.Item("Foglio2").Range("C1").value = AxMSFlexGrid4.TextMatrix(0, 2)
         xlApp.Worksheets.Item("Foglio2").Range("D1").value = AxMSFlexGrid4.TextMatrix(0, 3)
@@ -250,6 +251,7 @@ Partial Public Class Form3
         xlApp.Worksheets.Item("Foglio2").Range("K1").value = AxMSFlexGrid4.TextMatrix(0, 10)
         xlApp.Worksheets.Item("Foglio2").Range("L1").value = AxMSFlexGrid4.TextMatrix(0, 11)
         xlApp.Worksheets.Item("Foglio2").Range("M1").value = AxMSFlexGrid4.TextMatrix(0, 12)
+        xlApp.Worksheets.Item("Foglio2").Range("N1").value = AxMSFlexGrid4.TextMatrix(0, 13)
 
         'RIGA 1
         xlApp.Worksheets.Item("Foglio2").Range("A2").value = AxMSFlexGrid4.TextMatrix(1, 0)
