@@ -192,7 +192,7 @@ Public Class File
         Dim line As String
         Dim al As String()
         Try
-            line = DeCrypt(buffer, withcrc)
+            line = DeCrypt(buffer, withcrc And _cripted)
             If firstread Then
                 firstread = False
                 If _validsuffix <> "" Then
