@@ -33,6 +33,7 @@ Partial Public Class Database
                     Return False
                 End If
             Catch ex As Exception
+                ExecuteQueryNoData("rollback")
                 RaiseEvent OnError("SalvaRistrutturazioni:" & ex.Message)
                 Return False
             End Try
@@ -68,6 +69,7 @@ Partial Public Class Database
                     End If
                 End With
             Catch ex As Exception
+                ExecuteQueryNoData("rollback")
                 RaiseEvent OnError("SalvaImpiantoAcs:" & ex.Message)
                 Return False
             End Try
@@ -104,6 +106,7 @@ Partial Public Class Database
                     End If
                 End With
             Catch ex As Exception
+                ExecuteQueryNoData("rollback")
                 RaiseEvent OnError("SalvaImpiantoRiscaldamento:" & ex.Message)
                 Return False
             End Try

@@ -336,6 +336,7 @@ Partial Public Class Database
                     Return False
                 End If
             Catch ex As Exception
+                Me.ExecuteQueryNoData("rollback")
                 RaiseEvent OnError("SalvaDatiAmministrativi:" & ex.Message)
                 Return False
             End Try
