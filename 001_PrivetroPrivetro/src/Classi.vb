@@ -1167,12 +1167,9 @@ Public Class Verifiche_igrometriche
             ' both the list and nextid unchanged. With id Integer.MaxValue the item is already
             ' stored when the increment below overflows, under default overflow checking.
             _items.Add(vi.id, vi)
-            ' nextid becomes one past this explicit id even when that is lower than ids already
-            ' present. For example, add explicit 5, then explicit 2, and nextid is 3. Two
-            ' auto-numbered adds then take 3 and 4, and a third tries 5, which Add rejects with
-            ' ArgumentException. Explicit ids must therefore arrive in ascending order for
-            ' auto-numbering to stay clear of existing keys.
-            nextid = vi.id + 1
+            ' nextid stays past the highest explicit id. For example, add explicit 5, then
+            ' explicit 2, and nextid is 6, so auto-numbered adds stay clear of existing keys.
+            nextid = Math.Max(nextid, vi.id + 1)
         End If
     End Sub
 
@@ -1317,10 +1314,9 @@ Public Class Verifiche_trasmittanze
             _items(id).id = id
         Else
             _items.Add(vt.id, vt)
-            ' nextid follows the last explicit id, not the highest, so explicit ids must come in
-            ' ascending order. Otherwise a later auto-numbered add can hit an existing key and
-            ' throw ArgumentException.
-            nextid = vt.id + 1
+            ' nextid stays past the highest explicit id, so a later auto-numbered add cannot hit
+            ' an existing key.
+            nextid = Math.Max(nextid, vt.id + 1)
         End If
     End Sub
 

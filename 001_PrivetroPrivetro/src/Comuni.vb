@@ -41,14 +41,15 @@ Public Class Comuni
     Sub Aggiungi(ByVal cm As Comune)
         Dim chiave As Integer
 
-        ' With three entries the new key is 4. After a removal, Count+1 can equal a key still
-        ' in use, and Add then throws ArgumentException.
+        ' With three entries the new key is 4. After a removal, the first free key above
+        ' Count+1 is taken instead.
         chiave = _items.Count + 1
-        _items.Add(chiave, cm)
-
-        ' This call is resolved at run time on the stored object. It overwrites any id the
-        ' caller put in cm with the key just used.
-        _items(chiave).id = chiave
+        Do While _items.ContainsKey(chiave)
+            chiave += 1
+        Loop
+        ' Comune's id is read-only, so the stored copy is made with the key just used in place
+        ' of any id the caller put in cm.
+        _items.Add(chiave, New Comune(chiave, cm.Nome))
     End Sub
 
     ' -- rotuine di ricerca dati

@@ -47,9 +47,12 @@ Public Class RangesAnni
         Return tipologia
     End Function
     Public Sub Aggiungi(ByVal ra As RangeAnni)
-        ' The key is Count + 1. After explicit-id adds or a removal, it can collide with an
-        ' existing key, and Add then throws ArgumentException.
+        ' The key is Count + 1, or the first free key above it after explicit-id adds or a
+        ' removal.
         Dim idx As Integer = _items.Count + 1
+        Do While _items.ContainsKey(idx)
+            idx += 1
+        Loop
         _items.Add(idx, ra)
         ' Rewrites the entry's Id to the key it was stored under.
         _items(idx).id = idx

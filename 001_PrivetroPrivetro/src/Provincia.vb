@@ -26,8 +26,8 @@ Public Class Provincia
 End Class
 
 ''' <summary>
-''' Keyed by explicit ids from Aggiungi(id, nome), or by Count + 1 from Aggiungi(pr), which throws
-''' ArgumentException if that key is already taken.
+''' Keyed by explicit ids from Aggiungi(id, nome), or by Count + 1 from Aggiungi(pr), or the first
+''' free key above it if that key is already taken.
 ''' </summary>
 Public Class Province
     Private _items As SortedList
@@ -46,6 +46,9 @@ Public Class Province
 
     Public Sub Aggiungi(ByVal pr As Provincia)
         Dim idx As Integer = _items.Count + 1
+        Do While _items.ContainsKey(idx)
+            idx += 1
+        Loop
         _items.Add(idx, New Provincia(idx, pr.Nome))
     End Sub
 

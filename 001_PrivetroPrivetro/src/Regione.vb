@@ -46,9 +46,12 @@ Public Class Regioni
     End Function
 
     Public Sub Aggiungi(ByVal rg As Regione)
-        ' The key is Count + 1. If an id added explicitly already uses that key, Add throws
-        ' ArgumentException.
+        ' The key is Count + 1, or the first free key above it when an id added explicitly
+        ' already uses that key.
         Dim idx As Integer = _items.Count + 1
+        Do While _items.ContainsKey(idx)
+            idx += 1
+        Loop
         _items.Add(idx, New Regione(idx, rg.Nome))
     End Sub
 

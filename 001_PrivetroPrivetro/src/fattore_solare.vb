@@ -74,11 +74,13 @@ Public Class Fattori_solari
     End Function
 
     ''' <summary>
-    ''' The id is Count + 1 and is written back into the object. After a removal it can collide with
-    ''' an existing key and throw ArgumentException.
+    ''' The id is the first unused key from Count + 1 upward and is written back into the object.
     ''' </summary>
     Public Sub Aggiungi(ByVal fs As Fattore_solare)
         Dim Id As Integer = _items.Count + 1
+        Do While _items.ContainsKey(Id)
+            Id += 1
+        Loop
         _items.Add(Id, fs)
         _items(Id).id = Id
     End Sub
