@@ -1,7 +1,7 @@
 Imports EN_13790_v_01
 
 ''' <summary>
-''' The start page, the menus and the building archive (jobs A2-A15) through the real Form1.
+''' The start page, the menus and the building archive through the real Form1.
 ''' </summary>
 Public Class ArchivioTests
 
@@ -12,7 +12,7 @@ Public Class ArchivioTests
         Return f
     End Function
 
-    ''' <summary>Step 1 of a new building (B1), then back to it, where the File menu is enabled again.</summary>
+    ''' <summary>Step 1 of a new building, then back to it, where the File menu is enabled again.</summary>
     Private Shared Sub NuovoEdificio(ByVal f As Form1, ByVal nome As String)
         DatiEdificio(f, nome)
         Rispondi(Sub() f.Button161.PerformClick())

@@ -2,7 +2,7 @@ Imports EN_13790_v_01
 
 ''' <summary>
 ''' The jobs of the plant screen (Panel13, "Energia fornita") and of the supply screen (Panel33,
-''' "Tipo di approvvigionamento"), issue 13, through the real Form1 on the building of EdificioDiProva.
+''' "Tipo di approvvigionamento"), through the real Form1 on the building of EdificioDiProva.
 ''' </summary>
 Public Class ImpiantiTests
 
@@ -107,7 +107,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub C1_ImpiantoDiRiscaldamentoConvergeRiempieLaGrigliaMensileESalva()
+    Public Sub ImpiantoDiRiscaldamentoConvergeRiempieLaGrigliaMensileESalva()
         Dim f As Form1 = SchermoImpianti()
         f.TabControl3.SelectedTab = f.TabPage4
         f.TextBox18.Text = ""
@@ -135,7 +135,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub C2_DatiDellaCaldaiaSiConservanoSenzaAzzerareIlProgramma()
+    Public Sub DatiDellaCaldaiaSiConservanoSenzaAzzerareIlProgramma()
         Dim f As Form1 = SchermoImpianti()
         Assert.True(flag_Report)
         f.RadioButton24.Checked = True
@@ -156,7 +156,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub C3_AcquaCaldaEPannelliSolariSiCalcolanoESalvano()
+    Public Sub AcquaCaldaEPannelliSolariSiCalcolanoESalvano()
         Dim f As Form1 = SchermoImpianti()
         Riscaldamento(f)
         Messaggi.Clear()
@@ -177,7 +177,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub C4_EnergiaPrimariaDiTuttiIServiziColFotovoltaico()
+    Public Sub EnergiaPrimariaDiTuttiIServiziColFotovoltaico()
         Dim f As Form1 = SchermoImpianti()
         Riscaldamento(f)
         AcquaCalda(f)
@@ -200,7 +200,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub C5_Button42_157_39MostranoUnaVistaAllaVolta()
+    Public Sub Button42_157_39MostranoUnaVistaAllaVolta()
         Dim f As Form1 = SchermoImpianti()
         Riscaldamento(f)
         AcquaCalda(f)
@@ -214,7 +214,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub C6_Button188MostraIlRapportoMensileDellEnergiaPrimaria()
+    Public Sub Button188MostraIlRapportoMensileDellEnergiaPrimaria()
         Dim f As Form1 = SchermoImpianti()
         Riscaldamento(f)
         AcquaCalda(f)
@@ -230,7 +230,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub C7_Button43ChiudeEButton44RiapreISuggerimenti()
+    Public Sub Button43ChiudeEButton44RiapreISuggerimenti()
         Dim f As Form1 = SchermoImpianti()
         f.Button43.PerformClick()
         Assert.Equal(16, f.Panel132.Height)
@@ -241,7 +241,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub C8_Button45PortaAlTipoDiApprovvigionamento()
+    Public Sub Button45PortaAlTipoDiApprovvigionamento()
         Dim f As Form1 = SchermoApprovvigionamento()
         Assert.True(f.Panel33.Visible And f.Panel72.Visible)
         Assert.False(f.Panel13.Visible)
@@ -249,7 +249,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub D1_Button38PrendeIFattoriDelCombustibileESalva()
+    Public Sub Button38PrendeIFattoriDelCombustibileESalva()
         Dim f As Form1 = SchermoApprovvigionamento()
         f.RadioButton42.Checked = True
         Rispondi(Sub() f.Button38.PerformClick())
@@ -260,7 +260,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub D2_Button41PrendeIFattoriDelCombustibileDellAcquaCalda()
+    Public Sub Button41PrendeIFattoriDelCombustibileDellAcquaCalda()
         Dim f As Form1 = SchermoApprovvigionamento()
         f.RadioButton37.Checked = True
         Rispondi(Sub() f.Button38.PerformClick())
@@ -273,7 +273,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub D3_D4_Button72CalcolaGliIndicatoriEButton37_51LiMostrano()
+    Public Sub Button72CalcolaGliIndicatoriEButton37_51LiMostrano()
         Dim f As Form1 = SchermoApprovvigionamento()
         Indicatori(f)
         Assert.Empty(Messaggi)
@@ -293,7 +293,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub D5_Button28RiapreEButton12ChiudeISuggerimenti()
+    Public Sub Button28RiapreEButton12ChiudeISuggerimenti()
         Dim f As Form1 = SchermoApprovvigionamento()
         f.Button28.PerformClick()
         Assert.Equal(232, f.Panel131.Height)
@@ -304,7 +304,7 @@ Public Class ImpiantiTests
     End Sub
 
     <Fact>
-    Public Sub D6_Button8PortaAllaCertificazioneEnergetica()
+    Public Sub Button8PortaAllaCertificazioneEnergetica()
         Dim f As Form1 = SchermoApprovvigionamento()
         Indicatori(f)
         f.Button8.PerformClick()

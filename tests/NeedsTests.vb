@@ -1,7 +1,7 @@
 Imports EN_13790_v_01
 
 ''' <summary>
-''' The jobs of the needs screen (Panel12, issue 12) through the real Form1, on the small building of
+''' The jobs of the needs screen (Panel12) through the real Form1, on the small building of
 ''' EdificioDiProva.
 ''' </summary>
 Public Class NeedsTests
