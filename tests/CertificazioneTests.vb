@@ -271,7 +271,7 @@ Public Class CertificazioneTests
             CStr(m.ComboBox11.SelectedItem), "PRIVETRO " & m.Label507.Text,
             CStr(opzione_intervento1), CStr(opzione_intervento2), CStr(opzione_intervento3), CStr(opzione_intervento4),
             CStr(opzione_intervento5), CStr(opzione_intervento6), CStr(opzione_intervento7), CStr(opzione_intervento8)}
-        Dim letto As New FileZenrotia.File With {.RowSeparator = "¶", .ColumnnSeparator = "~"c}
+        Dim letto As New FileZenrotia.File With {.RowSeparator = "¶", .ColumnSeparator = "~"c}
         Assert.True(letto.OpenRead(file))
         Dim righe As ArrayList = letto.Read(False)
         letto.Close()

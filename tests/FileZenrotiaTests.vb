@@ -7,7 +7,7 @@ Public Class FileZenrotiaTests
         Dim fl As New FileZenrotia.File
         fl.ValidSuffix = "CND"
         fl.RowSeparator = "¶"
-        fl.ColumnnSeparator = "~"
+        fl.ColumnSeparator = "~"
         fl.OpenWrite(percorso)
         fl.Write("Milano~12,5~àèì¶")
         fl.Write("secondo~riga¶")
@@ -22,7 +22,7 @@ Public Class FileZenrotiaTests
         Dim fl As New FileZenrotia.File
         fl.ValidSuffix = "CND"
         fl.RowSeparator = "¶"
-        fl.ColumnnSeparator = "~"
+        fl.ColumnSeparator = "~"
         Assert.NotEqual("Milano", IO.File.ReadAllText(percorso).Substring(3, 6))
         Assert.True(fl.IsValid(percorso))
         Assert.True(fl.OpenRead(percorso))

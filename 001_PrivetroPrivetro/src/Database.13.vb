@@ -56,7 +56,7 @@ Partial Public Class Database
         Next
         Return cont
     End Function
-    Public Function ImortaEdifici(ByVal eds As Edifici, ByVal path As String) As Integer
+    Public Function ImportaEdifici(ByVal eds As Edifici, ByVal path As String) As Integer
         Dim i As Integer
         Dim cont As Integer = 0
         If IO.Directory.Exists(path) Then

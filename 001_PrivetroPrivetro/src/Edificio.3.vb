@@ -16,7 +16,7 @@ Partial Public Class Edificio
             Dim azione As Boolean
             Dim testxml As ArrayList
 
-            fl.ColumnnSeparator = "~"c
+            fl.ColumnSeparator = "~"c
             fl.OpenRead(nomefile)
 
             testxml = New ArrayList

@@ -140,16 +140,16 @@ Partial Public Class Edificio
         ' accept every index from 0 to Totale - 1.
         For indice = 0 To _ristrutturazioni.Totale - 1
 
-            Dim risistrutturazione As Ristrutturazione
+            Dim ristrutturazione As Ristrutturazione
 
-            risistrutturazione = _ristrutturazioni.TrovaIndice(indice)
+            ristrutturazione = _ristrutturazioni.TrovaIndice(indice)
 
             ' The element name carries a 1-based position: index 0 becomes ristrutturazione_1
             ' and index 2 becomes ristrutturazione_3. The number follows the collection order,
             ' not the Id, so a reader has to accept a numbered name for each item.
             strWriterList.Add("        <ristrutturazione_" & (indice + 1).ToString & ">")
-            strWriterList.Add("            <id>" & risistrutturazione.Id.ToString & "</id>")
-            strWriterList.Add("            <Descrizione>" & risistrutturazione.Descrizione & "</Descrizione>")
+            strWriterList.Add("            <id>" & ristrutturazione.Id.ToString & "</id>")
+            strWriterList.Add("            <Descrizione>" & ristrutturazione.Descrizione & "</Descrizione>")
             strWriterList.Add("        </ristrutturazione_" & (indice + 1).ToString & ">")
         Next
         strWriterList.Add("    </ristrutturazioni>")

@@ -201,7 +201,7 @@ Partial Public Class Form1
 
         ' definizione separatore di riga per file DCT
         FileDct.RowSeparator = "¶"
-        FileDct.ColumnnSeparator = "~"c
+        FileDct.ColumnSeparator = "~"c
 
         '------------------------------------------------------------------------------------
         '       Caricamento delle combo

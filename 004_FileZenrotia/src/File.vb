@@ -32,7 +32,7 @@ Public Class File
         End Set
     End Property
 
-    Public Property ColumnnSeparator() As Char
+    Public Property ColumnSeparator() As Char
         Get
             Return _colsep
         End Get

@@ -28,7 +28,7 @@ Module PDFcreatorCND
     Function Converti() As Integer
         Dim FileDct As New FileZenrotia.File
         FileDct.RowSeparator = "¶"
-        FileDct.ColumnnSeparator = "~"c
+        FileDct.ColumnSeparator = "~"c
 
         If Not FileDct.OpenRead(IO.Path.Combine(cartella, "temp.cnd")) Then
             Console.Error.WriteLine("temp.cnd non trovato in " & cartella)
