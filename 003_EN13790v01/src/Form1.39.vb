@@ -13,7 +13,7 @@ Partial Public Class Form1
             d = DestUso.Trova(id_DestUso)
             TextBox172.Text = d.Affollamento_ns
         Catch
-            MsgBox("Impossibile calcolare il tipo di fruizione degli ambienti, assicurarsi di aver inserito tutti i dati correttamente!", 16, "PRIVETRO")
+            MsgBox("Impossibile calcolare il tipo di fruizione degli ambienti, assicurarsi di aver inserito tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
         End Try
     End Sub
 
@@ -25,33 +25,33 @@ Partial Public Class Form1
             If ComboBox11.Text = "" Or TextBox1.Text = "" Or TextBox1.Text = "0" Or _
                 TextBox3.Text = "" Or TextBox4.Text = "" Or TextBox4.Text = "0" Or _
                 TextBox5.Text = "" Or TextBox5.Text = "0" Or ComboBox14.Text = "" Then
-                MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
             'numero servizi
             If ComboBox11.Text = "Edifici residenziali" Then
                 If ComboBox51.Text = "" Then
-                    MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                    MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                     Exit Sub
                 End If
             End If
             'fonti rinnovabili
             If TextBox171.Text = "" Then
-                MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
             'quota fabbisogno fonti rinnovabili
             If TextBox172.Text = "" Then
-                MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
             'efficienza recuperatore
             If TextBox170.Enabled Then
                 If TextBox170.Text = "" Then
-                    MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                    MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                     Exit Sub
                 ElseIf TextBox170.Text = 0 Then
-                    MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                    MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                     Exit Sub
                 End If
             End If
@@ -65,12 +65,12 @@ Partial Public Class Form1
                     ' A zero apartment count is rejected with the same message before the division
                     ' below can run.
                     If NumericUpDown10.Value = 0 Then
-                        MsgBox("La media delle superfici lorde è superiore a 200 m2. Impossibile procedere!", 16, "PRIVETRO")
+                        MsgBox("La media delle superfici lorde è superiore a 200 m2. Impossibile procedere!", MsgBoxStyle.Critical, "PRIVETRO")
                         f2.Close()
                         Exit Sub
                     End If
                     If (TextBox3.Text / NumericUpDown10.Value) > 200 Then
-                        MsgBox("La media delle superfici lorde è superiore a 200 m2. Impossibile procedere!", 16, "PRIVETRO")
+                        MsgBox("La media delle superfici lorde è superiore a 200 m2. Impossibile procedere!", MsgBoxStyle.Critical, "PRIVETRO")
                         f2.Close()
                         ' Example: 450 m2 over 2 apartments averages 225 m2, so it is rejected.
                         Exit Sub
@@ -161,7 +161,7 @@ Partial Public Class Form1
             Me.Refresh()
             f2.Close()
         Catch
-            MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+            MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
             f2.Close()
         End Try
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class Form1
         TextBox34.Text = ""
         If TextBox433.Text = "" Then
             If ComboBox49.SelectedIndex >= 0 Then
-                MsgBox("Potenza termica nominale al focolare del generatore non definita!", 48, "PRIVETRO")
+                MsgBox("Potenza termica nominale al focolare del generatore non definita!", MsgBoxStyle.Exclamation, "PRIVETRO")
                 ' Resetting to -1 raises this handler again. On that pass the index is negative,
                 ' so no second message appears.
                 ComboBox49.SelectedIndex = -1
@@ -181,7 +181,7 @@ Partial Public Class Form1
         End If
         If TextBox433.Text = 0 Then
             If ComboBox49.SelectedIndex >= 0 Then
-                MsgBox("Potenza termica nominale al focolare del generatore non definita!", 48, "PRIVETRO")
+                MsgBox("Potenza termica nominale al focolare del generatore non definita!", MsgBoxStyle.Exclamation, "PRIVETRO")
                 ComboBox49.SelectedIndex = -1
             End If
             Exit Sub
@@ -206,7 +206,7 @@ Partial Public Class Form1
     Public Function Sistema_Recuperatore() As Boolean
         If TextBox18.Text <> 0 Then
             If TextBox180.Text = 0 Then
-                MsgBox("Inserire la potenza elettrica del recuperatore di calore!", 16, "PRIVETRO")
+                MsgBox("Inserire la potenza elettrica del recuperatore di calore!", MsgBoxStyle.Critical, "PRIVETRO")
                 Return False
             End If
         End If

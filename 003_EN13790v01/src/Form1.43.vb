@@ -39,9 +39,8 @@ Partial Public Class Form1
 			ElseIf Installazione_CALDAIA = "installato all`esterno" Then 
 				Kgn_env = 1
 			Else
-				' Style 16 shows the critical icon. The function returns False, so the caller must
-				' not use the monthly fields.
-				MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.OkOnly + 16, "PRIVETRO")
+				' The function returns False, so the caller must not use the monthly fields.
+				MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "PRIVETRO")
 				Return False
 			End If
 			
@@ -194,7 +193,7 @@ Partial Public Class Form1
 			ElseIf Installazione_CALDAIA = "installato all`esterno" Then 
 				Kgn_env = 1
 			Else
-				MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.OkOnly + 16, "PRIVETRO")
+				MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "PRIVETRO")
 				Return False
 			End If
 			
@@ -476,7 +475,7 @@ Partial Public Class Form1
 			Else
 				' No COP is computed without an exchange type. Returning False here leaves all
 				' heat pump outputs unchanged.
-				MsgBox("Selezionare il tipo di scambio!", MsgBoxStyle.OkOnly + 16, "PRIVETRO")
+				MsgBox("Selezionare il tipo di scambio!", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "PRIVETRO")
 				Return False
 			End If
 			
@@ -484,11 +483,11 @@ Partial Public Class Form1
 			' Required heat is the net need plus emission, distribution and storage losses, less
 			' the recoverable share of each auxiliary electricity term.
 			Qgh_out1 = Qnh_r(1) + (Qleh_PdC(1) - Keh * Weh_mensili(1) + Qldh_PdC(1) - Kdh * Wdh_mensili(1) + Qlsh_mensili(1) - Ksh * Wsh_mensili(1))
-			' A negative month only triggers an information message (style 64). It is set to zero
+			' A negative month only triggers an information message. It is set to zero
 			' so it cannot produce negative electricity or reduce the yearly total.
 			If Qgh_out1 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Gennaio l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Gennaio l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out1 = 0
 			End If
 			' Electricity drawn is heat out divided by the month's COP. A month clamped to zero
@@ -498,7 +497,7 @@ Partial Public Class Form1
 			Qgh_out2 = Qnh_r(2) + (Qleh_PdC(2) - Keh * Weh_mensili(2) + Qldh_PdC(2) - Kdh * Wdh_mensili(2) + Qlsh_mensili(2) - Ksh * Wsh_mensili(2))
 			If Qgh_out2 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Febbraio l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Febbraio l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out2 = 0
 			End If
 			Qgh_out_PdC_m(2) = Qgh_out2 / COP2
@@ -506,7 +505,7 @@ Partial Public Class Form1
 			Qgh_out3 = Qnh_r(3) + (Qleh_PdC(3) - Keh * Weh_mensili(3) + Qldh_PdC(3) - Kdh * Wdh_mensili(3) + Qlsh_mensili(3) - Ksh * Wsh_mensili(3))
 			If Qgh_out3 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Marzo l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Marzo l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out3 = 0
 			End If
 			Qgh_out_PdC_m(3) = Qgh_out3 / COP3
@@ -514,7 +513,7 @@ Partial Public Class Form1
 			Qgh_out4 = Qnh_r(4) + (Qleh_PdC(4) - Keh * Weh_mensili(4) + Qldh_PdC(4) - Kdh * Wdh_mensili(4) + Qlsh_mensili(4) - Ksh * Wsh_mensili(4))
 			If Qgh_out4 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Aprile l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Aprile l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out4 = 0
 			End If
 			Qgh_out_PdC_m(4) = Qgh_out4 / COP4
@@ -522,7 +521,7 @@ Partial Public Class Form1
 			Qgh_out5 = Qnh_r(5) + (Qleh_PdC(5) - Keh * Weh_mensili(5) + Qldh_PdC(5) - Kdh * Wdh_mensili(5) + Qlsh_mensili(5) - Ksh * Wsh_mensili(5))
 			If Qgh_out5 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Maggio l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Maggio l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out5 = 0
 			End If
 			Qgh_out_PdC_m(5) = Qgh_out5 / COP5
@@ -530,7 +529,7 @@ Partial Public Class Form1
 			Qgh_out6 = Qnh_r(6) + (Qleh_PdC(6) - Keh * Weh_mensili(6) + Qldh_PdC(6) - Kdh * Wdh_mensili(6) + Qlsh_mensili(6) - Ksh * Wsh_mensili(6))
 			If Qgh_out6 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Giugno l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Giugno l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out6 = 0
 			End If
 			Qgh_out_PdC_m(6) = Qgh_out6 / COP6
@@ -538,7 +537,7 @@ Partial Public Class Form1
 			Qgh_out7 = Qnh_r(7) + (Qleh_PdC(7) - Keh * Weh_mensili(7) + Qldh_PdC(7) - Kdh * Wdh_mensili(7) + Qlsh_mensili(7) - Ksh * Wsh_mensili(7))
 			If Qgh_out7 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Luglio l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Luglio l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out7 = 0
 			End If
 			Qgh_out_PdC_m(7) = Qgh_out7 / COP7
@@ -546,7 +545,7 @@ Partial Public Class Form1
 			Qgh_out8 = Qnh_r(8) + (Qleh_PdC(8) - Keh * Weh_mensili(8) + Qldh_PdC(8) - Kdh * Wdh_mensili(8) + Qlsh_mensili(8) - Ksh * Wsh_mensili(8))
 			If Qgh_out8 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Agosto l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Agosto l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out8 = 0
 			End If
 			Qgh_out_PdC_m(8) = Qgh_out8 / COP8
@@ -554,7 +553,7 @@ Partial Public Class Form1
 			Qgh_out9 = Qnh_r(9) + (Qleh_PdC(9) - Keh * Weh_mensili(9) + Qldh_PdC(9) - Kdh * Wdh_mensili(9) + Qlsh_mensili(9) - Ksh * Wsh_mensili(9))
 			If Qgh_out9 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Settembre l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Settembre l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out9 = 0
 			End If
 			Qgh_out_PdC_m(9) = Qgh_out9 / COP9
@@ -562,7 +561,7 @@ Partial Public Class Form1
 			Qgh_out10 = Qnh_r(10) + (Qleh_PdC(10) - Keh * Weh_mensili(10) + Qldh_PdC(10) - Kdh * Wdh_mensili(10) + Qlsh_mensili(10) - Ksh * Wsh_mensili(10))
 			If Qgh_out10 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Ottobre l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Ottobre l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out10 = 0
 			End If
 			Qgh_out_PdC_m(10) = Qgh_out10 / COP10
@@ -570,7 +569,7 @@ Partial Public Class Form1
 			Qgh_out11 = Qnh_r(11) + (Qleh_PdC(11) - Keh * Weh_mensili(11) + Qldh_PdC(11) - Kdh * Wdh_mensili(11) + Qlsh_mensili(11) - Ksh * Wsh_mensili(11))
 			If Qgh_out11 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Novembre l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Novembre l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out11 = 0
 			End If
 			Qgh_out_PdC_m(11) = Qgh_out11 / COP11
@@ -578,7 +577,7 @@ Partial Public Class Form1
 			Qgh_out12 = Qnh_r(12) + (Qleh_PdC(12) - Keh * Weh_mensili(12) + Qldh_PdC(12) - Kdh * Wdh_mensili(12) + Qlsh_mensili(12) - Ksh * Wsh_mensili(12))
 			If Qgh_out12 < 0 Then
 				
-				MsgBox("Informazione: Nel mese di Dicembre l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + 64, "PRIVETRO")
+				MsgBox("Informazione: Nel mese di Dicembre l'energia termica che dovrebbe fornire il sistema di produzione (equazione 96) è negativa e quindi posta pari a 0!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PRIVETRO")
 				Qgh_out12 = 0
 			End If
 			Qgh_out_PdC_m(12) = Qgh_out12 / COP12

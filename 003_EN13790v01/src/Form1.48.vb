@@ -159,7 +159,7 @@ Partial Public Class Form1
             ' keeps its previous one.
             If Me.RadioButton44.Enabled = True Then
                 If RadioButton44.Checked = False And RadioButton27.Checked = False And RadioButton29.Checked = False Then
-                    MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                    MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                     Exit Sub
                 Else
                     If RadioButton44.Checked = True Then
@@ -252,7 +252,7 @@ Partial Public Class Form1
             Me.TextBox467.Visible = True
             Me.TextBox466.Visible = False
         Catch
-            MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+            MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
         End Try
 
     End Sub
@@ -265,7 +265,7 @@ Partial Public Class Form1
             ' written. A condensing boiler's fuel, chosen in Form13, is written though its group is locked.
             If Me.GroupBox34.Enabled = True Or Me.RadioButton45.Checked = True Then
                 If RadioButton37.Checked = False And RadioButton42.Checked = False And RadioButton14.Checked = False And RadioButton15.Checked = False And RadioButton41.Checked = False And RadioButton36.Checked = False And RadioButton38.Checked = False And RadioButton6.Checked = False And RadioButton19.Checked = False Then
-                    MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                    MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                     Exit Sub
                 Else
                     If RadioButton37.Checked = True Then
@@ -438,7 +438,7 @@ Partial Public Class Form1
         Catch
             ' Any exception, from parsing, the grid or SalvaEdificio, ends here with the same
             ' message. Text boxes already written before the failure keep their new values.
-            MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+            MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
             flag101 = False
         End Try
 

@@ -459,8 +459,7 @@ Partial Public Class Form1
                 fmx.Close()
             Catch
                 fmx.Close()
-                ' Style 16 is the critical-error icon with a single OK button.
-                MsgBox("Inserire tutti i dati correttamente!", 16, "PRIVETRO")
+                MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End Try
 

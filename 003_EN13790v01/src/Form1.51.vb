@@ -94,9 +94,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            ' Style 0 + 16 means an OK button only, with the critical icon. Any exception stops
-            ' the remaining steps, but boxes already written above keep their new values.
-            MsgBox("Inserire tutti i dati correttamente!", 0 + 16, "PRIVETRO")
+            ' Any exception stops the remaining steps, but boxes already written above keep their new values.
+            MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "PRIVETRO")
 
         End Try
     End Sub
@@ -125,7 +124,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            MsgBox("Inserire tutti i dati correttamente!", 0 + 16, "PRIVETRO")
+            MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "PRIVETRO")
 
             ' flag101 is set to False only when the switch fails.
             flag101 = False
@@ -151,7 +150,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
-            MsgBox("Inserire tutti i dati correttamente!", 0 + 16, "PRIVETRO")
+            MsgBox("Inserire tutti i dati correttamente!", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "PRIVETRO")
 
             flag101 = False
 

@@ -139,7 +139,7 @@ Partial Public Class Form1
             ' any unreadable entry ends as 0. Values above 1 are rejected with a warning (48 is
             ' the exclamation style) and also reset to 0.
             If TextBox56.Text > 1 Then
-                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", 48, "Privetro")
+                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", MsgBoxStyle.Exclamation, "Privetro")
                 TextBox56.Text = 0
             End If
         Catch
@@ -168,12 +168,12 @@ Partial Public Class Form1
             TextBox175.Text = 1.2
             TextBox177.Text = 0.008
         ElseIf ComboBox30.Text = "" Then
-            MsgBox("Selezionare prima il tipo di collettore", 48, "PRIVETRO")
+            MsgBox("Selezionare prima il tipo di collettore", MsgBoxStyle.Exclamation, "PRIVETRO")
             Exit Sub
         End If
         ' The defaults above are already written when this message appears.
         If ComboBox22.Text = "" Then
-            MsgBox("Selezionare l'inclinazione e l'orientamento del collettore", 48, "PRIVETRO")
+            MsgBox("Selezionare l'inclinazione e l'orientamento del collettore", MsgBoxStyle.Exclamation, "PRIVETRO")
             Exit Sub
         Else
 

@@ -119,11 +119,10 @@ Partial Public Class Form1
         Dim err As Integer
         Dim id As Integer
         Try
-            ' 4 is Yes/No buttons with no icon.
-            err = MsgBox("Eliminare il componente selezionato?", 4, "PRIVETRO")
+            err = MsgBox("Eliminare il componente selezionato?", MsgBoxStyle.YesNo, "PRIVETRO")
             If err = MsgBoxResult.Yes Then
                 If mainform.AxMSFlexGrid1.RowSel = -1 Then
-                    MsgBox("Selezionare un elemento", 16, "PRIVETRO")
+                    MsgBox("Selezionare un elemento", MsgBoxStyle.Critical, "PRIVETRO")
                     Exit Sub
                 End If
                 ' The id is read from column 0 of the selected row, not taken from the row
@@ -132,10 +131,10 @@ Partial Public Class Form1
                 id = CInt(mainform.AxMSFlexGrid1.get_TextMatrix(mainform.AxMSFlexGrid1.RowSel, 0))
                 edificio_selezionato.Involucri_trasparenti.Elimina(id)
                 RefreshInvolucriTrasparenti_elimina()
-                MsgBox("L'elemento selezionato è stato eliminato!", 64, "PRIVETRO")
+                MsgBox("L'elemento selezionato è stato eliminato!", MsgBoxStyle.Information, "PRIVETRO")
             End If
         Catch
-            MsgBox("Selezionare un elemento", 16, "PRIVETRO")
+            MsgBox("Selezionare un elemento", MsgBoxStyle.Critical, "PRIVETRO")
         End Try
     End Sub
 
@@ -158,8 +157,7 @@ Partial Public Class Form1
 
     Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
         Dim err As Integer
-        ' 68 is Yes/No buttons plus the information icon.
-        err = MsgBox("Eliminare l'edificio corrente?", 68, "PRIVETRO")
+        err = MsgBox("Eliminare l'edificio corrente?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "PRIVETRO")
         If err = MsgBoxResult.Yes Then
             Dim id_edificio As Integer
             ' ComboBox50 holds the building ids at the same positions as the descriptions in
@@ -171,7 +169,7 @@ Partial Public Class Form1
             db.EliminaEdificio(id_edificio)
             Me.RefreshEdifici_eliminazione(True)
             Me.ComboBox9.SelectedIndex = 0
-            MsgBox("Edificio eliminato!", 64, "PRIVETRO")
+            MsgBox("Edificio eliminato!", MsgBoxStyle.Information, "PRIVETRO")
         End If
     End Sub
 
@@ -219,12 +217,12 @@ Partial Public Class Form1
                 ' The copy is saved to the database only after the form and the building list have
                 ' been refreshed from it.
                 db.SalvaEdificio(edificio_selezionato)
-                MsgBox("Duplicazione effettuata con successo!", 64, "PRIVETRO")
+                MsgBox("Duplicazione effettuata con successo!", MsgBoxStyle.Information, "PRIVETRO")
             Else
-                MsgBox("Duplicazione NON effettuata!", 16, "PRIVETRO")
+                MsgBox("Duplicazione NON effettuata!", MsgBoxStyle.Critical, "PRIVETRO")
             End If
         Else
-            MsgBox("Duplicazione NON effettuata", 16, "PRIVETRO")
+            MsgBox("Duplicazione NON effettuata", MsgBoxStyle.Critical, "PRIVETRO")
         End If
         frm_browse.Close()
     End Sub
@@ -245,9 +243,9 @@ Partial Public Class Form1
                 Ricarica_Dati_Edificio()
                 RefreshEdifici(True, False)
                 db.SalvaEdificio(edificio_selezionato)
-                MsgBox("Importazione effettuata con successo", 64, "PRIVETRO")
+                MsgBox("Importazione effettuata con successo", MsgBoxStyle.Information, "PRIVETRO")
             Else
-                MsgBox("Importazione NON effettuata", 16, "PRIVETRO")
+                MsgBox("Importazione NON effettuata", MsgBoxStyle.Critical, "PRIVETRO")
             End If
             frm_browse.Close()
         End If
@@ -273,7 +271,7 @@ Partial Public Class Form1
             id_edificio = ComboBox50.Items(ComboBox9.SelectedIndex)
             edificio_selezionato = db.CaricaEdificio(id_edificio)
             Ricarica_Dati_Edificio()
-            MsgBox("Edificio caricato!     ", 64, "PRIVETRO")
+            MsgBox("Edificio caricato!     ", MsgBoxStyle.Information, "PRIVETRO")
         Else
             Me.PulisciControlli()
             For i_riepilogo = 1 To 6
@@ -300,7 +298,7 @@ Partial Public Class Form1
             ' Values up to 1 are kept, larger ones are reset to 0 with a warning. Text that is not
             ' a number is also reset to 0 by the Catch.
             If CDbl(TextBox173.Text) > 1 Then
-                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", 48, "Privetro")
+                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", MsgBoxStyle.Exclamation, "Privetro")
                 TextBox173.Text = 0
             End If
         Catch

@@ -128,7 +128,7 @@ Partial Public Class Form1
             ' Only an upper bound of 1 is enforced. A value such as 1,5 is reset to 0 with a
             ' warning, while zero and negative values pass unchanged.
             If CDbl(TextBox86.Text) > 1 Then
-                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", 48, "Privetro")
+                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", MsgBoxStyle.Exclamation, "Privetro")
                 TextBox86.Text = 0
             End If
         Catch
@@ -150,7 +150,7 @@ Partial Public Class Form1
                 TextBox150.Text = "0"
             End If
             If CDbl(TextBox150.Text) > 1 Then
-                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", 48, "Privetro")
+                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", MsgBoxStyle.Exclamation, "Privetro")
                 TextBox150.Text = 0
             End If
         Catch
@@ -171,7 +171,7 @@ Partial Public Class Form1
                 TextBox137.Text = "0"
             End If
             If CDbl(TextBox137.Text) > 1 Then
-                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", 48, "Privetro")
+                MsgBox("ATTENZIONE! è stato inserito un valore superiore a 1", MsgBoxStyle.Exclamation, "Privetro")
                 TextBox137.Text = 0
             End If
         Catch
@@ -208,15 +208,15 @@ Partial Public Class Form1
                         Me.Ricarica_Dati_Edificio()
                         Me.RefreshEdifici(True, False)
                         db.SalvaEdificio(edificio_selezionato)
-                        MsgBox("Importazione effettuata con successo", 64, "PRIVETRO")
+                        MsgBox("Importazione effettuata con successo", MsgBoxStyle.Information, "PRIVETRO")
                     Else
-                        MsgBox("Errore di validazione xml: " & result, 16, "PRIVETRO")
+                        MsgBox("Errore di validazione xml: " & result, MsgBoxStyle.Critical, "PRIVETRO")
                     End If
                 Else
-                    MsgBox("Errore di sintassi xml: " & result, 16, "PRIVETRO")
+                    MsgBox("Errore di sintassi xml: " & result, MsgBoxStyle.Critical, "PRIVETRO")
                 End If
             Else
-                MsgBox("Importazione NON effettuata", 16, "PRIVETRO")
+                MsgBox("Importazione NON effettuata", MsgBoxStyle.Critical, "PRIVETRO")
             End If
             ' Form2 is closed on every path that returns normally, whether the import passed or
             ' failed.
@@ -267,7 +267,7 @@ Partial Public Class Form1
                     ElseIf ComboBox41.SelectedItem = "Olio combustibile" Then
                         RadioButton19.Checked = True
                     End If
-                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", 48, "Privetro")
+                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", MsgBoxStyle.Exclamation, "Privetro")
                 End If
             End If
         End If
@@ -291,7 +291,7 @@ Partial Public Class Form1
                     ElseIf ComboBox41.SelectedItem = "Olio combustibile" Then
                         RadioButton19.Checked = True
                     End If
-                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", 48, "Privetro")
+                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", MsgBoxStyle.Exclamation, "Privetro")
                     Exit Sub
                 End If
             End If
@@ -318,7 +318,7 @@ Partial Public Class Form1
                         RadioButton19.Checked = True
                         Exit Sub
                     End If
-                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", 48, "Privetro")
+                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", MsgBoxStyle.Exclamation, "Privetro")
                     Exit Sub
                 End If
             End If
@@ -346,7 +346,7 @@ Partial Public Class Form1
                     ElseIf ComboBox41.SelectedItem = "Olio combustibile" Then
                         RadioButton19.Checked = True
                     End If
-                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", 48, "Privetro")
+                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", MsgBoxStyle.Exclamation, "Privetro")
                 End If
             End If
         End If
@@ -365,7 +365,7 @@ Partial Public Class Form1
                     ElseIf ComboBox41.SelectedItem = "Olio combustibile" Then
                         RadioButton19.Checked = True
                     End If
-                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", 48, "Privetro")
+                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", MsgBoxStyle.Exclamation, "Privetro")
                 End If
             End If
         End If
@@ -384,7 +384,7 @@ Partial Public Class Form1
                     ElseIf ComboBox41.SelectedItem = "Olio combustibile" Then
                         RadioButton19.Checked = True
                     End If
-                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", 48, "Privetro")
+                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", MsgBoxStyle.Exclamation, "Privetro")
                 End If
             End If
         End If
@@ -403,7 +403,7 @@ Partial Public Class Form1
                     ElseIf ComboBox41.SelectedItem = "Olio combustibile" Then
                         RadioButton19.Checked = True
                     End If
-                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", 48, "Privetro")
+                    MsgBox("Impossibile modificare il tipo di combustibile! Selezionarlo nella finestra relativa all'impianto di riscaldamento", MsgBoxStyle.Exclamation, "Privetro")
                 End If
             End If
         End If

@@ -10,7 +10,7 @@ Partial Public Class Form1
         ' With Option Strict Off the text is converted to a number for this test. Text that is
         ' empty or not numeric shows the same message.
         If Not IsNumeric(TextBox18.Text) OrElse TextBox18.Text = 0 Then
-            MsgBox("Inserire l'efficienza del recuperatore di calore!", 16, "PRIVETRO")
+            MsgBox("Inserire l'efficienza del recuperatore di calore!", MsgBoxStyle.Critical, "PRIVETRO")
         Else
             ' This flag records whether any month was reported. Each month is checked on its own,
             ' so several messages can appear one after another. The summary message appears only
@@ -27,55 +27,55 @@ Partial Public Class Form1
                 ' CInt(x * 10) / 10 rounds to one decimal, and CInt rounds halves to even: 540.25
                 ' becomes 5402.5, then 5402, then 540.2. Values above the Integer range raise an
                 ' overflow here.
-                MsgBox("Informazione: Nel mese di Gennaio il recupero di calore (" & CInt(Qv1 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale1 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Gennaio il recupero di calore (" & CInt(Qv1 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale1 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale2 - Qv2 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Febbraio il recupero di calore (" & CInt(Qv2 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale2 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Febbraio il recupero di calore (" & CInt(Qv2 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale2 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale3 - Qv3 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Marzo il recupero di calore (" & CInt(Qv3 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale3 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Marzo il recupero di calore (" & CInt(Qv3 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale3 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale4 - Qv4 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Aprile il recupero di calore (" & CInt(Qv4 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale4 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Aprile il recupero di calore (" & CInt(Qv4 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale4 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale5 - Qv5 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Maggio il recupero di calore (" & CInt(Qv5 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale5 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Maggio il recupero di calore (" & CInt(Qv5 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale5 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale6 - Qv6 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Giugno il recupero di calore (" & CInt(Qv6 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale6 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Giugno il recupero di calore (" & CInt(Qv6 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale6 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale7 - Qv7 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Luglio il recupero di calore (" & CInt(Qv7 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale7 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Luglio il recupero di calore (" & CInt(Qv7 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale7 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale8 - Qv8 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Agosto il recupero di calore (" & CInt(Qv8 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale8 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Agosto il recupero di calore (" & CInt(Qv8 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale8 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale9 - Qv9 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Settembre il recupero di calore (" & CInt(Qv9 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale9 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Settembre il recupero di calore (" & CInt(Qv9 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale9 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale10 - Qv10 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Ottobre il recupero di calore (" & CInt(Qv10 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale10 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Ottobre il recupero di calore (" & CInt(Qv10 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale10 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale11 - Qv11 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Novembre il recupero di calore (" & CInt(Qv11 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale11 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Novembre il recupero di calore (" & CInt(Qv11 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale11 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If Qtotale12 - Qv12 * ETArcv < 0 Then
-                MsgBox("Informazione: Nel mese di Dicembre il recupero di calore (" & CInt(Qv12 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale12 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", 64, "PRIVETRO")
+                MsgBox("Informazione: Nel mese di Dicembre il recupero di calore (" & CInt(Qv12 * ETArcv * 10) / 10 & " kWh) è maggiore del fabbisogno mensile (" & CInt(Qtotale12 * 10) / 10 & " kWh) e quindi Qnh_r del relativo mese è pari a 0!", MsgBoxStyle.Information, "PRIVETRO")
                 controllo = True
             End If
             If controllo = False Then
-                MsgBox("Informazione: In nessun mese il recupero di calore è maggiore del fabbisogno!", 64, "PRIVETRO")
+                MsgBox("Informazione: In nessun mese il recupero di calore è maggiore del fabbisogno!", MsgBoxStyle.Information, "PRIVETRO")
             End If
         End If
     End Sub
@@ -146,7 +146,7 @@ Partial Public Class Form1
                 TextBox171.Text = 580
             End If
         Catch
-            MsgBox("Impossibile calcolare il tipo di fruizione degli ambienti, assicurarsi di aver inserito tutti i dati correttamente!", 16, "PRIVETRO")
+            MsgBox("Impossibile calcolare il tipo di fruizione degli ambienti, assicurarsi di aver inserito tutti i dati correttamente!", MsgBoxStyle.Critical, "PRIVETRO")
         End Try
     End Sub
 
@@ -163,7 +163,7 @@ Partial Public Class Form1
             ' started, the exception is caught and a message is shown.
             System.Diagnostics.Process.Start("mailto:info@certificazione-energetica.example")
         Catch
-            MsgBox("Impossibile creare un e-mail", 16, "PRIVETRO")
+            MsgBox("Impossibile creare un e-mail", MsgBoxStyle.Critical, "PRIVETRO")
         End Try
     End Sub
 
@@ -173,7 +173,7 @@ Partial Public Class Form1
             ' and a message is shown.
             System.Diagnostics.Process.Start("http://www.certificazione-energetica.example")
         Catch
-            MsgBox("Impossibile aprire la pagina web", 16, "PRIVETRO")
+            MsgBox("Impossibile aprire la pagina web", MsgBoxStyle.Critical, "PRIVETRO")
         End Try
     End Sub
 

@@ -176,9 +176,9 @@ Partial Public Class Form11
         ' Hts is copied alongside the monthly gains and depends on the same timing.
         edificio_selezionato.Dati_serra_solare.Hts = Hts_serra
 
-        ' Style 16 shows the critical icon. A failed save only warns the user: the values stay
+        ' A failed save only warns the user: the values stay
         ' assigned to the in-memory building, and the caller is not told of the failure.
-        If db.SalvaEdificio(edificio_selezionato) = False Then MsgBox("Dati serra solare NON salvati", 16, "PRIVETRO")
+        If db.SalvaEdificio(edificio_selezionato) = False Then MsgBox("Dati serra solare NON salvati", MsgBoxStyle.Critical, "PRIVETRO")
 
 
     End Sub

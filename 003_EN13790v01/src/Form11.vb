@@ -26,13 +26,12 @@ Partial Public Class Form11
             ' Only ComboBox1 and ComboBox3 must have a selection. ComboBox2, ComboBox5 and
             ' ComboBox11 may be blank, in which case TextBox18 is not updated.
             If ComboBox1.SelectedIndex = -1 Then
-                ' Style 16 shows the critical icon.
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
             If ComboBox3.SelectedIndex = -1 Then
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
@@ -40,40 +39,40 @@ Partial Public Class Form11
             ' entry throws here. The Catch then shows the same message as these checks. Or does
             ' not short-circuit, so all four boxes are converted.
             If TextBox8.Text = 0 Or TextBox2.Text = 0 Or TextBox13.Text = 0 Or TextBox9.Text = 0 Then
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
             If TextBox8.Text = "" Then
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
             If TextBox9.Text = "" Then
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
             If TextBox2.Text = "" Then
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
             If TextBox13.Text = "" Then
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
             ' At least one of TextBox4, TextBox10 and TextBox14 must be non-zero. And does not
             ' short-circuit, so all three must hold numbers or the Catch is reached.
             If TextBox4.Text = 0 And TextBox10.Text = 0 And TextBox14.Text = 0 Then
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
             ' Same rule for TextBox3, TextBox12 and TextBox7: all numeric, at least one non-zero.
             If TextBox3.Text = 0 And TextBox12.Text = 0 And TextBox7.Text = 0 Then
-                MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+                MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
                 Exit Sub
             End If
 
@@ -891,8 +890,7 @@ Partial Public Class Form11
             ' salva_serra also reaches the Catch and shows the data-entry message.
             salva_serra()
 
-            ' Style 64 shows the information icon.
-            MsgBox("La serra è stata creata correttamente!", 64, "PRIVETRO")
+            MsgBox("La serra è stata creata correttamente!", MsgBoxStyle.Information, "PRIVETRO")
 
             ' The form closes only on success; on any error it stays open with the inputs as
             ' entered.
@@ -902,7 +900,7 @@ Partial Public Class Form11
 
             ' The text matches the validation messages, so a conversion error and a save failure
             ' look the same to the user.
-            MsgBox("Inserire correttamente tutti i dati!", 16, "PRIVETRO")
+            MsgBox("Inserire correttamente tutti i dati!", MsgBoxStyle.Critical, "PRIVETRO")
 
         End Try
 
