@@ -202,7 +202,7 @@ Public Class CertificazioneTests
                                                                Sub(p4) Pagina(AddressOf CType(p4, Form6).Button2.PerformClick,
                                                                               Sub(p5)
                                                                                   letti.Add(p5.Text)
-                                                                                  p5.Close()
+                                                                                  p5.BeginInvoke(New MethodInvoker(AddressOf p5.Close))
                                                                               End Sub))
                                                     End Sub)
                                          End Sub)
