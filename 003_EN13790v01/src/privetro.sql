@@ -265,7 +265,7 @@ INSERT INTO ambienti_circostanti VALUES (1,'Esterno',1),(2,'Terreno',0.45),
 (3,'Locale non riscaldato con una parete esterna',0.4),(4,'Locale non riscaldato con due o più pareti esterne',0.5),
 (5,'Locale non riscaldato con tre pareti esterne',0.8),(6,'Piano interrato o seminterrato senza finestre',0.5),
 (7,'Sottotetto non ventilato',0.7),(8,'Sottotetto ventilato',0.9);
--- tipo componente -> ambienti (1,3 walls; 2,5 roofs; 4,6 floors, Module2.vb:606-620 and Form1.52.vb:122-186)
+-- tipo componente -> ambienti (1,3 walls; 2,5 roofs; 4,6 floors, Module2.vb:606-620 and Form1.InvolucriOpachiChiusura.vb:122-186)
 INSERT INTO filtro_ambienti VALUES (1,1),(1,2),(3,3),(4,3),(5,3),(1,4),(2,4),(7,5),(8,5),(3,6),(4,6),(5,6),(6,6);
 INSERT INTO descrizione_pareti VALUES
 (1,'Parete con isolamento dall''esterno (a cappotto) senza aggetti/balconi e ponti termici corretti',0.05),

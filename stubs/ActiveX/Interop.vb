@@ -1,4 +1,4 @@
-' Stands in for nothing outside: it gives "Imports Interop" (Form1.57.vb) a public namespace to import,
+' Stands in for nothing outside: it gives "Imports Interop" (Form1.GestioneEdifici.vb) a public namespace to import,
 ' since the only other Interop in reach is a class System.dll keeps internal.
 Namespace Interop
     Public Class Segnaposto
