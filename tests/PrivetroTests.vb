@@ -56,10 +56,16 @@ Public Class PrivetroTests
         Dim dp As DatiProvincia = db.CaricaDatiProvincia(prv.TrovaIndice(0).Id)
         Assert.Equal("E", dp.zona_climatica)
         Assert.Equal(-5, dp.temp_ext_prog)
+        Assert.Equal(13.7F, dp.temp_m_ext)
         Assert.Equal(45.47F, dp.latitudine)
         Dim dc As DatiComune = db.CaricaDatiComune(com.TrovaIndice(0).Id)
         Assert.Equal(2404, dc.gradi_giorno)
         Assert.Equal(122, dc.altitudine)
+        ' The cached lists follow the id they are read for.
+        Assert.Equal("Milano", db.ListaComuni(1).TrovaIndice(0).Nome)
+        Assert.Equal("Bergamo", db.ListaComuni(2).TrovaIndice(0).Nome)
+        Assert.Equal(2, db(1).Totale)
+        Assert.Equal(0, db(2).Totale)
     End Sub
 
     <Fact>
@@ -69,6 +75,7 @@ Public Class PrivetroTests
         Assert.True(db.SalvaEdificio(ed))
         Dim letto As Edificio = db.CaricaEdificio(1)
         Assert.Equal("Casa Rossi", letto.Descrizione)
+        Assert.Equal("Casa Rossi", db.ListaEdifici.Trova(1).Nome)
         Assert.Equal("Periferia", letto.Contesto.Descrizione)
         Assert.Equal("Mario Rossi & figli, città", letto.DatiAmministrativi.Intestatario)
         Assert.Equal(80.5F, letto.Ambienti_riscaldati.TrovaIndice(0).SuperficieNetta)

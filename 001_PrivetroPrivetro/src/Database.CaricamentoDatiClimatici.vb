@@ -27,7 +27,7 @@ Partial Public Class Database
             'sigla,regione,zona climatica,temp ext prog, irr media, g rist, alt_slm, gradi g, TED,Lat.,Long.,zona_vento,v_med_vento
             k.id_regione = elenco(0)(2)
             k.zona_climatica = elenco(0)(3)
-            k.temp_ext_prog = elenco(0)(4)
+            k.temp_m_ext = elenco(0)(4)
             k.irradianza_m = elenco(0)(5)
             k.giorni_riscaldamento = elenco(0)(6)
             k.altezza_slm = elenco(0)(7)

@@ -24,6 +24,8 @@ Partial Public Class Database
     Private _listaregioni As New Regioni
     Private _listaprovince As New Province
     Private _listacomuni As New Comuni
+    Private _idlistaprovince As Integer
+    Private _idlistacomuni As Integer
     Private _listacontesti As New Contesti
     Private _listarangesanni As New RangesAnni
 
@@ -449,12 +451,13 @@ Partial Public Class Database
     End Property
 
     ''' <summary>
-    ''' Once loaded, the list is returned on later reads without a new query, whatever idregione
-    ''' is passed. CaricaProvince queries on every call.
+    ''' Once loaded, the list is returned on later reads for the same idregione without a new
+    ''' query. CaricaProvince queries on every call.
     ''' </summary>
     Default Public ReadOnly Property ListaProvince(ByVal idregione As Integer) As Province
         Get
-            If _listaprovince Is Nothing Then
+            If _listaprovince Is Nothing OrElse _idlistaprovince <> idregione Then
+                _idlistaprovince = idregione
                 Dim al As New ArrayList
                 al = ExecuteQuery("select id,nome from province where id_regione=" & idregione.ToString)
                 _listaprovince = New Province
@@ -469,12 +472,13 @@ Partial Public Class Database
     End Property
 
     ''' <summary>
-    ''' Same caching as ListaProvince: idprovincia is used only on the first read. CaricaComuni
-    ''' queries on every call.
+    ''' Same caching as ListaProvince, for the same idprovincia. CaricaComuni queries on every
+    ''' call.
     ''' </summary>
     Public ReadOnly Property ListaComuni(ByVal idprovincia As Integer) As Comuni
         Get
-            If _listacomuni Is Nothing Then
+            If _listacomuni Is Nothing OrElse _idlistacomuni <> idprovincia Then
+                _idlistacomuni = idprovincia
                 Dim al As New ArrayList
                 al = ExecuteQuery("select id,nome from comuni where id_provincia=" & idprovincia.ToString)
                 _listacomuni = New Comuni

@@ -8,13 +8,9 @@ Public Class Dato
         End Get
     End Property
 
-    ''' <summary>
-    ''' Parses the stored text on every read, so text that is not numeric makes CInt throw
-    ''' InvalidCastException.
-    ''' </summary>
-    Public ReadOnly Property Nome() As Integer
+    Public ReadOnly Property Nome() As String
         Get
-            Return CInt(_nome)
+            Return _nome
         End Get
     End Property
 

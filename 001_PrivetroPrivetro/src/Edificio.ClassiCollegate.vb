@@ -182,7 +182,7 @@ Public Class DestinazioniUso
         Return cn
     End Function
 
-    Public Sub Aggiungi(ByVal cn As Contesto)
+    Public Sub Aggiungi(ByVal cn As DestinazioneUso)
         ' Keys come from the highest existing key + 1 as in CapacitaTermiche, so a removal does
         ' not make the new key repeat an existing one.
         Dim id As Integer = 1
