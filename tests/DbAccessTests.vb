@@ -52,6 +52,13 @@ Public Class DbAccessTests
             nomi.Add(c.ReadData("nome"))
         End While
         Assert.Equal(New Object() {"uno", "due"}, nomi)
+        ' ExecuteMul's recordset is read by the same loop, from its first row.
+        c.ExecuteMul("select nome from prova order by id")
+        nomi.Clear()
+        While Not c.EndOfData()
+            nomi.Add(c.ReadData("nome"))
+        End While
+        Assert.Equal(New Object() {"uno", "due"}, nomi)
         Assert.True(c.Execute("delete from prova where id=5"))
 
         ' As Database.Ottieni_campo reads it.
@@ -131,6 +138,13 @@ Public Class DbAccessTests
         nomi.Clear()
         While Not d.EndOfData()
             nomi.Add(d.ReadData(0))
+        End While
+        Assert.Equal(New Object() {"uno", "due"}, nomi)
+
+        c.ExecuteMul("select nome from prova_pg order by id")
+        nomi.Clear()
+        While Not c.EndOfData()
+            nomi.Add(c.ReadData(0))
         End While
         Assert.Equal(New Object() {"uno", "due"}, nomi)
 

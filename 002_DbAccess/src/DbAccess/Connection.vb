@@ -396,6 +396,7 @@ Public Class Connection
                     dbd._DataReaderMysql = Nothing
                     DataReaderPostGreSql = DbConnPostgreSql.Execute(sql)
                     dbd._DataReaderPostGreSql = DataReaderPostGreSql
+                    FirstRead = True
 
                 Case TypeDb.ACCESS
 
@@ -406,6 +407,7 @@ Public Class Connection
 
                     DataReaderAccess = DbConnAccess.Execute(sql)
                     dbd._DataReaderAccess = DataReaderAccess
+                    FirstRead = True
 
             End Select
 
@@ -659,8 +661,8 @@ Public Class Connection
                     If dbtype = TypeDb.POSTGRESQL Then conn = DbConnPostgreSql Else conn = DbConnAccess
 
                     ' Only the result columns are used here, to read names and types; no row data
-                    ' is read.
-                    Dim rs As ADODB.Recordset = conn.Execute("select * from " & table & " limit 1")
+                    ' is read, and Jet has no LIMIT.
+                    Dim rs As ADODB.Recordset = conn.Execute("select * from " & table & " where 1=0")
 
                     For i0 As Integer = 0 To rs.Fields.Count - 1
 
