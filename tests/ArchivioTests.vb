@@ -166,6 +166,14 @@ Public Class ArchivioTests
         Dim f As Form1 = Avviato()
         NuovoEdificio(f, "Casa")
         Dim file As String = IO.Path.GetFullPath("casa.cnd")
+        ' a file that is not a building leaves the archive and the selection as they were
+        Dim prima = edificio_selezionato, quanti As Integer = edifici.Totale
+        IO.File.WriteAllText("vuoto.cnd", "")
+        Gestisci(Sub() f.MenuItem22.PerformClick(), Sub(d) ScegliFile(d, IO.Path.GetFullPath("vuoto.cnd")))
+        Assert.Equal("Importazione NON effettuata", Messaggi.Single())
+        Assert.Same(prima, edificio_selezionato)
+        Assert.Equal(quanti, edifici.Totale)
+        Messaggi.Clear()
         Esporta(Function(f8) f8.Button2, file)
         Assert.True(IO.File.Exists(file))
         Gestisci(Sub() f.MenuItem22.PerformClick(), Sub(d) ScegliFile(d, file))
@@ -182,6 +190,7 @@ Public Class ArchivioTests
         NuovoEdificio(f, "Casa")
         Dim file As String = IO.Path.GetFullPath("casa.xml")
         Esporta(Function(f8) f8.Button3, file)
+        Dim prima = edificio_selezionato, quanti As Integer = edifici.Totale
         ' Test.xsd ships beside the program; here the program's folder is the test host's
         Dim xsd As String = IO.Path.Combine(Application.StartupPath, "Test.xsd")
         Dim copiato As Boolean = Not IO.File.Exists(xsd)
@@ -192,7 +201,8 @@ Public Class ArchivioTests
             If copiato Then IO.File.Delete(xsd)
         End Try
         Assert.Equal("Errore di validazione xml: File XML Schema (XSD) non valido", Messaggi.Single())
-        Assert.Equal("Casa", edificio_selezionato.Descrizione)
+        Assert.Same(prima, edificio_selezionato)
+        Assert.Equal(quanti, edifici.Totale)
         Assert.Equal("Mario Rossi", edificio_selezionato.DatiAmministrativi.Intestatario)
         Assert.Equal(1, db.CaricaEdifici().Totale)
     End Sub

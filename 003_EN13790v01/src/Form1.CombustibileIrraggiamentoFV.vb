@@ -184,6 +184,7 @@ Partial Public Class Form1
     ''' Import runs in a fixed order: read into a new building named "Import", check the XML syntax,
     ''' then validate against Test.xsd in the startup folder. Only after all three pass are the
     ''' controls cleared and reloaded, the list refreshed and the building saved to the database.
+    ''' On a failure the new building is dropped again and the previous one stays selected.
     ''' </summary>
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
         Dim f2 As New Form2
@@ -198,6 +199,7 @@ Partial Public Class Form1
             f2.Show()
             Cursor.Current = Cursors.WaitCursor
 
+            Dim precedente As Privetro.Privetro.Edificio = edificio_selezionato
             edificio_selezionato = edifici.Aggiungi("Import")
             If edificio_selezionato.ImportaXML(OpenFileDialog1.FileName, False) Then
                 ' The same result variable is passed to both checks, and its text is shown in the
@@ -210,12 +212,18 @@ Partial Public Class Form1
                         db.SalvaEdificio(edificio_selezionato)
                         MsgBox("Importazione effettuata con successo", MsgBoxStyle.Information, "PRIVETRO")
                     Else
+                        edifici.Elimina(edificio_selezionato.Id)
+                        edificio_selezionato = precedente
                         MsgBox("Errore di validazione xml: " & result, MsgBoxStyle.Critical, "PRIVETRO")
                     End If
                 Else
+                    edifici.Elimina(edificio_selezionato.Id)
+                    edificio_selezionato = precedente
                     MsgBox("Errore di sintassi xml: " & result, MsgBoxStyle.Critical, "PRIVETRO")
                 End If
             Else
+                edifici.Elimina(edificio_selezionato.Id)
+                edificio_selezionato = precedente
                 MsgBox("Importazione NON effettuata", MsgBoxStyle.Critical, "PRIVETRO")
             End If
             ' Form2 is closed on every path that returns normally, whether the import passed or

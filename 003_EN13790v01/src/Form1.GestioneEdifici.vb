@@ -236,7 +236,8 @@ Partial Public Class Form1
             frm_browse.Show()
             Cursor.Current = Cursors.WaitCursor
             ' A new building is added before importing into it. If the dialog is cancelled,
-            ' nothing is added.
+            ' nothing is added; if the import fails, it is dropped again.
+            Dim precedente As Privetro.Privetro.Edificio = edificio_selezionato
             edificio_selezionato = edifici.Aggiungi("Import")
             If edificio_selezionato.Importa(OpenFileDialog1.FileName, False) Then
                 PulisciControlli()
@@ -245,6 +246,8 @@ Partial Public Class Form1
                 db.SalvaEdificio(edificio_selezionato)
                 MsgBox("Importazione effettuata con successo", MsgBoxStyle.Information, "PRIVETRO")
             Else
+                edifici.Elimina(edificio_selezionato.Id)
+                edificio_selezionato = precedente
                 MsgBox("Importazione NON effettuata", MsgBoxStyle.Critical, "PRIVETRO")
             End If
             frm_browse.Close()
