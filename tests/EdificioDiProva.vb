@@ -89,7 +89,7 @@ Public Module EdificioDiProva
 
     ''' <summary>Fills Form9 for one opaque component and clicks its "Salva".</summary>
     Public Function Opaco(ByVal nome As String, ByVal tipo As Integer, ByVal ambiente As Integer, ByVal esposizione As String,
-                          ByVal superficie As Double, ByVal U As Double) As Action(Of Form)
+                          ByVal superficie As Double, ByVal U As Double, Optional ByVal Ft As String = Nothing) As Action(Of Form)
         Return Sub(d As Form)
                    Dim f9 As Form9 = CType(d, Form9)
                    f9.ComboBox6.SelectedIndex = 0
@@ -98,6 +98,7 @@ Public Module EdificioDiProva
                    For i As Integer = 0 To f9.ComboBox2.Items.Count - 1
                        If CStr(f9.ComboBox2.Items(i)).StartsWith(ambiente & ":") Then f9.ComboBox2.SelectedIndex = i
                    Next
+                   If Ft IsNot Nothing Then f9.TextBox4.Text = Ft
                    f9.ComboBox4.SelectedItem = esposizione
                    f9.ComboBox5.SelectedItem = "Media"
                    f9.TextBox2.Text = CStr(superficie)

@@ -101,13 +101,16 @@ Public Class NeedsTests
         Assert.Equal("L'elemento selezionato è stato eliminato!", Messaggi.Last())
         Assert.Equal("", f.AxMSFlexGrid17.TextMatrix(3, 1))
         Assert.Equal(2, edificio_selezionato.Involucri_opachi.Totale)
+        ' a wall towards a heated stairwell, Ft 0: its area counts in the walls' mean U, with no loss
+        Gestisci(Sub() f.Button181.PerformClick(), Opaco("Vano scala", 1, 1, "Nord", 44, 1, "0"), Sub(d) d.Close())
         Rispondi(Sub() f.Button170.PerformClick())
         Assert.True(f.Panel40.Visible)
+        Assert.Equal(0.29, Trasmittanza_media_involucro)
         Dim e As Privetro.Privetro.Edificio = Riapri(f)
-        Assert.Equal(2, e.Involucri_opachi.Totale)
+        Assert.Equal(3, e.Involucri_opachi.Totale)
         Assert.Equal(0.4, e.Involucri_opachi.TrovaIndice(0).U)
         Assert.Equal("Copertura", f.AxMSFlexGrid17.TextMatrix(2, 1))
-        Assert.Equal("", f.AxMSFlexGrid17.TextMatrix(3, 1))
+        Assert.Equal("Vano scala", f.AxMSFlexGrid17.TextMatrix(3, 1))
     End Sub
 
     <Fact>
