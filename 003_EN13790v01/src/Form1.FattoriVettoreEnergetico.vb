@@ -416,7 +416,7 @@ Partial Public Class Form1
                 ' non-numeric box makes CDbl throw into the Catch. A zero in either box is a
                 ' Double division by zero, which gives an infinity, not an exception.
                 Me.TextBox395.Text = (Int(((1 + alfa_p) / (f_p_u * easy_u) * CDbl(Me.TextBox395.Text) - alfa_p / f_p_u * (1 / (CDbl(Me.TextBox455.Text) / 100 * CDbl(Me.TextBox456.Text) / 100))) * 100)) / 100
-                If Me.TextBox398.Text < Me.TextBox395.Text Then
+                If CDbl(Me.TextBox398.Text) < CDbl(Me.TextBox395.Text) Then
                     Me.TextBox398.Text = Me.TextBox398.Text
                 Else
                     Me.TextBox398.Text = Me.TextBox395.Text

@@ -225,11 +225,11 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Bands of TextBox6: above 10 gives 0.93, above 6 up to 10 gives 0.94, above 4 up to 6 gives
-    ''' 0.95. For example, 8 gives 0.94. TextBox6 must hold a number, because the comparison
-    ''' converts its text. This handler alone clears TextBox13 at 4 or below.
+    ''' 0.95. For example, 8 gives 0.94. A TextBox6 that is not a number leaves TextBox13 as it
+    ''' is. This handler alone clears TextBox13 at 4 or below.
     ''' </summary>
     Private Sub RadioButton67_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton67.CheckedChanged
-        If RadioButton67.Checked = True Then
+        If RadioButton67.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.93
             ElseIf TextBox6.Text > 6 Then
@@ -249,7 +249,7 @@ Partial Public Class Form1
     ''' Same bands as RadioButton67, but at 4 or below TextBox13 keeps its previous value.
     ''' </summary>
     Private Sub RadioButton64_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton64.CheckedChanged
-        If RadioButton64.Checked = True Then
+        If RadioButton64.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.93
             ElseIf TextBox6.Text > 6 Then
@@ -262,7 +262,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton66_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton66.CheckedChanged
-        If RadioButton66.Checked = True Then
+        If RadioButton66.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.92
             ElseIf TextBox6.Text > 6 Then
@@ -275,7 +275,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton68_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton68.CheckedChanged
-        If RadioButton68.Checked = True Then
+        If RadioButton68.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.92
             ElseIf TextBox6.Text > 6 Then
@@ -288,7 +288,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton63_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton63.CheckedChanged
-        If RadioButton63.Checked = True Then
+        If RadioButton63.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.92
             ElseIf TextBox6.Text > 6 Then
@@ -301,7 +301,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton62_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton62.CheckedChanged
-        If RadioButton62.Checked = True Then
+        If RadioButton62.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.92
             ElseIf TextBox6.Text > 6 Then
@@ -317,7 +317,7 @@ Partial Public Class Form1
     ''' The two lower bands share 0.97 here. At 4 or below TextBox13 is left unchanged.
     ''' </summary>
     Private Sub RadioButton65_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton65.CheckedChanged
-        If RadioButton65.Checked = True Then
+        If RadioButton65.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.96
             ElseIf TextBox6.Text > 6 Then
@@ -330,7 +330,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton61_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton61.CheckedChanged
-        If RadioButton61.Checked = True Then
+        If RadioButton61.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.96
             ElseIf TextBox6.Text > 6 Then
@@ -343,7 +343,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton60_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton60.CheckedChanged
-        If RadioButton60.Checked = True Then
+        If RadioButton60.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.95
             ElseIf TextBox6.Text > 6 Then
@@ -356,7 +356,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton69_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton69.CheckedChanged
-        If RadioButton69.Checked = True Then
+        If RadioButton69.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.95
             ElseIf TextBox6.Text > 6 Then
@@ -369,7 +369,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton70_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton70.CheckedChanged
-        If RadioButton70.Checked = True Then
+        If RadioButton70.Checked = True AndAlso IsNumeric(TextBox6.Text) Then
             If TextBox6.Text > 10 Then
                 TextBox13.Text = 0.96
             ElseIf TextBox6.Text > 6 Then
