@@ -367,22 +367,22 @@ Module Module1
         FileDct.Write(s & FileDct.RowSeparator)
         s = mainform.TextBox54.Text     'ufficio competente'
         FileDct.Write(s & FileDct.RowSeparator)
-        s = mainform.TextBox407.Text    ' civico inferiore'
+        s = mainform.TextBox407.Text    'limite classe A+'
         FileDct.Write(s & FileDct.RowSeparator)
-        s = mainform.TextBox406.Text    'civico superiore'
+        s = mainform.TextBox406.Text    'limite classe A'
         FileDct.Write(s & FileDct.RowSeparator)
-        s = mainform.TextBox405.Text
+        s = mainform.TextBox405.Text    'limite classe B'
         FileDct.Write(s & FileDct.RowSeparator)
 
-        s = mainform.TextBox43.Text     'Censuario or sezione urbana'
+        s = mainform.TextBox43.Text     'limite classe C'
         FileDct.Write(s & FileDct.RowSeparator)
-        s = mainform.TextBox44.Text     'foglio'
+        s = mainform.TextBox44.Text     'limite classe D'
         FileDct.Write(s & FileDct.RowSeparator)
-        s = mainform.TextBox53.Text         'particella'
+        s = mainform.TextBox53.Text         'limite classe E'
         FileDct.Write(s & FileDct.RowSeparator)
-        s = mainform.TextBox45.Text             'subalterno
+        s = mainform.TextBox45.Text             'limite classe F
         FileDct.Write(s & FileDct.RowSeparator)
-        s = mainform.TextBox45.Text         'sezione catastale'
+        s = mainform.TextBox45.Text         'classe G: oltre il limite della classe F'
         FileDct.Write(s & FileDct.RowSeparator)
         ' Classe is an Integer, so this row holds whole digits only with no decimal separator.
         s = CStr(Classe)                                    'classe energetica edificio'
